@@ -1,0 +1,55 @@
+Partial Class DialogCustomizeReport
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColorPickerD_SummaryBoxColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX27 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerD_DetailsBoxBorderColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerD_DetailsBoxColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerD_FooterBorderColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents ColorPickerD_HeaderBoxColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX22 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerD_FooterBoxColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents ColorPickerD_TitleTextColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX24 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ColorPickerD_DateTextColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents LabelX25 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerD_LinesColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents ColorPickerD_TableColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX26 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents panelTemplateInv As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents LabelX29 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerInv_PaymentMethodTextColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents ColorPickerInv_CompanyNameColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX31 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerInv_NotesTextColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents ColorPickerInv_InvoiceTextColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX32 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX33 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents ColorPickerInv_InvoiceDetailsColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents LabelX34 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerInv_LinesColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents ColorPickerInv_TableColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX35 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtInvFooter As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX38 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX36 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerInv_BillingShippingBorderColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX37 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ColorPickerInv_BillingShippingBoxColor As DevComponents.DotNetBar.ColorPickerButton
+End Class

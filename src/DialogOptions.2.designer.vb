@@ -1,0 +1,61 @@
+Partial Class DialogOptions
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PanelDB As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtServer As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtUsername As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtPassword As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents PanelSQLServerConfig As System.Windows.Forms.Panel
+    Friend WithEvents txtDatabasePath As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents PanelMSAccessConfig As System.Windows.Forms.Panel
+    Friend WithEvents ReflectionImage1 As DevComponents.DotNetBar.Controls.ReflectionImage
+    Friend WithEvents SideBarOptions As DevComponents.DotNetBar.SideBar
+    Friend WithEvents SideBarPanelGeneral As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents SideBarPanelConfig As DevComponents.DotNetBar.SideBarPanelItem
+    Friend WithEvents btnDB As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPaymentMethods As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnWareHouses As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnCategories As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnTaxes As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ComboDBType As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PanelWarehouses As System.Windows.Forms.Panel
+    Friend WithEvents btnNewWarehouse As System.Windows.Forms.Button
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ListWarehouses As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents btnDeleteWarehouse As System.Windows.Forms.Button
+    Friend WithEvents btnEditWarehouse As System.Windows.Forms.Button
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelPaymentMethods As System.Windows.Forms.Panel
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ListPaymentMethods As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnRemovePaymentMethod As System.Windows.Forms.Button
+    Friend WithEvents btnNewPaymentMethod As System.Windows.Forms.Button
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents ListCategories As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents PanelCategories As System.Windows.Forms.Panel
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnDeleteCategory As System.Windows.Forms.Button
+    Friend WithEvents btnEditCategory As System.Windows.Forms.Button
+    Friend WithEvents btnNewCategory As System.Windows.Forms.Button
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelTaxes As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ListTaxes As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnDeleteTax As System.Windows.Forms.Button
+    Friend WithEvents btnEditTax As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class DialogOptions
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnNewTax As System.Windows.Forms.Button
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkApplySecTax As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkEnableSecTax As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtSecTaxName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LblSecTax1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtSecTaxPercentage As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LblSecTax2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
+    Friend WithEvents btnCompanyInfo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PanelCompanyInfo As System.Windows.Forms.Panel
+    Friend WithEvents ReflectionImage2 As DevComponents.DotNetBar.Controls.ReflectionImage
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtFax As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtPhone As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtZIP As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtCountry As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtState As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtCity As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtAddress2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtAddress1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtBusinessName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelTop As System.Windows.Forms.Panel
+    Friend WithEvents ReflectionImage3 As DevComponents.DotNetBar.Controls.ReflectionImage
+    Friend WithEvents LblTitle As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LblDescription As System.Windows.Forms.Label
+    Friend WithEvents picLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lnkChangeLogo As System.Windows.Forms.LinkLabel
+    Friend WithEvents btnStyle As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PanelStyle As System.Windows.Forms.Panel
+    Friend WithEvents LabelX30 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ReflectionImage4 As DevComponents.DotNetBar.Controls.ReflectionImage
+    Friend WithEvents LabelX23 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents picStyle2003 As DevComponents.DotNetBar.Controls.ReflectionImage
+    Friend WithEvents picStyle2007 As DevComponents.DotNetBar.Controls.ReflectionImage
+    Friend WithEvents chkStyleOffice2007 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkStyleOffice2003 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents btnDepartments As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PanelDepartments As System.Windows.Forms.Panel
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ListDepartments As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnDeleteDepartment As System.Windows.Forms.Button
+    Friend WithEvents btnUpdateDepartment As System.Windows.Forms.Button
+    Friend WithEvents btnNewDepartment As System.Windows.Forms.Button
+    Friend WithEvents LabelX21 As DevComponents.DotNetBar.LabelX
+
+End Class
