@@ -231,7 +231,7 @@ Public Class DialogChartInvoicesAndActiveCustomers
 
         ' GrandTotal is converted to a number for sorting (val in Access, CAST otherwise), so
         ' "1200" ranks above "900" instead of sorting as text.
-        If dbType = DatabaseTypeEnum.ACCESS Then
+        If dbType = DatabaseProvider.MS_ACCESS Then
             SQL = SQL & " Order By val(GrandTotal) DESC"
         Else
             SQL = SQL & " Order By CAST(GrandTotal AS float) DESC"

@@ -175,7 +175,7 @@ Public Class DialogFindCustomer
             .txtEmail.Text = RecordData("Email", "customers")
             .txtPhone.Text = RecordData("Phone", "customers")
             .txtFax.Text = RecordData("Fax", "customers")
-            .txtDiscount.Text = RecordData("Dicount", "customers")
+            .txtDiscount.Text = RecordData("Discount", "customers")
             .txtShipping_Address1.Text = RecordData("Shipping_Address1", "customers")
             .txtShipping_Address2.Text = RecordData("Shipping_Address2", "customers")
             .txtShipping_City.Text = RecordData("Shipping_City", "customers")

@@ -215,7 +215,7 @@ Public Class DialogNewEmployee
         Else
             ' Access receives DBNull.Value for an absent picture; other database types receive
             ' Nothing.
-            If dbType = DatabaseTypes.Access Then
+            If dbType = DatabaseProvider.MS_ACCESS Then
                 Command.Parameters.AddWithValue("PersonalPicture", DBNull.Value)
             Else
                 Command.Parameters.AddWithValue("PersonalPicture", Nothing)

@@ -45,6 +45,7 @@ Public Class FrmActivate
     Dim fs As FileStream
     Dim sReader As StreamReader
     Dim sWriter As StreamWriter
+    Dim IsEx As Boolean
 #End Region
 
     ''' <summary>

@@ -102,7 +102,7 @@ Public Class FrmDatabaseBackup
                 Me.btnBack.Enabled = False
                 Me.Refresh()
 
-                If dbType <> DriverName.Access Then
+                If dbType <> DatabaseProvider.MS_ACCESS Then
                     StartBackup()
                 Else
                     'Delete existing password(s)
@@ -281,7 +281,7 @@ Public Class FrmDatabaseBackup
 
         Me.LblBackupStatus.Text = "Restoring Database..."
 
-        If dbType <> DriverName.Access Then
+        If dbType <> DatabaseProvider.MS_ACCESS Then
             'Try to restore
             If DatabaseRestore(txtRestoreFile.Text, Me.ProgressProcessing, RestoreDBPasswordHash) Then
                 If RestoreResources() Then
@@ -575,7 +575,7 @@ Public Class FrmDatabaseBackup
         With New SaveFileDialog
             .Title = "Database Backup"
             .FileName = Me.txtBackupLocation.Text
-            If dbType <> DriverName.Access Then
+            If dbType <> DatabaseProvider.MS_ACCESS Then
                 dlgFilter = "Database Backup File|*.backup"
             Else
                 dlgFilter = "Database Backup File|*.accbackup"
@@ -594,7 +594,7 @@ Public Class FrmDatabaseBackup
         With New OpenFileDialog
             .Title = "Restore Database"
             .FileName = txtBackupLocation.Text
-            If dbType <> DriverName.Access Then
+            If dbType <> DatabaseProvider.MS_ACCESS Then
                 dlgFilter = "Database Backup File|*.backup"
             Else
                 dlgFilter = "Database Backup File|*.accbackup"
@@ -704,7 +704,7 @@ Public Class FrmDatabaseBackup
     End Sub
 
     Private Sub FrmDatabaseBackup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If dbType <> DriverName.Access Then
+        If dbType <> DatabaseProvider.MS_ACCESS Then
             'Access backup can be done easily in windows itself, hence blocking the entire panel
             Me.PanelTables.Enabled = True
             Me.LblGuide.Text = "Select the details you want to backup :"

@@ -439,7 +439,7 @@ task2:
 
         ' On Access, the sales warehouse ID passes through val() so it compares as a number with
         ' warehouses.id. Other databases join the two columns directly.
-        If dbType = DBTypeEnum.Microsoft_Access_2000 Then
+        If dbType = DatabaseProvider.MS_ACCESS Then
             JoinStr = "val(sales.WarehouseID)"
         Else
             JoinStr = "sales.WarehouseID"

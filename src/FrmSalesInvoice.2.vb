@@ -61,7 +61,7 @@ Partial Public Class FrmSalesInvoice
     ''' <remarks></remarks>
     Private Sub ToolCustomerSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolCustomerSearch.Click
         'Call frmInvCustomerSearch
-        My.Forms.DialogInvCustomerSearch.ShowDialog()
+        My.Forms.DialogFindCustomer.ShowDialog()
     End Sub
 
     ''' <summary>

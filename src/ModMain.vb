@@ -238,7 +238,7 @@ Module ModMain
     Public Sub SaveDBSettings()
         RegistryKey = Registry.LocalMachine.CreateSubKey(RegistryLocation + DatabaseKey)
         RegistryKey.OpenSubKey(RegistryLocation + DatabaseKey)
-        RegistryKey.SetValue("dbType", dbType, RegistryValueKind.String)
+        RegistryKey.SetValue("dbType", CStr(dbType), RegistryValueKind.String)
         RegistryKey.SetValue("dbPath", dbPath, RegistryValueKind.String)
         RegistryKey.SetValue("dbServer", dbServer, RegistryValueKind.String)
         RegistryKey.SetValue("dbUsername", dbUsername, RegistryValueKind.String)

@@ -210,6 +210,55 @@ Public NotInheritable Class SplashScreen
         Me.Dispose()
     End Sub
     ''' <summary>
+    ''' Signs in a users row: the MD5 of the password must equal PWD_Hash and the account must be
+    ''' active. "01"/"02" are kept whole, any other permission string is split into one flag per
+    ''' entry; LastLogin keeps the previous login for the status bar before the new one is saved.
+    ''' </summary>
+    Private Sub btnLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogin.Click
+        If Len(txtUsername.Text.Trim) < 1 Or Len(txtPassword.Text) < 1 Then
+            ShowMsg("Please enter your username and password.", "Login", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)
+            txtUsername.Focus()
+            Exit Sub
+        End If
+        Command.Parameters.Clear()
+        Command.Parameters.AddWithValue("?", txtUsername.Text.Trim)
+        Dim bFound As Boolean = SQLQuery("SELECT * FROM users WHERE Username = ?", "users")
+        Command.Parameters.Clear()
+        If bFound = False OrElse RecordCount("users") < 1 OrElse RecordData("PWD_Hash", "users") <> MD5(txtPassword.Text) Then
+            ShowMsg("Invalid username or password. Please try again.", "Login", MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
+            txtPassword.Focus()
+            Exit Sub
+        End If
+        If Val(RecordData("IsActive", "users")) <> 1 Then
+            ShowMsg("This user account has been deactivated.", "Login", MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
+            txtUsername.Focus()
+            Exit Sub
+        End If
+
+        LoginUserID = RecordData("ID", "users")
+        LoginUsername = RecordData("Username", "users")
+        LoginIsAdmin = (Val(RecordData("IsAdmin", "users")) = 1)
+        LastLogin = RecordData("LastLogin", "users")
+        Dim strPerm As String = RecordData("Permission", "users")
+        If strPerm = "01" Or strPerm = "02" Then
+            ReDim LoginUserPerm(0)
+            LoginUserPerm(0) = strPerm
+        Else
+            LoginUserPerm = SplitLetters(strPerm & "")
+        End If
+
+        Command.Parameters.Clear()
+        Command.Parameters.AddWithValue("?", CStr(Now))
+        Command.Parameters.AddWithValue("?", CLng(LoginUserID))
+        ExecuteSQL("UPDATE users SET LastLogin = ? WHERE ID = ?")
+        Command.Parameters.Clear()
+
+        DialogEffect(Me, True, 10, 1)
+        MainForm.Login()
+        MainForm.Show()
+        Me.Dispose()
+    End Sub
+    ''' <summary>
     ''' Fills the combo with Default at index 0, then adds one entry per non-blank line of the
     ''' company list file for the current provider. The entry naming the open database is selected:
     ''' for Access it is matched by the .mdb path under Data, for SQL Server by the database name.
