@@ -171,42 +171,42 @@ Partial Class DialogFindItem
         Me.Column1.HeaderText = "ID"
         Me.Column1.Name = "Column1"
         Me.Column1.ReadOnly = True
-        Me.Column1.Width = 60
+        Me.Column1.Width = 45
         '
         'Column2
         '
         Me.Column2.HeaderText = "Item Name"
         Me.Column2.Name = "Column2"
         Me.Column2.ReadOnly = True
-        Me.Column2.Width = 160
+        Me.Column2.Width = 120
         '
         'Column3
         '
         Me.Column3.HeaderText = "Barcode"
         Me.Column3.Name = "Column3"
         Me.Column3.ReadOnly = True
-        Me.Column3.Width = 110
+        Me.Column3.Width = 85
         '
         'Column4
         '
         Me.Column4.HeaderText = "Description"
         Me.Column4.Name = "Column4"
         Me.Column4.ReadOnly = True
-        Me.Column4.Width = 160
+        Me.Column4.Width = 110
         '
         'Column5
         '
         Me.Column5.HeaderText = "Sales Price"
         Me.Column5.Name = "Column5"
         Me.Column5.ReadOnly = True
-        Me.Column5.Width = 90
+        Me.Column5.Width = 75
         '
         'Column6
         '
         Me.Column6.HeaderText = "Purchase Price"
         Me.Column6.Name = "Column6"
         Me.Column6.ReadOnly = True
-        Me.Column6.Width = 90
+        Me.Column6.Width = 75
         '
         'LabelX1
         '

@@ -14,7 +14,8 @@ Public Class DialogFindItem
     End Sub
 
     Private Sub NoResult()
-        Me.txtKeyword.Width = 460
+        ' Narrows the box to uncover the marker at its right end.
+        Me.txtKeyword.Width = NoResultFound.Left - txtKeyword.Left - 3
         Me.txtKeyword.BackColor = Color.WhiteSmoke
         Me.txtKeyword.Focus()
         NoResultFound.Flash()
@@ -66,7 +67,7 @@ Public Class DialogFindItem
             GridResult.Columns.Clear()
             GridResult.DataSource = DS.Tables("items")
             Call UpdateGridHeader()
-            txtKeyword.Width = 483
+            txtKeyword.Width = NoResultFound.Right - txtKeyword.Left
             NoResultFound.Visible = False
             PanelFunctions.Enabled = True
             LblCount.Text = "Found  Items: " & RecordCount("items")
@@ -103,12 +104,12 @@ Public Class DialogFindItem
         GridResult.Columns(4).HeaderText = "Sales Price"
         GridResult.Columns(5).HeaderText = "Purchase Price"
 
-        GridResult.Columns(0).Width = 60
-        GridResult.Columns(1).Width = 160
-        GridResult.Columns(2).Width = 110
-        GridResult.Columns(3).Width = 160
-        GridResult.Columns(4).Width = 90
-        GridResult.Columns(5).Width = 90
+        GridResult.Columns(0).Width = 45
+        GridResult.Columns(1).Width = 120
+        GridResult.Columns(2).Width = 85
+        GridResult.Columns(3).Width = 110
+        GridResult.Columns(4).Width = 75
+        GridResult.Columns(5).Width = 75
 
     End Sub
 

@@ -21,7 +21,7 @@ Public Class DialogNewCompany
 
         If CompanyName.Length < 1 Then
             txtName.BackColor = Color.WhiteSmoke
-            txtName.Width = 369
+            txtName.Width = MissingName.Left - txtName.Left - 3
             MissingName.Flash()
             txtName.Focus()
             Exit Sub

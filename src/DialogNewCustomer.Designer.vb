@@ -80,7 +80,7 @@ Partial Class DialogNewCustomer
         Me.txtFirstName.Border.Class = "TextBoxBorder"
         Me.txtFirstName.Location = New System.Drawing.Point(104, 82)
         Me.txtFirstName.Name = "txtFirstName"
-        Me.txtFirstName.Size = New System.Drawing.Size(192, 20)
+        Me.txtFirstName.Size = New System.Drawing.Size(180, 20)
         Me.txtFirstName.TabIndex = 0
         'LabelX1
         Me.LabelX1.AutoSize = True
@@ -92,13 +92,13 @@ Partial Class DialogNewCustomer
         Me.LabelX1.TextAlignment = System.Drawing.StringAlignment.Far
         'txtLastName
         Me.txtLastName.Border.Class = "TextBoxBorder"
-        Me.txtLastName.Location = New System.Drawing.Point(390, 82)
+        Me.txtLastName.Location = New System.Drawing.Point(400, 82)
         Me.txtLastName.Name = "txtLastName"
-        Me.txtLastName.Size = New System.Drawing.Size(192, 20)
+        Me.txtLastName.Size = New System.Drawing.Size(182, 20)
         Me.txtLastName.TabIndex = 1
         'LabelX2
         Me.LabelX2.AutoSize = True
-        Me.LabelX2.Location = New System.Drawing.Point(318, 85)
+        Me.LabelX2.Location = New System.Drawing.Point(328, 85)
         Me.LabelX2.Name = "LabelX2"
         Me.LabelX2.Size = New System.Drawing.Size(65, 17)
         Me.LabelX2.TabIndex = 103
@@ -108,7 +108,7 @@ Partial Class DialogNewCustomer
         Me.txtBusinessName.Border.Class = "TextBoxBorder"
         Me.txtBusinessName.Location = New System.Drawing.Point(104, 108)
         Me.txtBusinessName.Name = "txtBusinessName"
-        Me.txtBusinessName.Size = New System.Drawing.Size(192, 20)
+        Me.txtBusinessName.Size = New System.Drawing.Size(180, 20)
         Me.txtBusinessName.TabIndex = 2
         'LabelX3
         Me.LabelX3.AutoSize = True
@@ -120,14 +120,14 @@ Partial Class DialogNewCustomer
         Me.LabelX3.TextAlignment = System.Drawing.StringAlignment.Far
         'txtDiscount
         Me.txtDiscount.Border.Class = "TextBoxBorder"
-        Me.txtDiscount.Location = New System.Drawing.Point(390, 108)
+        Me.txtDiscount.Location = New System.Drawing.Point(400, 108)
         Me.txtDiscount.Name = "txtDiscount"
-        Me.txtDiscount.Size = New System.Drawing.Size(192, 20)
+        Me.txtDiscount.Size = New System.Drawing.Size(182, 20)
         Me.txtDiscount.TabIndex = 3
         Me.txtDiscount.Text = "0%"
         'LabelX4
         Me.LabelX4.AutoSize = True
-        Me.LabelX4.Location = New System.Drawing.Point(323, 111)
+        Me.LabelX4.Location = New System.Drawing.Point(333, 111)
         Me.LabelX4.Name = "LabelX4"
         Me.LabelX4.Size = New System.Drawing.Size(60, 17)
         Me.LabelX4.TabIndex = 105
@@ -137,7 +137,7 @@ Partial Class DialogNewCustomer
         Me.txtPhone.Border.Class = "TextBoxBorder"
         Me.txtPhone.Location = New System.Drawing.Point(104, 134)
         Me.txtPhone.Name = "txtPhone"
-        Me.txtPhone.Size = New System.Drawing.Size(192, 20)
+        Me.txtPhone.Size = New System.Drawing.Size(180, 20)
         Me.txtPhone.TabIndex = 4
         'LabelX5
         Me.LabelX5.AutoSize = True
@@ -149,13 +149,13 @@ Partial Class DialogNewCustomer
         Me.LabelX5.TextAlignment = System.Drawing.StringAlignment.Far
         'txtFax
         Me.txtFax.Border.Class = "TextBoxBorder"
-        Me.txtFax.Location = New System.Drawing.Point(390, 134)
+        Me.txtFax.Location = New System.Drawing.Point(400, 134)
         Me.txtFax.Name = "txtFax"
-        Me.txtFax.Size = New System.Drawing.Size(192, 20)
+        Me.txtFax.Size = New System.Drawing.Size(182, 20)
         Me.txtFax.TabIndex = 5
         'LabelX6
         Me.LabelX6.AutoSize = True
-        Me.LabelX6.Location = New System.Drawing.Point(351, 137)
+        Me.LabelX6.Location = New System.Drawing.Point(361, 137)
         Me.LabelX6.Name = "LabelX6"
         Me.LabelX6.Size = New System.Drawing.Size(32, 17)
         Me.LabelX6.TabIndex = 107
@@ -165,7 +165,7 @@ Partial Class DialogNewCustomer
         Me.txtEmail.Border.Class = "TextBoxBorder"
         Me.txtEmail.Location = New System.Drawing.Point(104, 160)
         Me.txtEmail.Name = "txtEmail"
-        Me.txtEmail.Size = New System.Drawing.Size(192, 20)
+        Me.txtEmail.Size = New System.Drawing.Size(180, 20)
         Me.txtEmail.TabIndex = 6
         'LabelX7
         Me.LabelX7.AutoSize = True
@@ -179,7 +179,7 @@ Partial Class DialogNewCustomer
         Me.txtAddress1.Border.Class = "TextBoxBorder"
         Me.txtAddress1.Location = New System.Drawing.Point(104, 218)
         Me.txtAddress1.Name = "txtAddress1"
-        Me.txtAddress1.Size = New System.Drawing.Size(192, 20)
+        Me.txtAddress1.Size = New System.Drawing.Size(180, 20)
         Me.txtAddress1.TabIndex = 7
         'LabelX8
         Me.LabelX8.AutoSize = True
@@ -191,13 +191,13 @@ Partial Class DialogNewCustomer
         Me.LabelX8.TextAlignment = System.Drawing.StringAlignment.Far
         'txtShipping_Address1
         Me.txtShipping_Address1.Border.Class = "TextBoxBorder"
-        Me.txtShipping_Address1.Location = New System.Drawing.Point(390, 218)
+        Me.txtShipping_Address1.Location = New System.Drawing.Point(400, 218)
         Me.txtShipping_Address1.Name = "txtShipping_Address1"
-        Me.txtShipping_Address1.Size = New System.Drawing.Size(192, 20)
+        Me.txtShipping_Address1.Size = New System.Drawing.Size(182, 20)
         Me.txtShipping_Address1.TabIndex = 14
         'LabelX9
         Me.LabelX9.AutoSize = True
-        Me.LabelX9.Location = New System.Drawing.Point(318, 221)
+        Me.LabelX9.Location = New System.Drawing.Point(328, 221)
         Me.LabelX9.Name = "LabelX9"
         Me.LabelX9.Size = New System.Drawing.Size(65, 17)
         Me.LabelX9.TabIndex = 110
@@ -207,7 +207,7 @@ Partial Class DialogNewCustomer
         Me.txtAddress2.Border.Class = "TextBoxBorder"
         Me.txtAddress2.Location = New System.Drawing.Point(104, 244)
         Me.txtAddress2.Name = "txtAddress2"
-        Me.txtAddress2.Size = New System.Drawing.Size(192, 20)
+        Me.txtAddress2.Size = New System.Drawing.Size(180, 20)
         Me.txtAddress2.TabIndex = 8
         'LabelX10
         Me.LabelX10.AutoSize = True
@@ -219,13 +219,13 @@ Partial Class DialogNewCustomer
         Me.LabelX10.TextAlignment = System.Drawing.StringAlignment.Far
         'txtShipping_Address2
         Me.txtShipping_Address2.Border.Class = "TextBoxBorder"
-        Me.txtShipping_Address2.Location = New System.Drawing.Point(390, 244)
+        Me.txtShipping_Address2.Location = New System.Drawing.Point(400, 244)
         Me.txtShipping_Address2.Name = "txtShipping_Address2"
-        Me.txtShipping_Address2.Size = New System.Drawing.Size(192, 20)
+        Me.txtShipping_Address2.Size = New System.Drawing.Size(182, 20)
         Me.txtShipping_Address2.TabIndex = 15
         'LabelX11
         Me.LabelX11.AutoSize = True
-        Me.LabelX11.Location = New System.Drawing.Point(318, 247)
+        Me.LabelX11.Location = New System.Drawing.Point(328, 247)
         Me.LabelX11.Name = "LabelX11"
         Me.LabelX11.Size = New System.Drawing.Size(65, 17)
         Me.LabelX11.TabIndex = 112
@@ -235,7 +235,7 @@ Partial Class DialogNewCustomer
         Me.txtCity.Border.Class = "TextBoxBorder"
         Me.txtCity.Location = New System.Drawing.Point(104, 270)
         Me.txtCity.Name = "txtCity"
-        Me.txtCity.Size = New System.Drawing.Size(192, 20)
+        Me.txtCity.Size = New System.Drawing.Size(180, 20)
         Me.txtCity.TabIndex = 9
         'LabelX12
         Me.LabelX12.AutoSize = True
@@ -247,13 +247,13 @@ Partial Class DialogNewCustomer
         Me.LabelX12.TextAlignment = System.Drawing.StringAlignment.Far
         'txtShipping_City
         Me.txtShipping_City.Border.Class = "TextBoxBorder"
-        Me.txtShipping_City.Location = New System.Drawing.Point(390, 270)
+        Me.txtShipping_City.Location = New System.Drawing.Point(400, 270)
         Me.txtShipping_City.Name = "txtShipping_City"
-        Me.txtShipping_City.Size = New System.Drawing.Size(192, 20)
+        Me.txtShipping_City.Size = New System.Drawing.Size(182, 20)
         Me.txtShipping_City.TabIndex = 16
         'LabelX13
         Me.LabelX13.AutoSize = True
-        Me.LabelX13.Location = New System.Drawing.Point(346, 273)
+        Me.LabelX13.Location = New System.Drawing.Point(356, 273)
         Me.LabelX13.Name = "LabelX13"
         Me.LabelX13.Size = New System.Drawing.Size(37, 17)
         Me.LabelX13.TabIndex = 114
@@ -263,7 +263,7 @@ Partial Class DialogNewCustomer
         Me.txtState.Border.Class = "TextBoxBorder"
         Me.txtState.Location = New System.Drawing.Point(104, 296)
         Me.txtState.Name = "txtState"
-        Me.txtState.Size = New System.Drawing.Size(192, 20)
+        Me.txtState.Size = New System.Drawing.Size(180, 20)
         Me.txtState.TabIndex = 10
         'LabelX14
         Me.LabelX14.AutoSize = True
@@ -275,13 +275,13 @@ Partial Class DialogNewCustomer
         Me.LabelX14.TextAlignment = System.Drawing.StringAlignment.Far
         'txtShipping_State
         Me.txtShipping_State.Border.Class = "TextBoxBorder"
-        Me.txtShipping_State.Location = New System.Drawing.Point(390, 296)
+        Me.txtShipping_State.Location = New System.Drawing.Point(400, 296)
         Me.txtShipping_State.Name = "txtShipping_State"
-        Me.txtShipping_State.Size = New System.Drawing.Size(192, 20)
+        Me.txtShipping_State.Size = New System.Drawing.Size(182, 20)
         Me.txtShipping_State.TabIndex = 17
         'LabelX15
         Me.LabelX15.AutoSize = True
-        Me.LabelX15.Location = New System.Drawing.Point(340, 299)
+        Me.LabelX15.Location = New System.Drawing.Point(350, 299)
         Me.LabelX15.Name = "LabelX15"
         Me.LabelX15.Size = New System.Drawing.Size(43, 17)
         Me.LabelX15.TabIndex = 116
@@ -291,7 +291,7 @@ Partial Class DialogNewCustomer
         Me.txtZIP.Border.Class = "TextBoxBorder"
         Me.txtZIP.Location = New System.Drawing.Point(104, 322)
         Me.txtZIP.Name = "txtZIP"
-        Me.txtZIP.Size = New System.Drawing.Size(192, 20)
+        Me.txtZIP.Size = New System.Drawing.Size(180, 20)
         Me.txtZIP.TabIndex = 11
         'LabelX16
         Me.LabelX16.AutoSize = True
@@ -303,13 +303,13 @@ Partial Class DialogNewCustomer
         Me.LabelX16.TextAlignment = System.Drawing.StringAlignment.Far
         'txtShipping_ZIP
         Me.txtShipping_ZIP.Border.Class = "TextBoxBorder"
-        Me.txtShipping_ZIP.Location = New System.Drawing.Point(390, 322)
+        Me.txtShipping_ZIP.Location = New System.Drawing.Point(400, 322)
         Me.txtShipping_ZIP.Name = "txtShipping_ZIP"
-        Me.txtShipping_ZIP.Size = New System.Drawing.Size(192, 20)
+        Me.txtShipping_ZIP.Size = New System.Drawing.Size(182, 20)
         Me.txtShipping_ZIP.TabIndex = 18
         'LabelX17
         Me.LabelX17.AutoSize = True
-        Me.LabelX17.Location = New System.Drawing.Point(284, 325)
+        Me.LabelX17.Location = New System.Drawing.Point(294, 325)
         Me.LabelX17.Name = "LabelX17"
         Me.LabelX17.Size = New System.Drawing.Size(99, 17)
         Me.LabelX17.TabIndex = 118
@@ -319,7 +319,7 @@ Partial Class DialogNewCustomer
         Me.txtCountry.Border.Class = "TextBoxBorder"
         Me.txtCountry.Location = New System.Drawing.Point(104, 348)
         Me.txtCountry.Name = "txtCountry"
-        Me.txtCountry.Size = New System.Drawing.Size(192, 20)
+        Me.txtCountry.Size = New System.Drawing.Size(180, 20)
         Me.txtCountry.TabIndex = 12
         'LabelX18
         Me.LabelX18.AutoSize = True
@@ -331,13 +331,13 @@ Partial Class DialogNewCustomer
         Me.LabelX18.TextAlignment = System.Drawing.StringAlignment.Far
         'txtShipping_Country
         Me.txtShipping_Country.Border.Class = "TextBoxBorder"
-        Me.txtShipping_Country.Location = New System.Drawing.Point(390, 348)
+        Me.txtShipping_Country.Location = New System.Drawing.Point(400, 348)
         Me.txtShipping_Country.Name = "txtShipping_Country"
-        Me.txtShipping_Country.Size = New System.Drawing.Size(192, 20)
+        Me.txtShipping_Country.Size = New System.Drawing.Size(182, 20)
         Me.txtShipping_Country.TabIndex = 19
         'LabelX19
         Me.LabelX19.AutoSize = True
-        Me.LabelX19.Location = New System.Drawing.Point(329, 351)
+        Me.LabelX19.Location = New System.Drawing.Point(339, 351)
         Me.LabelX19.Name = "LabelX19"
         Me.LabelX19.Size = New System.Drawing.Size(54, 17)
         Me.LabelX19.TabIndex = 120
@@ -345,7 +345,7 @@ Partial Class DialogNewCustomer
         Me.LabelX19.TextAlignment = System.Drawing.StringAlignment.Far
         'MissingFirstName
         Me.MissingFirstName.BackColor = System.Drawing.Color.Transparent
-        Me.MissingFirstName.Location = New System.Drawing.Point(279, 82)
+        Me.MissingFirstName.Location = New System.Drawing.Point(267, 82)
         Me.MissingFirstName.Name = "MissingFirstName"
         Me.MissingFirstName.Size = New System.Drawing.Size(17, 20)
         Me.MissingFirstName.TabIndex = 90
@@ -368,7 +368,7 @@ Partial Class DialogNewCustomer
         'LblShippingAddress
         Me.LblShippingAddress.AutoSize = True
         Me.LblShippingAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LblShippingAddress.Location = New System.Drawing.Point(302, 194)
+        Me.LblShippingAddress.Location = New System.Drawing.Point(292, 194)
         Me.LblShippingAddress.Name = "LblShippingAddress"
         Me.LblShippingAddress.Size = New System.Drawing.Size(105, 17)
         Me.LblShippingAddress.TabIndex = 93

@@ -24,14 +24,14 @@ Public Class DialogNewCustomer
         ' First and last name are required: together they make the CustomerName that invoices,
         ' reports and the delete prompt show. Narrowing the box uncovers the marker at its end.
         If txtFirstName.Text.Trim.Length < 1 Then
-            txtFirstName.Width = 172
+            txtFirstName.Width = MissingFirstName.Left - txtFirstName.Left - 3
             txtFirstName.Focus()
             MissingFirstName.Flash()
             Exit Sub
         End If
 
         If txtLastName.Text.Trim.Length < 1 Then
-            txtLastName.Width = 172
+            txtLastName.Width = MissingLastName.Left - txtLastName.Left - 3
             txtLastName.Focus()
             MissingLastName.Flash()
             Exit Sub

@@ -178,7 +178,8 @@ Partial Public Class MainForm
   ''' either the style dialog opens on first run or a trial copy checks for an offer.
   ''' </summary>
   Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-
+        ' Mono raises Shown before Activated: show the bars and enable the form here first.
+        MainForm_Activated(sender, e)
         IsLoaded = True
         If FirstActive = False Then
           FirstActive = True

@@ -401,7 +401,7 @@ Namespace DevComponents.Editors
                 Return New Rectangle(Width - 70, Height - CmdH + 3, 64, CmdH - 7)
             End Function
 
-            Private Shared Function Contains(dates As Date(), d As Date, compare As Func(Of Date, Date, Boolean)) As Boolean
+            Private Shared Function AnyDate(dates As Date(), d As Date, compare As Func(Of Date, Date, Boolean)) As Boolean
                 If dates Is Nothing Then Return False
                 For Each m As Date In dates
                     If compare(m, d) Then Return True
@@ -410,9 +410,9 @@ Namespace DevComponents.Editors
             End Function
 
             Private Function IsMarked(d As Date) As Boolean
-                Return Contains(_item.MarkedDates, d, Function(m, x) m.Date = x) OrElse
-                       Contains(_item.AnnuallyMarkedDates, d, Function(m, x) m.Month = x.Month AndAlso m.Day = x.Day) OrElse
-                       Contains(_item.MonthlyMarkedDates, d, Function(m, x) m.Day = x.Day)
+                Return AnyDate(_item.MarkedDates, d, Function(m, x) m.Date = x) OrElse
+                       AnyDate(_item.AnnuallyMarkedDates, d, Function(m, x) m.Month = x.Month AndAlso m.Day = x.Day) OrElse
+                       AnyDate(_item.MonthlyMarkedDates, d, Function(m, x) m.Day = x.Day)
             End Function
 
             Protected Overrides Sub OnPaint(e As PaintEventArgs)
