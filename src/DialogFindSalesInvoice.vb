@@ -299,19 +299,19 @@ Public Class DialogFindSalesInvoice
 
     End Sub
 
-    Private Sub InputSingleDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InputSingleDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputSingleDate.ValueChanged
         If InputSingleDate.IsEmpty = False Then
             SearchDateRange()
         End If
     End Sub
 
-    Private Sub InputDateTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InputDateTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputDateTo.ValueChanged
         If InputDateFrom.IsEmpty = False And InputDateTo.IsEmpty = False Then
             SearchDateRange()
         End If
     End Sub
 
-    Private Sub InputDateFrom_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InputDateFrom_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputDateFrom.ValueChanged
         If InputDateFrom.IsEmpty = False And InputDateTo.IsEmpty = False Then
             SearchDateRange()
         End If

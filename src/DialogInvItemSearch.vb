@@ -206,27 +206,27 @@ Public Class DialogInvItemSearch
         AcceptButton = Nothing
     End Sub
 
-    Private Sub txtItemName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtItemName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemName.GotFocus
         AcceptButton = btnSearch
     End Sub
 
-    Private Sub txtItemName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtItemName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemName.LostFocus
         AcceptButton = Nothing
     End Sub
 
-    Private Sub txtDescription_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtDescription_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescription.GotFocus
         AcceptButton = btnSearch
     End Sub
 
-    Private Sub txtDescription_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtDescription_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescription.LostFocus
         AcceptButton = Nothing
     End Sub
 
-    Private Sub txtBarcode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtBarcode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBarcode.GotFocus
         AcceptButton = btnSearch
     End Sub
 
-    Private Sub txtBarcode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtBarcode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBarcode.LostFocus
         AcceptButton = Nothing
     End Sub
 

@@ -44,7 +44,7 @@ Public Class DialogNewTax
 
         ' Val reads leading digits, so "15%" gives 15 and passes, while "abc" or "0" give 0 and
         ' are rejected.
-        If Val(txtPercentage.Text) <= 0 Then
+        If Val(txtPercentage.Text.Replace("%", "")) <= 0 Then
             MissingPercentage.Flash()
             txtPercentage.Focus()
             Exit Sub

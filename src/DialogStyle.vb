@@ -16,7 +16,8 @@ Public Class DialogStyle
   End Sub
 
   Private Sub DialogStyle_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-    My.Forms.DialogSetup.ShowDialog()
+    ' Queued: under Mono a dialog shown while this one is still closing closes at once.
+    MainForm.BeginInvoke(Sub() My.Forms.DialogSetup.ShowDialog())
   End Sub
 
   Private Sub DialogStyle_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -58,6 +59,6 @@ Public Class DialogStyle
     ' Light Blue selected gives 1, saved as "1".
     appStyle = chkStyleOffice2007.CheckState
     SetRegVar("style", CStr(appStyle))
-    Dispose()
+    Close()
   End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class DialogViewCustomerInvoices
     ''' </summary>
     Public Sub viewCustomerInvoices(ByVal customerID As Single)
 
-        SQLQuery2("SELECT InvNum,InvDate,CustomerName,Total,Shipping,GrandTotal FROM sales WHERE CustomerID = '" & customerID & "' Order By ID DESC", "sales")
+        SQLQuery2("SELECT InvNum,InvDate,CustomerName,Total,Shipping,GrandTotal,ID FROM sales WHERE CustomerID = '" & customerID & "' Order By ID DESC", "sales")
         If RecordCount2("sales") < 1 Then
             ShowMsg("No invoices found for this customer.", , MessageBoxIcon.Warning)
             Me.Dispose()
@@ -48,6 +48,7 @@ Public Class DialogViewCustomerInvoices
         GridSalesInvoices.Columns(4).Width = 100
         GridSalesInvoices.Columns(5).HeaderText = "Grand Total"
         GridSalesInvoices.Columns(5).Width = 100
+        GridSalesInvoices.Columns(6).Visible = False
 
         Dim recordCount As Single = RecordCount2("sales")
         Dim totalPaid As String = 0
@@ -75,9 +76,9 @@ Public Class DialogViewCustomerInvoices
 
         Dim SalesID As Single
         Try
-            ' Cells(0) holds InvNum. The click does nothing when no row is selected or the value
+            ' Cells(6) holds the hidden ID. The click does nothing when no row is selected or the value
             ' won't convert to Single.
-            SalesID = CSng(GridSalesInvoices.SelectedRows(0).Cells(0).Value)
+            SalesID = CSng(GridSalesInvoices.SelectedRows(0).Cells(6).Value)
         Catch ex As Exception
             Exit Sub
         End Try

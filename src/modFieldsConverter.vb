@@ -114,7 +114,7 @@ Module ModFieldsConverter
         End If
     End Function
     Public Function VendorIDToName(ByVal VendorID As String) As String
-        If VendorID = 0 Then Return "N/A"
+        If Val(VendorID) = 0 Then Return "N/A"
         SQLQuery0("SELECT * FROM vendors WHERE id = " & VendorID, "vendors")
         If RecordCount0("vendors") > 0 Then
             VendorIDToName = RecordData0("BusinessName", "vendors")

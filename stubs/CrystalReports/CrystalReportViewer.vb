@@ -94,6 +94,7 @@ Namespace CrystalDecisions.Windows.Forms
                 Dim edge As Color = Pick(box.Border.BorderColor, Color.Silver)
                 AddHandler band.Paint, Sub(s, e) ControlPaint.DrawBorder(e.Graphics, band.ClientRectangle, edge, ButtonBorderStyle.Solid)
             End If
+            Dim lastShown As Label = Nothing
             For Each o As ReportObject In section.ReportObjects.List
                 Dim lbl As New Label With {.AutoSize = True, .Margin = New Padding(2, 2, 8, 2), .BackColor = Pick(o.Border.BackgroundColor, Color.Transparent)}
                 If TypeOf o Is TextObject Then
@@ -108,9 +109,11 @@ Namespace CrystalDecisions.Windows.Forms
                 Else
                     Continue For
                 End If
+                ' An empty object is hidden; its line end moves to the last object shown.
                 lbl.Visible = lbl.Text.Length > 0
                 band.Controls.Add(lbl)
-                band.SetFlowBreak(lbl, o.LineBreakAfter)
+                If lbl.Visible Then lastShown = lbl
+                If o.LineBreakAfter AndAlso lastShown IsNot Nothing Then band.SetFlowBreak(lastShown, True)
             Next
             Return band
         End Function
@@ -118,7 +121,8 @@ Namespace CrystalDecisions.Windows.Forms
         Private Function MakeGrid(ByVal section As Section, ByVal table As DataTable) As Control
             Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, _
                 .AllowUserToDeleteRows = False, .RowHeadersVisible = False, .EnableHeadersVisualStyles = False, _
-                .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells, .BorderStyle = BorderStyle.None}
+                .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .BorderStyle = BorderStyle.None, _
+                .ScrollBars = ScrollBars.Vertical}
             AddHandler grid.DataError, Sub(s, e) e.ThrowException = False
             Dim box As BoxObject = First(Of BoxObject)(section)
             Dim heading As TextObject = First(Of TextObject)(section)

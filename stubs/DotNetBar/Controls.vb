@@ -715,6 +715,17 @@ Namespace DevComponents.DotNetBar.Controls
             UpdateWatermark()
         End Sub
 
+        ' Enter clicks the form's AcceptButton with the focus left in the box, as on Windows (Mono's form
+        ' first moves the focus to the button, which raises this box's LostFocus).
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            Dim f As Form = FindForm()
+            If keyData = Keys.Enter AndAlso f IsNot Nothing AndAlso f.AcceptButton IsNot Nothing Then
+                f.AcceptButton.PerformClick()
+                Return True
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
             If _watermark IsNot Nothing Then _watermark.BackColor = BackColor

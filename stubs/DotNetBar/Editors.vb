@@ -540,14 +540,19 @@ Namespace DevComponents.Editors
 
             Public Property AllowEmptyState As Boolean = True
 
+            ' Raised when the date or the empty state changes, not while the designer initialises the editor.
+            Public Event ValueChanged As EventHandler
+
             Public Property Value As Date
                 Get
                     Return _value
                 End Get
                 Set(value As Date)
+                    Dim changed As Boolean = (value <> _value)
                     _value = value
                     _empty = (value = Date.MinValue)
                     ShowText()
+                    If changed AndAlso Not Initializing Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
                 End Set
             End Property
 

@@ -43,7 +43,7 @@ Public Module Harness
     End Sub
 
     ''' <summary>
-    ''' Connects the program to a new copy of Data\db.mdb (Access mode) and points the company lists
+    ''' Loads the settings as the start does, then connects the program to a new copy of Data\db.mdb (Access mode) and points the company lists
     ''' into the same temporary folder. Call on the UI thread.
     ''' </summary>
     Public Function FreshDatabase() As String
@@ -52,6 +52,7 @@ Public Module Harness
         Dim dataDir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data")
         File.Copy(Path.Combine(dataDir, "db.mdb"), Path.Combine(folder, "db.mdb"))
         File.Copy(Path.Combine(dataDir, "db_null"), Path.Combine(folder, "db_null"))
+        loadSettings()
         dbType = DatabaseProvider.MS_ACCESS
         dbPath = Path.Combine(folder, "db.mdb")
         COMPANIES_LIST = Path.Combine(folder, "companies.lst")

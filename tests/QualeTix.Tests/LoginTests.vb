@@ -37,6 +37,7 @@ Public Class LoginTests
                 Assert.True(TryLogin("CLERK", "pass1"))
                 Assert.Equal("clerk", LoginUsername)
                 Assert.Equal("N/A", LastLogin)
+                SQLQuery("SELECT * FROM users WHERE Username = 'clerk'", "users")
                 Assert.NotEqual("N/A", RecordData("LastLogin", "users"))
             End Sub)
     End Sub

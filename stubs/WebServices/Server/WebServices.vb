@@ -130,6 +130,8 @@ Module WebServices
     Private Sub Reply(ByVal ctx As HttpListenerContext, ByVal iStatus As Integer, ByVal strType As String, ByVal strText As String)
         Dim data() As Byte = Encoding.UTF8.GetBytes(strText)
         ctx.Response.StatusCode = iStatus
+        ' Each reply ends its connection, so the program never reuses one this side has closed.
+        ctx.Response.KeepAlive = False
         ctx.Response.ContentType = strType & "; charset=utf-8"
         ctx.Response.ContentLength64 = data.Length
         ctx.Response.OutputStream.Write(data, 0, data.Length)

@@ -1,0 +1,271 @@
+Imports System.IO
+
+''' <summary>
+''' Jobs G (users and permissions), J (preferences), I (companies, backup and restore) through the
+''' program's own forms and modules.
+''' </summary>
+Public Class AdminTests
+
+    ''' <summary>The program's default form instances, which its code joins through.</summary>
+    Private ReadOnly Property F As QualeTix.My.MyProject.MyForms
+        Get
+            Return QualeTix.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Function Rows(ByVal Sql As String) As String
+        SQLQuery5(Sql, "t")
+        Dim lines As New List(Of String)
+        For Each r As DataRow In DS5.Tables("t").Rows
+            lines.Add(String.Join("|", r.ItemArray))
+        Next
+        Return String.Join(vbLf, lines)
+    End Function
+
+    ''' <summary>Fills DialogNewUser as FrmUsers opens it and presses Save.</summary>
+    Private Sub SaveUserDialog(ByVal Name As String, ByVal Password As String, ByVal FullAccess As Boolean)
+        WhenShown(Of DialogNewUser)(Sub(d)
+                                        d.txtUsername.Text = Name
+                                        d.txtPassword.Text = Password
+                                        d.txtConfirmPassword.Text = Password
+                                        If FullAccess Then d.optFullAccess.Checked = True
+                                        If Name <> "" Then AnswerMsg()
+                                        d.btnSave.PerformClick()
+                                        If Not d.IsDisposed Then d.btnCancel.PerformClick()
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecurityCreatesEditsAndDeletesAccounts()
+        Run(Sub()
+                FreshDatabase()
+                F.FrmUsers.Show()
+                SaveUserDialog("", "pw", False)
+                F.FrmUsers.bntNew.PerformClick()
+                Assert.Equal("", Rows("SELECT Username FROM users"))
+
+                SaveUserDialog("boss", "pw", False)
+                F.FrmUsers.bntNew.PerformClick()
+                SaveUserDialog("clerk", "abc", True)
+                F.FrmUsers.bntNew.PerformClick()
+                Assert.Equal("boss|01|1" & vbLf & "clerk|02|0", Rows("SELECT Username, Permission, IsAdmin FROM users"))
+                Assert.Equal(MD5("abc"), Rows("SELECT PWD_Hash FROM users WHERE Username = 'clerk'"))
+                F.FrmUsers.GridUsers.ClearSelection()
+                F.FrmUsers.GridUsers.Rows(1).Selected = True
+                WhenShown(Of DialogNewUser)(Sub(d)
+                                                d.txtUsername.Text = "cashier"
+                                                AnswerMsg()
+                                                d.btnSave.PerformClick()
+                                            End Sub)
+                F.FrmUsers.btnEdit.PerformClick()
+                Assert.Equal("boss" & vbLf & "cashier", Rows("SELECT Username FROM users"))
+
+                F.FrmUsers.GridUsers.ClearSelection()
+                F.FrmUsers.GridUsers.Rows(1).Selected = True
+                AnswerMsg(DialogResult.OK)
+                F.FrmUsers.btnDelete.PerformClick()
+                Assert.Equal("boss", Rows("SELECT Username FROM users"))
+                F.FrmUsers.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PermissionStringLoadsIntoTreeAndIsSavedOnlyInPremium()
+        Dim oldStatus = licenseStatus
+        Run(Sub()
+                Try
+                    FreshDatabase()
+                    Dim perm As String = "111" & "0" & New String("1"c, 80)
+                    ExecuteSQL("INSERT INTO users(Username,PWD_Hash,Permission,PWD_Length,PWD_Date,LastLogin,IsAdmin,IsActive) VALUES ('clerk','x','" & perm & "','1','','N/A',0,1)")
+                    Dim deleteShown As Boolean = True, naShown As Boolean = False
+                    licenseStatus = LicStatusEnum.TrialVersion
+                    WhenShown(Of DialogUserPermission)(Sub(p)
+                                                           deleteShown = p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked
+                                                           p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked = True
+                                                           WhenShown(Of DialogNA)(Sub(n)
+                                                                                      naShown = True
+                                                                                      n.btnClose.PerformClick()
+                                                                                  End Sub)
+                                                           p.btnSave.PerformClick()
+                                                           p.btnCancel.PerformClick()
+                                                       End Sub)
+                    UpdateUserPermission("clerk")
+                    Assert.False(deleteShown)
+                    Assert.True(naShown)
+                    Assert.Equal(perm, Rows("SELECT Permission FROM users"))
+
+                    licenseStatus = LicStatusEnum.PremiumEdition
+                    WhenShown(Of DialogUserPermission)(Sub(p)
+                                                           p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked = True
+                                                           p.btnSave.PerformClick()
+                                                       End Sub)
+                    UpdateUserPermission("clerk")
+                    Dim saved As String = Rows("SELECT Permission FROM users")
+                    Assert.Equal(84, saved.Length)
+                    Assert.Equal("1", saved.Substring(3, 1))
+                    Assert.Equal(perm.Substring(4), saved.Substring(4))
+                Finally
+                    licenseStatus = oldStatus
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PreferencesSaveCompanyInfoCustomFieldAndSecondaryTax()
+        Run(Sub()
+                FreshDatabase()
+                F.DialogOptions.Show()
+                F.DialogOptions.txtBusinessName.Text = "Acme Ltd"
+                F.DialogOptions.txtCity.Text = "Springfield"
+                F.DialogOptions.txtCustomField1.Text = "Colour"
+                F.DialogOptions.chkShowCustomField1.Checked = True
+                F.DialogOptions.chkEnableSecTax.Checked = True
+                F.DialogOptions.txtSecTaxName.Text = "City Tax"
+                F.DialogOptions.txtSecTaxPercentage.Text = "2%"
+                F.DialogOptions.OK_Button.PerformClick()
+                Assert.Equal("Acme Ltd|Springfield|1|City Tax|2%", Rows("SELECT BusinessName, City, EnableSecTax, SecTaxName, SecTaxPercentage FROM settings"))
+                Assert.Equal("Colour", GetDBVar("customField1Text"))
+                Assert.Equal("1", GetDBVar("customField1Visible"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewTaxRefusesEmptyNameAndTakesADecimalPercent()
+        Run(Sub()
+                FreshDatabase()
+                F.DialogOptions.Show()
+                Dim stayedOpen As Boolean
+                WhenShown(Of DialogNewTax)(Sub(d)
+                                               d.OK_Button.PerformClick()
+                                               stayedOpen = Not d.IsDisposed
+                                               d.txtName.Text = "VAT"
+                                               d.txtPercentage.Text = "12.5%"
+                                               d.OK_Button.PerformClick()
+                                               If Not d.IsDisposed Then d.Cancel_Button.PerformClick()
+                                           End Sub)
+                F.DialogOptions.btnNewTax.PerformClick()
+                F.DialogOptions.Dispose()
+                Assert.True(stayedOpen)
+                Assert.Equal("VAT|12.5%", Rows("SELECT TaxName, Percentage FROM taxes"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentMethodIsAddedThroughTheInputBox()
+        Run(Sub()
+                FreshDatabase()
+                F.DialogOptions.Show()
+                WhenShown(Of DialogInput)(Sub(i)
+                                              i.Input_Text.Text = "Cash"
+                                              i.OK_Button.PerformClick()
+                                          End Sub)
+                F.DialogOptions.btnNewPaymentMethod.PerformClick()
+                Assert.Equal(1, F.DialogOptions.ListPaymentMethods.Items.Count)
+                F.DialogOptions.Dispose()
+                Assert.Equal("Cash", Rows("SELECT PaymentMethod FROM paymentmethods"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WarehouseIsSavedWithItsLocations()
+        Run(Sub()
+                FreshDatabase()
+                F.DialogOptions.Show()
+                WhenShown(Of DialogNewWarehouseOrCategory)(Sub(w)
+                                                               w.txtName.Text = "Main Store"
+                                                               WhenShown(Of DialogInput)(Sub(i)
+                                                                                             i.Input_Text.Text = "Shelf A"
+                                                                                             i.OK_Button.PerformClick()
+                                                                                         End Sub)
+                                                               w.btnNew.PerformClick()
+                                                               w.btnSave.PerformClick()
+                                                           End Sub)
+                F.DialogOptions.btnNewWarehouse.PerformClick()
+                F.DialogOptions.Dispose()
+                Assert.Equal("Main Store|Shelf A", Rows("SELECT WarehouseName, Location FROM warehouses, warehouse_locations WHERE warehouses.id = WarehouseID"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewCompanyIsCreatedAndChosenOnTheLoginScreen()
+        Run(Sub()
+                FreshDatabase()
+                Dim name As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8)
+                Dim file As String = Path.Combine(Application.StartupPath, "Data", name & ".mdb")
+                Try
+                    F.DialogNewCompany.Show()
+                    F.DialogNewCompany.btnCreate.PerformClick()
+                    Assert.False(IO.File.Exists(file))
+                    F.DialogNewCompany.txtName.Text = name
+                    AnswerMsg(DialogResult.Cancel)
+                    F.DialogNewCompany.btnCreate.PerformClick()
+                    Assert.True(IO.File.Exists(file))
+                    Assert.Contains(name, IO.File.ReadAllText(COMPANIES_LIST_ACCESS))
+
+                    SplashAction = 2
+                    Dim splash As New SplashScreen
+                    splash.Show()
+                    splash.ComboCompany.SelectedItem = name
+                    Application.DoEvents()
+                    splash.Dispose()
+                    Assert.EndsWith(name & ".mdb", dbPath)
+                    Assert.Equal("", Rows("SELECT * FROM users"))
+                Finally
+                    CNN.Close()
+                    IO.File.Delete(file)
+                End Try
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SqlServerBackupThenRestoreGivesBackTheSameRows()
+        Run(Sub()
+                Dim folder As String = FreshDatabase()
+                dbType = DatabaseProvider.SQL_SERVER
+                dbServer = "tests" & Guid.NewGuid().ToString("N")
+                dbName = "Acme"
+                Assert.True(ConnectToDB(True, True), ErrorMessage)
+                ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('O''Brien card')")
+                ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','15%')")
+                Dim before As String = Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users")
+                Dim file As String = Path.Combine(folder, "a.backup")
+                DatabaseBackup(file, "secret", New ProgressBar)
+                Assert.Equal(MD5("secret"), GetBackupPassword(file))
+
+                ExecuteSQL("DELETE FROM paymentmethods")
+                ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('GST','5%')")
+                Assert.True(DatabaseRestore(file, New ProgressBar, MD5("secret")))
+                Assert.Equal(before, Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AccessBackupWizardCopiesTheDatabaseWithItsPassword()
+        Run(Sub()
+                Dim folder As String = FreshDatabase()
+                ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('Cash')")
+                Dim file As String = Path.Combine(folder, "b.accbackup")
+                WhenShown(Of FrmDatabaseBackup)(Sub(f)
+                                                    f.btnNext.PerformClick()
+                                                    f.txtBackupLocation.Text = file
+                                                    f.btnNext.PerformClick()
+                                                    f.chkPassword.Checked = True
+                                                    f.txtNewPassword.Text = "pw"
+                                                    f.txtConfirmPassword.Text = "pw"
+                                                    AnswerMsg()
+                                                    f.btnNext.PerformClick()
+                                                End Sub)
+                F.FrmDatabaseBackup.BackupWizard()
+                Assert.True(IO.File.Exists(file))
+                Assert.Equal(MD5("pw"), GetBackupPassword(file))
+
+                ' Restoring in Access mode puts the backup file in place of the database.
+                Dim live As String = dbPath
+                ExecuteSQL("DELETE FROM paymentmethods")
+                CNN.Close()
+                IO.File.Copy(file, live, True)
+                Assert.True(ConnectToDB(True, False), ErrorMessage)
+                Assert.Equal("Cash", Rows("SELECT PaymentMethod FROM paymentmethods"))
+            End Sub)
+    End Sub
+End Class

@@ -1,0 +1,212 @@
+Imports System.Reflection
+
+''' <summary>
+''' Jobs C1–C9, E1–E4, F1–F3: items, stock, item groups, vendors and employees through the
+''' program's own dialogs, checked in the database.
+''' </summary>
+Public Class ItemsTests
+
+    ''' <summary>A user click on a toolbar item (its Click handler, as the toolbar raises it).</summary>
+    Private Sub ClickTool(ByVal Dialog As Form, ByVal Handler As String)
+        Dialog.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Dialog, {Nothing, EventArgs.Empty})
+    End Sub
+
+    Private Function Scalar(ByVal Sql As String) As String
+        SQLQuery5(Sql, "t")
+        If RecordCount5("t") < 1 Then Return Nothing
+        Return DS5.Tables("t").Rows(0)(0).ToString
+    End Function
+
+    Private Sub AddWarehouse(ByVal Name As String, ByVal ParamArray Locations() As String)
+        ExecuteSQL("INSERT INTO warehouses(WarehouseName) VALUES ('" & Name & "')")
+        Dim id As String = Scalar("SELECT id FROM warehouses WHERE WarehouseName = '" & Name & "'")
+        For Each l As String In Locations
+            ExecuteSQL("INSERT INTO warehouse_locations(WarehouseID,Location) VALUES (" & id & ",'" & l & "')")
+        Next
+    End Sub
+
+    Private Sub NewItem(ByVal Name As String, Optional ByVal Vendor As String = "N/A")
+        Dim d As New DialogNewItem
+        d.Show()
+        d.txtItemName.Text = Name
+        d.txtSalesPrice.Value = 12.5
+        d.ComboVendor.Text = Vendor
+        AnswerMsg(DialogResult.Cancel)
+        ClickTool(d, "ToolSave_Click")
+        Application.DoEvents()
+    End Sub
+
+    Private Function StockAt(ByVal Item As String, ByVal Warehouse As String, ByVal Location As String) As String
+        Return Scalar("SELECT q.Qty FROM items_qty q, items i, warehouses w, warehouse_locations l WHERE q.ItemID = i.id AND i.ItemName = '" & Item &
+                      "' AND q.WarehouseID = w.id AND w.WarehouseName = '" & Warehouse & "' AND q.LocationID = l.id AND l.Location = '" & Location & "'")
+    End Function
+
+    <Fact>
+    Public Sub ItemIsCreatedWithQuantitiesEditedAndDeleted()
+        Run(Sub()
+                FreshDatabase()
+                AddWarehouse("Main", "Shelf A")
+                Dim d As New DialogNewItem
+                d.Show()
+                ClickTool(d, "ToolSave_Click")
+                Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM items")))
+                d.txtItemName.Text = "Widget"
+                d.txtSalesPrice.Value = 12.5
+                d.txtCustomField1.Text = "blue"
+                Dim row As New ListViewItem("Main")
+                row.SubItems.AddRange({"Shelf A", "5", "4"})
+                d.ListQty.Items.Add(row)
+                d.Attachments.Add(New Attachment("spec.txt", {1, 2, 3}))
+                AnswerMsg(DialogResult.Cancel)
+                ClickTool(d, "ToolSave_Click")
+                Application.DoEvents()
+                Assert.Equal("12.5", Scalar("SELECT SalesPrice FROM items WHERE ItemName = 'Widget'"))
+                Assert.Equal("blue", Scalar("SELECT customfield1 FROM items WHERE ItemName = 'Widget'"))
+                Assert.Equal("4", StockAt("Widget", "Main", "Shelf A"))
+                Assert.Equal("spec.txt", Scalar("SELECT name FROM attachments WHERE DocType = 0"))
+
+                WhenShown(Of DialogNewItem)(Sub(e)
+                                                Assert.Equal("Shelf A", e.ListQty.Items(0).SubItems(1).Text)
+                                                e.txtSalesPrice.Value = 15
+                                                ClickTool(e, "ToolSave_Click")
+                                            End Sub)
+                Dim edit As New DialogNewItem
+                edit.EditRecord("Widget")
+                Assert.Equal("15", Scalar("SELECT SalesPrice FROM items WHERE ItemName = 'Widget'"))
+                Assert.Equal("4", StockAt("Widget", "Main", "Shelf A"))
+
+                AnswerMsg()
+                Assert.True(DeleteItem("Widget"))
+                Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM items_qty")) + CInt(Scalar("SELECT COUNT(*) FROM attachments")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemWhoseVendorWasDeletedCanBeEditedAgain()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO vendors(BusinessName) VALUES ('Acme')")
+                NewItem("Bolt", "Acme")
+                ExecuteSQL("DELETE FROM vendors")
+                For i As Integer = 1 To 2
+                    Dim opened As Boolean = False
+                    WhenShown(Of DialogNewItem)(Sub(e)
+                                                    opened = True
+                                                    ClickTool(e, "ToolSave_Click")
+                                                End Sub)
+                    Dim edit As New DialogNewItem
+                    edit.EditRecord("Bolt")
+                    Assert.True(opened)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StockIsReceivedReducedAndTransferredPerLocation()
+        Run(Sub()
+                FreshDatabase()
+                AddWarehouse("Main", "A", "B")
+                NewItem("Nut")
+                Dim Change = Sub(Receive As Boolean, Qty As Integer)
+                                 WhenShown(Of DialogStockLevel)(Sub(s)
+                                                                    s.txtItemName.Text = "Nut"
+                                                                    s.btnSearch.PerformClick()
+                                                                    s.ComboWarehouse.Text = "Main"
+                                                                    s.ComboLocation.Text = "A"
+                                                                    s.InputQty.Value = Qty
+                                                                    s.btnUpdateStock.PerformClick()
+                                                                    s.btnClose.PerformClick()
+                                                                End Sub)
+                                 Dim dlg As New DialogStockLevel
+                                 If Receive Then dlg.ReceiveStock() Else dlg.ReduceStock()
+                             End Sub
+                Change(True, 10)
+                Change(False, 3)
+                Assert.Equal("7", StockAt("Nut", "Main", "A"))
+
+                WhenShown(Of DialogTransferStock)(Sub(t)
+                                                      t.txtItemName.Text = "Nut"
+                                                      t.btnSearch.PerformClick()
+                                                      t.ComboFromWarehouse.Text = "Main"
+                                                      t.ComboFromLocation.Text = "A"
+                                                      t.ComboToWarehouse.Text = "Main"
+                                                      t.ComboToLocation.Text = "B"
+                                                      t.InputQty.Value = 2
+                                                      AnswerMsg()
+                                                      t.btnTransferStock.PerformClick()
+                                                      t.btnClose.PerformClick()
+                                                  End Sub)
+                Dim tr As New DialogTransferStock
+                tr.ShowDialog()
+                Assert.Equal("5", StockAt("Nut", "Main", "A"))
+                Assert.Equal("2", StockAt("Nut", "Main", "B"))
+                Assert.Equal("7", GetTotalInStock("Nut"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VendorNeedsANameAndIsSavedEditedAndDeleted()
+        Run(Sub()
+                FreshDatabase()
+                Dim d As New DialogNewVendor
+                d.Show()
+                AnswerMsg()
+                d.btnSave.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("Enter Business Name", LastMsg)
+                d.txtBusinessName.Text = "Acme"
+                d.btnSave.PerformClick()
+                Dim id As String = Scalar("SELECT id FROM vendors WHERE BusinessName = 'Acme'")
+                Assert.NotNull(id)
+
+                WhenShown(Of DialogNewVendor)(Sub(e)
+                                                  e.txtPhone.Text = "555"
+                                                  e.btnSave.PerformClick()
+                                              End Sub)
+                Dim edit As New DialogNewVendor
+                edit.EditRecord(CSng(id))
+                Assert.Equal("555", Scalar("SELECT Phone FROM vendors WHERE id = " & id))
+
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                main.UpdateVendors()
+                main.GridVendors.Rows(0).Selected = True
+                AnswerMsg()
+                main.btnDeleteVendor.PerformClick()
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM vendors"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeNeedsANameAndIsSaved()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO departments(name) VALUES ('Sales')")
+                SetRegVar("accountWarning", 0)
+                Dim d As New DialogNewEmployee
+                d.Show()
+                d.txtFirstName.Text = "Ann"
+                d.btnSave.PerformClick()
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM employees"))
+                d.txtLastName.Text = "Lee"
+                d.comboDepartment.Text = "Sales"
+                d.btnSave.PerformClick()
+                Assert.Equal("1", Scalar("SELECT DepartmentID FROM employees WHERE FirstName = 'Ann' AND LastName = 'Lee'"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchBoxesOfTheInvoiceItemSearchPressSearchOnEnter()
+        Run(Sub()
+                FreshDatabase()
+                Dim d As New DialogInvItemSearch
+                d.Show()
+                For Each box As Control In {d.txtItemName, d.txtDescription, d.txtBarcode}
+                    d.AcceptButton = Nothing
+                    box.Focus()
+                    Application.DoEvents()
+                    Assert.Same(d.btnSearch, d.AcceptButton)
+                Next
+                d.Dispose()
+            End Sub)
+    End Sub
+End Class

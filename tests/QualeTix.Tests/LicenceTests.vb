@@ -1,0 +1,68 @@
+Imports System.IO
+Imports System.Net
+
+''' <summary>
+''' Jobs A1–A3: the start through the activation wizard's trial, and an activation attempt, which
+''' the vendor's activation service (its stand-in here) refuses.
+''' </summary>
+Public Class LicenceTests
+
+    Private Sub WaitFor(ByVal Done As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(30)
+        Do While Not Done() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub ContinuingTheTrialOpensTheMainWindowAsAdministrator()
+        Run(Sub()
+                FreshDatabase()
+                SaveDBSettings()
+                Dim wizard As New FrmActivate
+                wizard.Show()
+                Assert.True(wizard.optEvaluate.Checked)
+                wizard.btnNext.PerformClick()
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                WaitFor(Function() main.Visible)
+
+                Assert.True(main.Visible)
+                Assert.Contains(strTV, main.Text)
+                Assert.Equal("Administrator", LoginUsername)
+                Assert.False(IsRegistered)
+                main.Hide()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ActivationCodeIsRefusedAndTheCopyStaysUnregistered()
+        Dim port As Integer = New Random().Next(20000, 40000)
+        Dim service As Process = Process.Start(New ProcessStartInfo("mono",
+            """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & port & " """ & Path.GetTempPath() & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Try
+            service.StandardOutput.ReadLine()
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+            Run(Sub()
+                    FreshDatabase()
+                    Dim wizard As New FrmActivate
+                    wizard.Show()
+                    wizard.optActivate.Checked = True
+                    wizard.btnNext.PerformClick()
+                    For Each box As TextBox In {wizard.txtCode1, wizard.txtCode2, wizard.txtCode3, wizard.txtCode4, wizard.txtCode5}
+                        box.Text = "ABCDE"
+                    Next
+                    AnswerMsg()
+                    wizard.btnNext.PerformClick()
+                    Application.DoEvents()
+
+                    Assert.Equal(strActMsgInvalid, LastMsg)
+                    Assert.False(ActivateProduct(LicActivationCode, "someone", "secret", True))
+                    Assert.False(IsRegistered)
+                    wizard.Dispose()
+                End Sub)
+        Finally
+            service.Kill()
+        End Try
+    End Sub
+End Class
