@@ -132,7 +132,7 @@ Public Class DialogAttachments
     ''' backslash comes back unchanged.
     ''' </summary>
     Private Function getFileName(ByVal strPath As String) As String
-        Dim tmp() As String = strPath.Split("\"c)
+        Dim tmp() As String = strPath.Split("\"c, "/"c)
         Return tmp(tmp.Length - 1)
     End Function
 

@@ -186,7 +186,8 @@ Public Class DialogFindCustomer
             .txtDiscount.Text = ToPercentage(FrmSalesInvoice.txtDiscount)
 
         End With
-        FrmSalesInvoice.ShowDialog()
+        ' Opened from the invoice's Customer Search: the open invoice now has the customer, so go back to it.
+        If FrmSalesInvoice.Visible Then Me.Dispose() Else FrmSalesInvoice.ShowDialog()
 
     End Sub
 

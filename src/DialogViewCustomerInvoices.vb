@@ -51,7 +51,7 @@ Public Class DialogViewCustomerInvoices
         GridSalesInvoices.Columns(6).Visible = False
 
         Dim recordCount As Single = RecordCount2("sales")
-        Dim totalPaid As String = 0
+        Dim totalPaid As Double = 0
         ' Printing needs at least one record and the Report1 permission.
         If recordCount > 0 Then btnPrint.Enabled = Permission.Report1 Else btnPrint.Enabled = False
         If GridSalesInvoices.Rows.Count > 0 Then

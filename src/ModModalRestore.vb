@@ -1,21 +1,41 @@
+Imports System.Reflection
+
 ''' <summary>
-''' Under Mono a modal dialog gives back the Enabled state of the forms it disabled only when it
-''' raises FormClosed. The program ends many dialogs with Dispose() (e.g. after Save), which leaves
-''' the main window disabled. On idle, this enables again every visible form from the topmost
-''' visible modal dialog onwards (all visible forms when none is modal), as Windows does.
+''' Mono's ShowDialog loop ends when its form closes; a form disposed inside its own loop instead
+''' posts a quit message that the next dialog's loop takes (that dialog returns at once) while its
+''' own loop never ends and the forms it disabled stay disabled. The program disposes many dialogs
+''' from a button and then shows a message or a report, so on idle each modal form is hooked: when
+''' its handle is destroyed, its loop is handed a hidden, created form, which ends that loop the
+''' normal way once it runs again. Windows' own loop has no such field and needs nothing.
 ''' </summary>
 Module ModModalRestore
-    Public Sub RestoreEnabledForms(ByVal sender As Object, ByVal e As EventArgs)
-        Dim forms As New List(Of Form)
+    Private ReadOnly ContextField As FieldInfo = GetType(Form).GetField("context", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly MainFormClosed As MethodInfo = GetType(ApplicationContext).GetMethod("OnMainFormClosed", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly Hooked As New List(Of Form)
+
+    Public Sub HookModalForms(ByVal sender As Object, ByVal e As EventArgs)
+        If ContextField Is Nothing Or MainFormClosed Is Nothing Then Exit Sub
         For Each f As Form In Application.OpenForms
-            forms.Add(f)
-        Next
-        Dim first As Integer = 0
-        For i As Integer = forms.Count - 1 To 0 Step -1
-            If forms(i).Modal AndAlso forms(i).Visible Then first = i : Exit For
-        Next
-        For i As Integer = first To forms.Count - 1
-            If forms(i).Visible AndAlso Not forms(i).Enabled Then forms(i).Enabled = True
+            If f.Modal AndAlso Not Hooked.Contains(f) Then
+                Dim ctx As ApplicationContext = ContextField.GetValue(f)
+                If ctx Is Nothing Then Continue For
+                Hooked.Add(f)
+                RemoveHandler f.HandleDestroyed, DirectCast([Delegate].CreateDelegate(GetType(EventHandler), ctx, MainFormClosed), EventHandler)
+                AddHandler f.HandleDestroyed, Sub()
+                                                  Hooked.Remove(f)
+                                                  Dim ended As New Form
+                                                  Dim created As IntPtr = ended.Handle
+                                                  ' The loop looks at its form after each message, so until it
+                                                  ' has ended a message is posted now and then.
+                                                  Dim nudge As New Timer With {.Interval = 50, .Enabled = True}
+                                                  AddHandler nudge.Tick, Sub() ended.BeginInvoke(New MethodInvoker(Sub() Return))
+                                                  AddHandler ended.FormClosed, Sub()
+                                                                                   nudge.Dispose()
+                                                                                   ended.Dispose()
+                                                                               End Sub
+                                                  ctx.MainForm = ended
+                                              End Sub
+            End If
         Next
     End Sub
 End Module

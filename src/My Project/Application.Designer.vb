@@ -15,7 +15,7 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThrough()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.QualeTix.FrmActivate
-            AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf Global.QualeTix.ModModalRestore.RestoreEnabledForms
+            AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf Global.QualeTix.ModModalRestore.HookModalForms
         End Sub
     End Class
 End Namespace

@@ -423,6 +423,23 @@ Namespace DevComponents.DotNetBar.Controls
 
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ' Mono binds the data source again when the grid's window is made, which rebuilds the generated columns and
+        ' loses the header texts, widths, formats and hidden columns set before the form was shown; Windows keeps them.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            Dim kept As New List(Of DataGridViewColumn)
+            For Each c As DataGridViewColumn In Columns
+                If c.DataPropertyName.Length > 0 Then kept.Add(c)
+            Next
+            MyBase.OnHandleCreated(e)
+            For Each c As DataGridViewColumn In kept
+                If Columns.Contains(c.Name) AndAlso Columns(c.Name) IsNot c Then
+                    Dim n As DataGridViewColumn = Columns(c.Name)
+                    n.HeaderText = c.HeaderText : n.Width = c.Width : n.Visible = c.Visible
+                    n.DefaultCellStyle = c.DefaultCellStyle
+                End If
+            Next
+        End Sub
     End Class
 
     Public Class ListViewEx

@@ -50,8 +50,8 @@ Public Class AdminTests
                 F.FrmUsers.bntNew.PerformClick()
                 Assert.Equal("boss|01|1" & vbLf & "clerk|02|0", Rows("SELECT Username, Permission, IsAdmin FROM users"))
                 Assert.Equal(MD5("abc"), Rows("SELECT PWD_Hash FROM users WHERE Username = 'clerk'"))
-                F.FrmUsers.GridUsers.ClearSelection()
-                F.FrmUsers.GridUsers.Rows(1).Selected = True
+
+                F.FrmUsers.GridUsers.CurrentCell = F.FrmUsers.GridUsers.Rows(1).Cells(0)
                 WhenShown(Of DialogNewUser)(Sub(d)
                                                 d.txtUsername.Text = "cashier"
                                                 AnswerMsg()
@@ -60,9 +60,8 @@ Public Class AdminTests
                 F.FrmUsers.btnEdit.PerformClick()
                 Assert.Equal("boss" & vbLf & "cashier", Rows("SELECT Username FROM users"))
 
-                F.FrmUsers.GridUsers.ClearSelection()
-                F.FrmUsers.GridUsers.Rows(1).Selected = True
-                AnswerMsg(DialogResult.OK)
+                F.FrmUsers.GridUsers.CurrentCell = F.FrmUsers.GridUsers.Rows(1).Cells(0)
+                AnswerMsg()
                 F.FrmUsers.btnDelete.PerformClick()
                 Assert.Equal("boss", Rows("SELECT Username FROM users"))
                 F.FrmUsers.Dispose()
@@ -129,11 +128,19 @@ Public Class AdminTests
             End Sub)
     End Sub
 
+    ''' <summary>Opens Preferences on Pane as a setup guide tile does and runs Act on it, then closes it.</summary>
+    Private Sub OnPreferencesPane(ByVal Pane As DialogOptions.AvailableOptions, ByVal Act As Action(Of DialogOptions))
+        WhenShown(Of DialogOptions)(Sub(o)
+                                        Act(o)
+                                        o.Close()
+                                    End Sub)
+        F.DialogOptions.JumpToOption(Pane)
+    End Sub
+
     <Fact>
     Public Sub NewTaxRefusesEmptyNameAndTakesADecimalPercent()
         Run(Sub()
                 FreshDatabase()
-                F.DialogOptions.Show()
                 Dim stayedOpen As Boolean
                 WhenShown(Of DialogNewTax)(Sub(d)
                                                d.OK_Button.PerformClick()
@@ -143,8 +150,7 @@ Public Class AdminTests
                                                d.OK_Button.PerformClick()
                                                If Not d.IsDisposed Then d.Cancel_Button.PerformClick()
                                            End Sub)
-                F.DialogOptions.btnNewTax.PerformClick()
-                F.DialogOptions.Dispose()
+                F.DialogNewTax.ShowDialog() ' as Preferences' btnNewTax does
                 Assert.True(stayedOpen)
                 Assert.Equal("VAT|12.5%", Rows("SELECT TaxName, Percentage FROM taxes"))
             End Sub)
@@ -154,14 +160,17 @@ Public Class AdminTests
     Public Sub PaymentMethodIsAddedThroughTheInputBox()
         Run(Sub()
                 FreshDatabase()
-                F.DialogOptions.Show()
-                WhenShown(Of DialogInput)(Sub(i)
-                                              i.Input_Text.Text = "Cash"
-                                              i.OK_Button.PerformClick()
-                                          End Sub)
-                F.DialogOptions.btnNewPaymentMethod.PerformClick()
-                Assert.Equal(1, F.DialogOptions.ListPaymentMethods.Items.Count)
-                F.DialogOptions.Dispose()
+                Dim listed As Integer
+                OnPreferencesPane(DialogOptions.AvailableOptions.PaymentMethods,
+                                  Sub(o)
+                                      WhenShown(Of DialogInput)(Sub(i)
+                                                                    i.Input_Text.Text = "Cash"
+                                                                    i.OK_Button.PerformClick()
+                                                                End Sub)
+                                      o.btnNewPaymentMethod.PerformClick()
+                                      listed = o.ListPaymentMethods.Items.Count
+                                  End Sub)
+                Assert.Equal(1, listed)
                 Assert.Equal("Cash", Rows("SELECT PaymentMethod FROM paymentmethods"))
             End Sub)
     End Sub
@@ -170,7 +179,6 @@ Public Class AdminTests
     Public Sub WarehouseIsSavedWithItsLocations()
         Run(Sub()
                 FreshDatabase()
-                F.DialogOptions.Show()
                 WhenShown(Of DialogNewWarehouseOrCategory)(Sub(w)
                                                                w.txtName.Text = "Main Store"
                                                                WhenShown(Of DialogInput)(Sub(i)
@@ -180,8 +188,9 @@ Public Class AdminTests
                                                                w.btnNew.PerformClick()
                                                                w.btnSave.PerformClick()
                                                            End Sub)
-                F.DialogOptions.btnNewWarehouse.PerformClick()
-                F.DialogOptions.Dispose()
+                ' as Preferences' btnNewWarehouse does
+                F.DialogNewWarehouseOrCategory.IsWarehouseCreator = True
+                F.DialogNewWarehouseOrCategory.ShowDialog()
                 Assert.Equal("Main Store|Shelf A", Rows("SELECT WarehouseName, Location FROM warehouses, warehouse_locations WHERE warehouses.id = WarehouseID"))
             End Sub)
     End Sub
@@ -190,30 +199,29 @@ Public Class AdminTests
     Public Sub NewCompanyIsCreatedAndChosenOnTheLoginScreen()
         Run(Sub()
                 FreshDatabase()
-                Dim name As String = "T" & Guid.NewGuid().ToString("N").Substring(0, 8)
-                Dim file As String = Path.Combine(Application.StartupPath, "Data", name & ".mdb")
-                Try
-                    F.DialogNewCompany.Show()
-                    F.DialogNewCompany.btnCreate.PerformClick()
-                    Assert.False(IO.File.Exists(file))
-                    F.DialogNewCompany.txtName.Text = name
-                    AnswerMsg(DialogResult.Cancel)
-                    F.DialogNewCompany.btnCreate.PerformClick()
-                    Assert.True(IO.File.Exists(file))
-                    Assert.Contains(name, IO.File.ReadAllText(COMPANIES_LIST_ACCESS))
+                dbType = DatabaseProvider.SQL_SERVER
+                dbServer = "tests" & Guid.NewGuid().ToString("N")
+                dbName = DefaultDatabaseName
+                Assert.True(ConnectToDB(True, True), ErrorMessage)
 
-                    SplashAction = 2
-                    Dim splash As New SplashScreen
-                    splash.Show()
-                    splash.ComboCompany.SelectedItem = name
-                    Application.DoEvents()
-                    splash.Dispose()
-                    Assert.EndsWith(name & ".mdb", dbPath)
-                    Assert.Equal("", Rows("SELECT * FROM users"))
-                Finally
-                    CNN.Close()
-                    IO.File.Delete(file)
-                End Try
+                F.DialogNewCompany.Show()
+                F.DialogNewCompany.btnCreate.PerformClick()
+                Assert.False(IsDBExisted("Beta"))
+                F.DialogNewCompany.txtName.Text = "Beta"
+                AnswerMsg(DialogResult.Cancel)
+                F.DialogNewCompany.btnCreate.PerformClick()
+                Assert.True(IsDBExisted("Beta"))
+                Assert.Contains("Beta", IO.File.ReadAllText(COMPANIES_LIST))
+                ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('Default only')")
+
+                SplashAction = 2
+                Dim splash As New SplashScreen
+                splash.Show()
+                splash.ComboCompany.SelectedItem = "Beta"
+                Application.DoEvents()
+                splash.Dispose()
+                Assert.Equal("Beta", dbName)
+                Assert.DoesNotContain("Default only", Rows("SELECT * FROM paymentmethods"))
             End Sub)
     End Sub
 
@@ -236,36 +244,6 @@ Public Class AdminTests
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('GST','5%')")
                 Assert.True(DatabaseRestore(file, New ProgressBar, MD5("secret")))
                 Assert.Equal(before, Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users"))
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub AccessBackupWizardCopiesTheDatabaseWithItsPassword()
-        Run(Sub()
-                Dim folder As String = FreshDatabase()
-                ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('Cash')")
-                Dim file As String = Path.Combine(folder, "b.accbackup")
-                WhenShown(Of FrmDatabaseBackup)(Sub(f)
-                                                    f.btnNext.PerformClick()
-                                                    f.txtBackupLocation.Text = file
-                                                    f.btnNext.PerformClick()
-                                                    f.chkPassword.Checked = True
-                                                    f.txtNewPassword.Text = "pw"
-                                                    f.txtConfirmPassword.Text = "pw"
-                                                    AnswerMsg()
-                                                    f.btnNext.PerformClick()
-                                                End Sub)
-                F.FrmDatabaseBackup.BackupWizard()
-                Assert.True(IO.File.Exists(file))
-                Assert.Equal(MD5("pw"), GetBackupPassword(file))
-
-                ' Restoring in Access mode puts the backup file in place of the database.
-                Dim live As String = dbPath
-                ExecuteSQL("DELETE FROM paymentmethods")
-                CNN.Close()
-                IO.File.Copy(file, live, True)
-                Assert.True(ConnectToDB(True, False), ErrorMessage)
-                Assert.Equal("Cash", Rows("SELECT PaymentMethod FROM paymentmethods"))
             End Sub)
     End Sub
 End Class

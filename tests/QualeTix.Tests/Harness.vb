@@ -28,12 +28,15 @@ Public Module Harness
 
     Private Sub StartUiThread()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Temp, "registry"))
+        ' The install step registers the report runtime stand-in where IsCRRuntimeInstalled looks.
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\Business Objects").Close()
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
                                 host = New Control()
                                 host.CreateControl()
                                 Dim h = host.Handle
                                 ready.Set()
+                                AddHandler Application.Idle, AddressOf ModModalRestore.HookModalForms
                                 Application.Run()
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
@@ -72,6 +75,8 @@ Public Module Harness
                                       If TypeOf f Is T AndAlso f.Visible Then
                                           poll.Stop()
                                           poll.Dispose()
+                                          ' A user acts after the dialog's first idle round, when the program has hooked it.
+                                          ModModalRestore.HookModalForms(Nothing, EventArgs.Empty)
                                           Reply(DirectCast(f, T))
                                           Exit For
                                       End If
@@ -80,12 +85,12 @@ Public Module Harness
         poll.Start()
     End Sub
 
-    ''' <summary>Closes the next ShowMsg box with Result and returns nothing; its text goes to LastMsg.</summary>
+    ''' <summary>Answers the next ShowMsg box with its OK or Cancel button; its text goes to LastMsg.</summary>
     Public LastMsg As String
     Public Sub AnswerMsg(Optional ByVal Result As DialogResult = DialogResult.OK)
         WhenShown(Of DialogMsg)(Sub(m)
                                     LastMsg = m.LblMsg.Text
-                                    m.DialogResult = Result
+                                    If Result = DialogResult.OK Then m.OK_Button.PerformClick() Else m.Cancel_Button.PerformClick()
                                 End Sub)
     End Sub
 End Module

@@ -20,12 +20,14 @@ Public Class LicenceTests
         Run(Sub()
                 FreshDatabase()
                 SaveDBSettings()
+                QualeTix.My.MyProject.Forms.MainForm = Nothing
+                LoginUsername = ""
                 Dim wizard As New FrmActivate
                 wizard.Show()
                 Assert.True(wizard.optEvaluate.Checked)
                 wizard.btnNext.PerformClick()
+                WaitFor(Function() LoginUsername <> "")
                 Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
-                WaitFor(Function() main.Visible)
 
                 Assert.True(main.Visible)
                 Assert.Contains(strTV, main.Text)

@@ -1,0 +1,389 @@
+Imports System.Reflection
+
+''' <summary>
+''' Jobs B1–B8, D1–D6 and K5: sales invoices and customers through the program's own forms, checked
+''' in the database; with the rules they rest on (stock posting, invoice totals and taxes).
+''' </summary>
+Public Class SalesTests
+
+    ''' <summary>A user click on a toolbar or menu item (its Click handler, as the bar raises it).</summary>
+    Private Sub ClickTool(ByVal Owner As Object, ByVal Handler As String)
+        Owner.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Owner, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The main window, as the program's default instance.</summary>
+    Private ReadOnly Property Main As MainForm
+        Get
+            Return QualeTix.My.MyProject.Forms.MainForm
+        End Get
+    End Property
+
+    Private Function Scalar(ByVal Sql As String) As String
+        SQLQuery5(Sql, "t")
+        If RecordCount5("t") < 1 Then Return Nothing
+        Return DS5.Tables("t").Rows(0)(0).ToString
+    End Function
+
+    ''' <summary>An item in stock at the default warehouse and location (id 0, "N/A").</summary>
+    Private Sub StockItem(ByVal Name As String, ByVal Barcode As String, ByVal Price As Double, ByVal Qty As Integer, Optional ByVal TaxID As Integer = 0)
+        ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,IsActive) VALUES ('" &
+                   Name & "','','" & Barcode & "','" & Price & "','" & Price / 2 & "','" & TaxID & "','0','0','0',0,0,0,'1')")
+        ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (" & Scalar("SELECT id FROM items WHERE ItemName = '" & Name & "'") & ",0,0," & Qty & "," & Qty & ")")
+    End Sub
+
+    Private Function Stock(ByVal Name As String) As Integer
+        Return CInt(Scalar("SELECT q.Qty FROM items_qty q, items i WHERE q.ItemID = i.id AND i.ItemName = '" & Name & "'"))
+    End Function
+
+    ''' <summary>The invoice window as the program opens it (the items dialogs add to this instance).</summary>
+    Private Function Invoice() As FrmSalesInvoice
+        Dim f As FrmSalesInvoice = QualeTix.My.MyProject.Forms.FrmSalesInvoice
+        f.Show()
+        Return f
+    End Function
+
+    Private Sub Scan(ByVal f As FrmSalesInvoice, ByVal Barcode As String)
+        f.txtBarcode.Text = Barcode
+        f.btnAddFromBarcode.PerformClick()
+    End Sub
+
+    ''' <summary>Saves a new invoice for First with one unit per barcode; returns its number.</summary>
+    Private Function SavedInvoice(ByVal First As String, ByVal ParamArray Barcodes() As String) As String
+        Dim f As FrmSalesInvoice = Invoice()
+        f.txtFirstName.Text = First
+        f.txtLastName.Text = "Smith"
+        For Each b As String In Barcodes
+            Scan(f, b)
+        Next
+        Dim num As String = f.txtInvNumber.Text
+        ClickTool(f, "ToolSave_Click")
+        Return num
+    End Function
+
+    <Fact>
+    Public Sub NewInvoiceWithScannedSearchedEditedRemovedAndGroupLinesIsSavedAndPostsStock()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                StockItem("Gadget", "222", 20, 30)
+                StockItem("Gizmo", "333", 5, 9)
+                ExecuteSQL("INSERT INTO itemgroups(GroupName,TotalPrice) VALUES ('Kit','20')")
+                ExecuteSQL("INSERT INTO itemgroups_items(GroupID,ItemID,Qty,Price) VALUES (1,3,2,'5')")
+                Dim f As FrmSalesInvoice = Invoice()
+                f.txtFirstName.Text = "John"
+                f.txtLastName.Text = "Smith"
+                Scan(f, "111")
+                Scan(f, "111")
+                WhenShown(Of DialogInvItemSearch)(Sub(d)
+                                                      d.txtItemName.Text = "Gadget"
+                                                      d.btnSearch.PerformClick()
+                                                      d.InputQty.Value = 3
+                                                      d.btnAdd.PerformClick()
+                                                  End Sub)
+                ClickTool(f, "btnAddItem_Click")
+                f.ListItems.Items(0).Selected = True
+                WhenShown(Of DialogInvEditItem)(Sub(d)
+                                                    d.InputQty.Value = 4
+                                                    d.btnOK.PerformClick()
+                                                End Sub)
+                ClickTool(f, "btnEditItem_Click")
+                WhenShown(Of DialogAddGroupItems)(Sub(d)
+                                                      d.ListGroups.Items(0).Selected = True
+                                                      d.btnAdd.PerformClick()
+                                                  End Sub)
+                ClickTool(f, "ToolAddGroupItems_Click")
+                Assert.Equal({"4", "3", "2"}, (From r As ListViewItem In f.ListItems.Items Select r.Text).ToArray())
+                f.ListItems.Items(1).Selected = True
+                ClickTool(f, "btnRemoveItem_Click")
+                f.Attachments.Add(New Attachment("note.txt", {1, 2}))
+
+                f.txtInvNumber.Text = ""
+                ClickTool(f, "ToolSave_Click")
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM sales"))
+                f.txtInvNumber.Text = "1"
+                ClickTool(f, "ToolSave_Click")
+
+                Assert.True(f.IsDisposed)
+                Assert.Equal("50", Scalar("SELECT GrandTotal FROM sales WHERE InvNum = '1'"))
+                Assert.Equal("John Smith", Scalar("SELECT CustomerName FROM sales WHERE InvNum = '1'"))
+                Assert.Equal("2", Scalar("SELECT COUNT(*) FROM sales_items"))
+                Assert.Equal("note.txt", Scalar("SELECT name FROM attachments WHERE DocType = 1"))
+                Assert.Equal(46, Stock("Widget"))
+                Assert.Equal(30, Stock("Gadget"))
+                Assert.Equal(7, Stock("Gizmo"))
+                Assert.Equal("2", Scalar("SELECT varvalue FROM variables WHERE varname = 'NextSalesInvNum'"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceRefusesMoreThanInStock()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 1)
+                Dim f As FrmSalesInvoice = Invoice()
+                Scan(f, "111")
+                AnswerMsg()
+                Scan(f, "111")
+                Assert.Equal("1", f.ListItems.Items(0).Text)
+                f.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditedInvoiceMovesStockByTheDifference()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                StockItem("Gadget", "222", 20, 30)
+                Dim num As String = SavedInvoice("John", "111", "111", "222")
+                Permission.UpdateInvoices = True
+                Main.LogSalesInv()
+                Dim h As IntPtr = Main.ListRecentSalesInv.Handle
+                Main.ListRecentSalesInv.Items(0).Selected = True
+                WhenShown(Of FrmSalesInvoice)(Sub(f)
+                                                  Assert.Equal("2", f.ListItems.Items(0).Text)
+                                                  Scan(f, "111")
+                                                  f.ListItems.Items(1).Selected = True
+                                                  ClickTool(f, "btnRemoveItem_Click")
+                                                  ClickTool(f, "ToolSave_Click")
+                                              End Sub)
+                ClickTool(Main, "ListRecentSalesInv_DoubleClick")
+                Assert.Equal(47, Stock("Widget"))
+                Assert.Equal(30, Stock("Gadget"))
+                Assert.Equal("30", Scalar("SELECT GrandTotal FROM sales WHERE InvNum = '" & num & "'"))
+                Assert.Equal("1", Scalar("SELECT COUNT(*) FROM sales_items"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedInvoiceGivesItsStockBack()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                Dim num As String = SavedInvoice("John", "111", "111")
+                ExecuteSQL("INSERT INTO attachments(DocID,DocType,name) VALUES (1,1,'x')")
+                Assert.Equal(48, Stock("Widget"))
+                AnswerMsg(DialogResult.OK)
+                QualeTix.My.MyProject.Forms.DialogDelSalesInv.DeleteInvoice(num, False)
+                Assert.True(IsInvoiceDeleted, LastMsg)
+                Assert.Equal(50, Stock("Widget"))
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM sales_items"))
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM attachments"))
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM sales"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TotalsTakeItemTaxDiscountShippingAndSecondaryTax()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','10%')")
+                ExecuteSQL("UPDATE settings SET EnableSecTax = 1, ApplySecTax = 1, SecTaxPercentage = '5%'")
+                StockItem("Widget", "111", 100, 50, 1)
+                Dim f As FrmSalesInvoice = Invoice()
+                f.txtFirstName.Text = "John"
+                Scan(f, "111")
+                Scan(f, "111")
+                Assert.Equal("VAT (10%)", f.ListItems.Items(0).SubItems(3).Text)
+                f.txtDiscount.Text = "10%"
+                f.txtShipping.Value = 7
+                ' 2 × (100 + 10% tax) = 220; secondary tax 5% = 11; discount 10% = 22; + shipping 7.
+                ClickTool(f, "ToolSave_Click")
+                Assert.Equal("220", Scalar("SELECT Total FROM sales"))
+                Assert.Equal("11", Scalar("SELECT SecTax FROM sales"))
+                Assert.Equal("216", Scalar("SELECT GrandTotal FROM sales"))
+                Assert.Equal("10", Scalar("SELECT Discount FROM sales"))
+                Assert.Equal("VAT (10%)", Scalar("SELECT TaxRate FROM sales_items"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindInvoiceByKeywordDateAndSeveralFields()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                SavedInvoice("John", "111")
+                SavedInvoice("Mary", "111")
+                ExecuteSQL("UPDATE sales SET InvDateFilter = 20200105 WHERE FirstName = 'Mary'")
+                Dim d As New DialogFindSalesInvoice
+                d.Show()
+                d.optFirstName.Checked = True
+                d.txtKeyword.Text = "John"
+                d.btnSearch.PerformClick()
+                Assert.Equal("1", d.GridResult.Rows(0).Cells(0).Value.ToString)
+                Assert.Equal(1, d.GridResult.Rows.Count)
+                d.chkDateRange.Checked = True
+                d.InputDateFrom.Value = #1/1/2020#
+                d.InputDateTo.Value = #1/31/2020#
+                Assert.Equal("2", d.GridResult.Rows(0).Cells(0).Value.ToString)
+                Assert.Equal(1, d.GridResult.Rows.Count)
+                d.txtFirstName.Text = "John"
+                d.txtLastName.Text = "Smith"
+                ClickTool(d, "btnSearchMultipleKeywords_Click")
+                Assert.Equal("1", d.GridResult.Rows(0).Cells(0).Value.ToString)
+                d.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SalesListFiltersByPeriodAndCustomDate()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                SavedInvoice("John", "111")
+                SavedInvoice("Mary", "111")
+                ExecuteSQL("UPDATE sales SET InvDateFilter = 20200105 WHERE FirstName = 'Mary'")
+                ClickTool(Main, "btnSales_Today_Click")
+                Assert.Equal(1, Main.GridSalesInvoices.Rows.Count)
+                WhenShown(Of DialogCustomDate)(Sub(c)
+                                                   c.InputDateFrom.Value = #1/1/2020#
+                                                   c.InputDateTo.Value = #1/10/2020#
+                                                   c.OK_Button.PerformClick()
+                                               End Sub)
+                ClickTool(Main, "btnSales_CustomDate_Click")
+                Assert.Equal(1, Main.GridSalesInvoices.Rows.Count)
+                Assert.Equal("2", Main.GridSalesInvoices.Rows(0).Cells(0).Value.ToString)
+                ClickTool(Main, "btnSales_All_Click")
+                Assert.Equal(2, Main.GridSalesInvoices.Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NextInvoiceNumberSetFromTheMenuIsUsed()
+        Run(Sub()
+                FreshDatabase()
+                WhenShown(Of DialogInput)(Sub(d)
+                                              d.Input_Text.Text = "500"
+                                              d.OK_Button.PerformClick()
+                                          End Sub)
+                ClickTool(Main, "MenuSetNextInvNum_Click")
+                Dim f As FrmSalesInvoice = Invoice()
+                Assert.Equal("500", f.txtInvNumber.Text)
+                f.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerIsCreatedEditedFoundAndDeleted()
+        Run(Sub()
+                FreshDatabase()
+                Dim n As New DialogNewCustomer
+                n.Show()
+                n.btnSave.PerformClick()
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM customers"))
+                n.txtFirstName.Text = "Mary"
+                n.txtLastName.Text = "Jones"
+                n.txtCity.Text = "Springfield"
+                n.chkBillingEqShipping.Checked = True
+                n.btnSave.PerformClick()
+                Assert.Equal("Springfield", Scalar("SELECT Shipping_City FROM customers WHERE CustomerName = 'Mary Jones'"))
+
+                Permission.UpdateCustomers = True
+                Main.LogCustomers()
+                Dim h As IntPtr = Main.ListRecentCustomers.Handle
+                Main.ListRecentCustomers.Items(0).Selected = True
+                WhenShown(Of DialogNewCustomer)(Sub(e)
+                                                    Assert.Equal("Mary", e.txtFirstName.Text)
+                                                    e.txtPhone.Text = "555"
+                                                    e.btnSave.PerformClick()
+                                                End Sub)
+                ClickTool(Main, "ListRecentCustomers_DoubleClick")
+                Assert.Equal("555", Scalar("SELECT Phone FROM customers"))
+
+                Dim d As New DialogFindCustomer
+                d.Show()
+                d.optCity.Checked = True
+                d.txtKeyword.Text = "Springfield"
+                d.btnSearch.PerformClick()
+                Assert.Equal(1, d.GridResult.Rows.Count)
+                d.GridResult.Rows(0).Selected = True
+                AnswerMsg(DialogResult.OK)
+                ClickTool(d, "btnDeleteCustomer_Click")
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM customers"))
+                d.Dispose()
+            End Sub)
+    End Sub
+
+    ''' <summary>Finds Mary Jones in the advanced customer search, ready for its buttons.</summary>
+    Private Function FindMary() As DialogFindCustomer
+        ExecuteSQL("INSERT INTO customers(CustomerName,FirstName,LastName,City,Discount) VALUES ('Mary Jones','Mary','Jones','Springfield','0')")
+        Dim d As DialogFindCustomer = QualeTix.My.MyProject.Forms.DialogFindCustomer
+        d.Show()
+        d.optLastName.Checked = True
+        d.txtKeyword.Text = "Jones"
+        d.btnSearch.PerformClick()
+        d.GridResult.Rows(0).Selected = True
+        Return d
+    End Function
+
+    <Fact>
+    Public Sub NewInvoiceForACustomerCarriesTheCustomer()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                Dim d As DialogFindCustomer = FindMary()
+                WhenShown(Of FrmSalesInvoice)(Sub(f)
+                                                  Assert.Equal("Springfield", f.txtCity.Text)
+                                                  Scan(f, "111")
+                                                  ClickTool(f, "ToolSave_Click")
+                                              End Sub)
+                ClickTool(d, "btnNewInvoice_Click")
+                Assert.Equal("1", Scalar("SELECT CustomerID FROM sales"))
+                d.Dispose()
+
+                ' From an open invoice, its Customer Search fills that invoice and goes back to it.
+                Dim f2 As FrmSalesInvoice = Invoice()
+                Dim err As Exception = Nothing
+                WhenShown(Of DialogFindCustomer)(Sub(c)
+                                                     c.optLastName.Checked = True
+                                                     c.txtKeyword.Text = "Jones"
+                                                     c.btnSearch.PerformClick()
+                                                     c.GridResult.Rows(0).Selected = True
+                                                     Try
+                                                         c.btnNewInvoice.PerformClick()
+                                                     Catch ex As Exception
+                                                         err = ex
+                                                         c.Dispose()
+                                                     End Try
+                                                 End Sub)
+                ClickTool(f2, "ToolCustomerSearch_Click")
+                Assert.Null(err)
+                Assert.Equal("Jones", f2.txtLastName.Text)
+                Assert.Equal(1, f2.InvCustomerID)
+                f2.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerInvoicesAreTotalledAndTheChosenOneIsPrinted()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                StockItem("Gadget", "222", 20, 50)
+                Dim d As DialogFindCustomer = FindMary()
+                ' Numbers 2 then 1, so each invoice's number is the other one's id.
+                For Each b As String In {"111", "222"}
+                    SetDBVar("NextSalesInvNum", If(b = "111", 2, 1))
+                    WhenShown(Of FrmSalesInvoice)(Sub(f)
+                                                      Scan(f, b)
+                                                      ClickTool(f, "ToolSave_Click")
+                                                  End Sub)
+                    ClickTool(d, "btnNewInvoice_Click")
+                Next
+                Permission.Report1 = True
+                WhenShown(Of DialogViewCustomerInvoices)(Sub(v)
+                                                             Assert.Equal("2", v.LblInvCount.Text)
+                                                             Assert.Equal(ConvertToCurrency(30), v.LblTotalPaid.Text)
+                                                             ' Newest first: invoice #1 (id 2) holds the Gadget.
+                                                             v.GridSalesInvoices.Rows(0).Selected = True
+                                                             WhenShown(Of FrmReport)(Sub(r) r.Close())
+                                                             v.btnPrint.PerformClick()
+                                                             v.Dispose()
+                                                         End Sub)
+                ClickTool(d, "btnViewInvoices_Click")
+                Assert.Equal(2, CInt(ReportInvID))
+                Assert.Equal("Gadget", Scalar("SELECT ItemName FROM report_sales_items"))
+                d.Dispose()
+            End Sub)
+    End Sub
+End Class
