@@ -10,24 +10,62 @@ Imports System.Threading
 ''' </summary>
 Public Module Harness
     Private host As Control
+    Private ReadOnly Pending As New List(Of Windows.Forms.Timer)
+    Private stuck As String
     Private ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), "qualetix-tests-" & Process.GetCurrentProcess().Id)
 
-    ''' <summary>Runs Action on the UI thread; an exception or failed assertion is rethrown here.</summary>
+    ''' <summary>
+    ''' Runs Action on the UI thread; an exception or failed assertion is rethrown here, and a test
+    ''' still waiting after a minute (a dialog nobody answers) fails with the open windows named.
+    ''' </summary>
     Public Sub Run(ByVal Action As Action)
         If host Is Nothing Then StartUiThread()
+        If stuck IsNot Nothing Then Throw New TimeoutException("the UI thread is still busy with " & stuck)
         Dim err As Exception = Nothing
-        host.Invoke(New MethodInvoker(Sub()
-                                          Try
-                                              Action()
-                                          Catch ex As Exception
-                                              err = ex
-                                          End Try
-                                      End Sub))
+        Dim done As New ManualResetEvent(False)
+        host.BeginInvoke(New MethodInvoker(Sub()
+                                               Try
+                                                   Action()
+                                               Catch ex As Exception
+                                                   err = ex
+                                               End Try
+                                               ' Each test starts with no window or unanswered WhenShown of an earlier one.
+                                               For Each poll As Windows.Forms.Timer In Pending
+                                                   poll.Dispose()
+                                               Next
+                                               Pending.Clear()
+                                               Dim left As New List(Of Form)
+                                               For Each f As Form In Application.OpenForms
+                                                   left.Add(f)
+                                               Next
+                                               For Each f As Form In left
+                                                   f.Dispose()
+                                               Next
+                                               done.Set()
+                                           End Sub))
+        If Not done.WaitOne(60000) Then
+            Dim open As String = ""
+            For Each f As Form In Application.OpenForms
+                open &= f.Name & " "
+            Next
+            stuck = New StackTrace().GetFrame(1).GetMethod().Name
+            Throw New TimeoutException("still waiting; open windows: " & open)
+        End If
         If err IsNot Nothing Then ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
     Private Sub StartUiThread()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Temp, "registry"))
+        ' As the README's start does, the program's web requests go to the web services stand-in.
+        Dim port As Integer = New Random().Next(20000, 40000)
+        Dim service As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & port & " """ & Temp & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() service.Kill()
+        service.StandardOutput.ReadLine()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+        ' HttpPost leaves its responses open, and a run makes more requests than a session does.
+        Net.ServicePointManager.DefaultConnectionLimit = 100
+        ' The main window keeps its layout in Data beside the program, here the test host.
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Data"))
         ' The install step registers the report runtime stand-in where IsCRRuntimeInstalled looks.
         Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\Business Objects").Close()
         Dim ready As New ManualResetEvent(False)
@@ -70,6 +108,7 @@ Public Module Harness
     ''' </summary>
     Public Sub WhenShown(Of T As Form)(ByVal Reply As Action(Of T))
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+        Pending.Add(poll)
         AddHandler poll.Tick, Sub()
                                   For Each f As Form In Application.OpenForms
                                       If TypeOf f Is T AndAlso f.Visible Then
@@ -85,12 +124,12 @@ Public Module Harness
         poll.Start()
     End Sub
 
-    ''' <summary>Answers the next ShowMsg box with its OK or Cancel button; its text goes to LastMsg.</summary>
+    ''' <summary>Answers the next ShowMsg box with its OK button, or closes it with Result; its text goes to LastMsg.</summary>
     Public LastMsg As String
     Public Sub AnswerMsg(Optional ByVal Result As DialogResult = DialogResult.OK)
         WhenShown(Of DialogMsg)(Sub(m)
                                     LastMsg = m.LblMsg.Text
-                                    If Result = DialogResult.OK Then m.OK_Button.PerformClick() Else m.Cancel_Button.PerformClick()
+                                    If Result = DialogResult.OK Then m.OK_Button.PerformClick() Else m.DialogResult = Result
                                 End Sub)
     End Sub
 End Module

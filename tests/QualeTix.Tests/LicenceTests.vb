@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Net
-
 ''' <summary>
 ''' Jobs A1–A3: the start through the activation wizard's trial, and an activation attempt, which
 ''' the vendor's activation service (its stand-in here) refuses.
@@ -39,32 +36,23 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub ActivationCodeIsRefusedAndTheCopyStaysUnregistered()
-        Dim port As Integer = New Random().Next(20000, 40000)
-        Dim service As Process = Process.Start(New ProcessStartInfo("mono",
-            """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & port & " """ & Path.GetTempPath() & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Try
-            service.StandardOutput.ReadLine()
-            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-            Run(Sub()
-                    FreshDatabase()
-                    Dim wizard As New FrmActivate
-                    wizard.Show()
-                    wizard.optActivate.Checked = True
-                    wizard.btnNext.PerformClick()
-                    For Each box As TextBox In {wizard.txtCode1, wizard.txtCode2, wizard.txtCode3, wizard.txtCode4, wizard.txtCode5}
-                        box.Text = "ABCDE"
-                    Next
-                    AnswerMsg()
-                    wizard.btnNext.PerformClick()
-                    Application.DoEvents()
+        Run(Sub()
+                FreshDatabase()
+                Dim wizard As New FrmActivate
+                wizard.Show()
+                wizard.optActivate.Checked = True
+                wizard.btnNext.PerformClick()
+                For Each box As TextBox In {wizard.txtCode1, wizard.txtCode2, wizard.txtCode3, wizard.txtCode4, wizard.txtCode5}
+                    box.Text = "ABCDE"
+                Next
+                AnswerMsg()
+                wizard.btnNext.PerformClick()
+                Application.DoEvents()
 
-                    Assert.Equal(strActMsgInvalid, LastMsg)
-                    Assert.False(ActivateProduct(LicActivationCode, "someone", "secret", True))
-                    Assert.False(IsRegistered)
-                    wizard.Dispose()
-                End Sub)
-        Finally
-            service.Kill()
-        End Try
+                Assert.Equal(strActMsgInvalid, LastMsg)
+                Assert.False(ActivateProduct(LicActivationCode, "someone", "secret", True))
+                Assert.False(IsRegistered)
+                wizard.Dispose()
+            End Sub)
     End Sub
 End Class
