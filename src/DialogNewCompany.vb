@@ -115,8 +115,8 @@ Public Class DialogNewCompany
             End If
             SaveDBSettings()
             Me.Dispose()
-            MainForm.Dispose()
             SplashScreen.Reload()
+            MainForm.Dispose()
         Else
             Me.Dispose()
         End If

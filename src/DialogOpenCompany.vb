@@ -137,8 +137,8 @@ Public Class DialogOpenCompany
         ' new database.
         SaveDBSettings()
         Me.Dispose()
-        MainForm.Dispose() ' Dispose first before reloading, to release resources
         SplashScreen.Reload()
+        MainForm.Dispose() ' After the splash is up, so the program never has no window open
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -257,8 +257,8 @@ Public Class DialogOpenCompany
                 ' on the fallback database.
                 SaveDBSettings()
                 Me.Dispose()
-                MainForm.Dispose()
                 SplashScreen.Reload() ' Run the application
+                MainForm.Dispose()
             End If
         Else
             MsgBox(strAdminOnly, MsgBoxStyle.Critical, "Delete Company")

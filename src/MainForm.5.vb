@@ -597,12 +597,12 @@ Partial Public Class MainForm
     Private Sub btnResetLayout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetLayout.Click
         Dim result As DialogResult = ShowMsg("Are you sure you want to reset the layout?", "Reset Layout", MessageBoxIcon.Question, MessageBoxButtons.OKCancel, "", False, Nothing, False)
         If result = Windows.Forms.DialogResult.OK Then
-            ' The layout file is deleted before the form is disposed and SplashScreen.Reload runs.
+            ' The layout file is deleted, SplashScreen.Reload runs and then the form is disposed.
             ' With no file, the next constructor finds nothing to load and keeps the designer
             ' layout.
             ModMain.DeleteFile(LayoutFile)
-            Me.Dispose()
             SplashScreen.Reload()
+            Me.Dispose()
         End If
     End Sub
 
