@@ -12,6 +12,7 @@ Public Module Harness
     Private host As Control
     Private ReadOnly Pending As New List(Of Windows.Forms.Timer)
     Private stuck As String
+    Public ServicePort As Integer
     Private ReadOnly Temp As String = Path.Combine(Path.GetTempPath(), "qualetix-tests-" & Process.GetCurrentProcess().Id)
 
     ''' <summary>
@@ -57,11 +58,11 @@ Public Module Harness
     Private Sub StartUiThread()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Temp, "registry"))
         ' As the README's start does, the program's web requests go to the web services stand-in.
-        Dim port As Integer = New Random().Next(20000, 40000)
-        Dim service As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & port & " """ & Temp & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        ServicePort = New Random().Next(20000, 40000)
+        Dim service As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & ServicePort & " """ & Temp & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() service.Kill()
         service.StandardOutput.ReadLine()
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & ServicePort)
         ' HttpPost leaves its responses open, and a run makes more requests than a session does.
         Net.ServicePointManager.DefaultConnectionLimit = 100
         ' The main window keeps its layout in Data beside the program, here the test host.
