@@ -95,6 +95,8 @@ Public Module Harness
         File.Copy(Path.Combine(dataDir, "db.mdb"), Path.Combine(folder, "db.mdb"))
         File.Copy(Path.Combine(dataDir, "db_null"), Path.Combine(folder, "db_null"))
         loadSettings()
+        ' Not the program's first run: the first-run style dialog (its own job) does not open.
+        IsFirstRun = False
         dbType = DatabaseProvider.MS_ACCESS
         dbPath = Path.Combine(folder, "db.mdb")
         COMPANIES_LIST = Path.Combine(folder, "companies.lst")
