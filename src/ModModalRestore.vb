@@ -21,8 +21,12 @@ Module ModModalRestore
                 If ctx Is Nothing Then Continue For
                 Hooked.Add(f)
                 RemoveHandler f.HandleDestroyed, DirectCast([Delegate].CreateDelegate(GetType(EventHandler), ctx, MainFormClosed), EventHandler)
+                AddHandler f.FormClosed, Sub() Hooked.Remove(f)
                 AddHandler f.HandleDestroyed, Sub()
                                                   Hooked.Remove(f)
+                                                  ' Only while its loop still runs: a form closed the normal way
+                                                  ' and disposed later has no loop left to end.
+                                                  If ctx.MainForm IsNot f Then Exit Sub
                                                   Dim ended As New Form
                                                   Dim created As IntPtr = ended.Handle
                                                   ' The loop looks at its form after each message, so until it
