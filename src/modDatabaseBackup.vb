@@ -216,8 +216,9 @@ Module ModDatabaseBackup
                 dbPath = OldDBPath
                 Return Nothing
             End If
-            dbPath = OldDBPath
             SQLQuery("SELECT * FROM BackupPassword", "BackupPassword")
+            dbPath = OldDBPath
+            ConnectToDB(True, False)
             If RecordCount("BackupPassword") > 0 Then
                 Return RecordData("PasswordHash", "BackupPassword")
             End If

@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs G (users and permissions), J (preferences), I (companies, backup and restore) through the
-''' program's own forms and modules.
+''' Jobs G (users and permissions), J (preferences), I (companies, backup and restore), the log
+''' (K3, K4) and log out (A9) through the program's own forms and modules.
 ''' </summary>
 Public Class AdminTests
 
@@ -21,6 +21,26 @@ Public Class AdminTests
         Next
         Return String.Join(vbLf, lines)
     End Function
+
+    ''' <summary>A user click on a menu item (its Click handler, as the bar raises it).</summary>
+    Private Sub ClickTool(ByVal Owner As Object, ByVal Handler As String)
+        Owner.GetType().GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Owner, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Answers the next plain MessageBox (Mono shows it as a form of its own) with Result.</summary>
+    Private Sub AnswerMessageBox(ByVal Result As DialogResult)
+        Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
+                                          poll.Dispose()
+                                          f.DialogResult = Result
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
 
     ''' <summary>Fills DialogNewUser as FrmUsers opens it and presses Save.</summary>
     Private Sub SaveUserDialog(ByVal Name As String, ByVal Password As String, ByVal FullAccess As Boolean)
@@ -243,7 +263,111 @@ Public Class AdminTests
                 ExecuteSQL("DELETE FROM paymentmethods")
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('GST','5%')")
                 Assert.True(DatabaseRestore(file, New ProgressBar, MD5("secret")))
+                F.FrmDatabaseBackup.Dispose() ' DatabaseRestore set the step of the wizard it runs in; none is open here
                 Assert.Equal(before, Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenAccessCompanyIsDeletedButNotTheDefaultOne()
+        Run(Sub()
+                Dim folder As String = FreshDatabase()
+                Dim name As String = "Gone" & Guid.NewGuid().ToString("N").Substring(0, 8)
+                Dim file As String = Path.Combine(Application.StartupPath, "Data", name & ".mdb")
+                IO.File.Copy(Path.Combine(folder, "db_null"), file) ' as New Company makes it
+                IO.File.WriteAllText(COMPANIES_LIST_ACCESS, "Other" & vbCrLf & name & vbCrLf)
+                dbPath = Application.StartupPath & "\Data\" & name & ".mdb" ' as Open Company sets it
+                Assert.True(ConnectToDB(True, True), ErrorMessage)
+                LoginIsAdmin = True
+
+                F.DialogOpenCompany.Show()
+                Assert.Equal(2, F.DialogOpenCompany.ListCompany.SelectedIndex) ' the open company, after Default and Other
+                F.DialogOpenCompany.ListCompany.SelectedIndex = 0
+                Assert.False(F.DialogOpenCompany.btnDelete.Enabled)
+                F.DialogOpenCompany.ListCompany.SelectedIndex = 2
+                AnswerMsg()
+                F.DialogOpenCompany.btnDelete.PerformClick()
+                Assert.False(IO.File.Exists(file))
+                Assert.Equal("Other" & vbCrLf, IO.File.ReadAllText(COMPANIES_LIST_ACCESS))
+                Assert.Equal(Application.StartupPath & "\Data\db.mdb", dbPath)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AccessBackupThenRestoreGivesBackTheSameRows()
+        Run(Sub()
+                Dim file As String = Path.Combine(FreshDatabase(), "a.accbackup"), restored As String = Nothing
+                ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('O''Brien card')")
+                ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','15%')")
+                Dim before As String = Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users")
+                WhenShown(Of FrmDatabaseBackup)(Sub(b)
+                                                    b.btnNext.PerformClick()
+                                                    b.txtBackupLocation.Text = file
+                                                    b.btnNext.PerformClick()
+                                                    b.chkPassword.Checked = True
+                                                    b.txtNewPassword.Text = "secret"
+                                                    b.txtConfirmPassword.Text = "secret"
+                                                    AnswerMsg()
+                                                    b.btnNext.PerformClick()
+                                                End Sub)
+                F.FrmDatabaseBackup.BackupWizard() ' as MenuDBBackup does
+                Assert.Equal(MD5("secret"), GetBackupPassword(file))
+
+                ExecuteSQL("DELETE FROM paymentmethods")
+                ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('GST','5%')")
+                WhenShown(Of FrmDatabaseBackup)(Sub(r)
+                                                    r.btnNext.PerformClick()
+                                                    r.txtRestoreFile.Text = file
+                                                    r.btnNext.PerformClick()
+                                                    r.txtPassword.Text = "secret"
+                                                    ' Then Application.Restart, which the test host refuses (it has no entry
+                                                    ' assembly) and the program reports as a failed restore: answered too.
+                                                    WhenShown(Of DialogMsg)(Sub(m)
+                                                                                restored = m.LblMsg.Text
+                                                                                AnswerMsg()
+                                                                                m.OK_Button.PerformClick()
+                                                                            End Sub)
+                                                    r.btnNext.PerformClick()
+                                                End Sub)
+                F.FrmDatabaseBackup.RestoreWizard() ' as MenuDBRestore does
+                Assert.Equal("Database restored successfully. The application will now restart.", restored)
+                Assert.True(ConnectToDB(True, True), ErrorMessage) ' as the restarted program does
+                Assert.Equal(before, Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LogTabListsEventsAndIsCleared()
+        Run(Sub()
+                FreshDatabase()
+                AddLogEvent("The vendor (Acme) was added.", LogIcon.Information)
+                Dim main As New MainForm
+                main.UpdateLog() ' as the main window's Load does
+                Assert.Equal("The vendor (Acme) was added.", main.ListLogEvents.Items(0).Text)
+                WhenShown(Of DialogMsg)(Sub(m)
+                                            AnswerMsg()
+                                            m.OK_Button.PerformClick()
+                                        End Sub)
+                ClickTool(main, "MenuClearLogEvents_Click")
+                Assert.Equal("Log events has been cleared successfully.", LastMsg)
+                Assert.Equal(0, main.ListLogEvents.Items.Count)
+                Assert.Equal("", Rows("SELECT * FROM log"))
+                main.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LogoutFromTheMenuShowsTheLoginPanel()
+        Run(Sub()
+                FreshDatabase()
+                LoginUserID = 1
+                F.MainForm.Show()
+                Assert.True(F.MainForm.MenuLogout.Enabled)
+                AnswerMessageBox(DialogResult.Yes)
+                ClickTool(F.MainForm, "MenuLogout_Click")
+                Assert.False(F.MainForm.Visible)
+                Assert.True(F.SplashScreen.PanelLogin.Visible)
+                Assert.Equal(0, LoginUserID)
             End Sub)
     End Sub
 End Class

@@ -57,14 +57,17 @@ Public Module Harness
 
     Private Sub StartUiThread()
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Temp, "registry"))
+        ' Mono plays each message's sound on a pool thread, which spins when there is no sound card and
+        ' starves the pool that web requests wait on: ALSA gets its null device instead.
+        Directory.CreateDirectory(Temp)
+        File.WriteAllText(Path.Combine(Temp, "asound.conf"), "pcm.!default { type null }" & vbLf)
+        Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Path.Combine(Temp, "asound.conf"))
         ' As the README's start does, the program's web requests go to the web services stand-in.
         ServicePort = New Random().Next(20000, 40000)
         Dim service As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & ServicePort & " """ & Temp & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() service.Kill()
         service.StandardOutput.ReadLine()
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & ServicePort)
-        ' HttpPost leaves its responses open, and a run makes more requests than a session does.
-        Net.ServicePointManager.DefaultConnectionLimit = 100
         ' The main window keeps its layout in Data beside the program, here the test host.
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Data"))
         ' The install step registers the report runtime stand-in where IsCRRuntimeInstalled looks.

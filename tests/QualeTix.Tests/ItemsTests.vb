@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs C1–C9, E1–E4, F1–F3: items, stock, item groups, vendors and employees through the
-''' program's own dialogs, checked in the database.
+''' Jobs C1–C9, C14, E1–E4, F1–F5: items, stock, item groups, the low-stock tab, vendors, employees
+''' and departments through the program's own dialogs, checked in the database.
 ''' </summary>
 Public Class ItemsTests
 
@@ -198,6 +198,162 @@ Public Class ItemsTests
                 CloseMessageBox()
                 d.btnSave.PerformClick()
                 Assert.Equal("1", Scalar("SELECT COUNT(*) FROM employees WHERE FirstName = 'Ann' AND LastName = 'Lee'"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemGroupIsSavedWithItsItemsEditedAndDeleted()
+        Run(Sub()
+                FreshDatabase()
+                NewItem("Nut")
+                NewItem("Bolt")
+                Permission.ItemGroupsAdd = True
+                Permission.ItemGroupsUpdate = True
+                Permission.ItemGroupsDelete = True
+                Dim groups As FrmItemGroups = QualeTix.My.MyProject.Forms.FrmItemGroups
+                groups.Show()
+                WhenShown(Of DialogNewItemGroup)(Sub(d)
+                                                     d.txtGroupName.Text = "Kit"
+                                                     For Each it As String In {"Nut", "Bolt"}
+                                                         WhenShown(Of DialogInvItemSearch)(Sub(s)
+                                                                                               s.txtItemName.Text = it
+                                                                                               s.btnSearch.PerformClick()
+                                                                                               s.InputQty.Value = 2
+                                                                                               s.btnAdd.PerformClick()
+                                                                                           End Sub)
+                                                         d.btnAddItem.PerformClick()
+                                                     Next
+                                                     d.btnSave.PerformClick()
+                                                 End Sub)
+                groups.btnNew.PerformClick()
+                Assert.Equal("50", Scalar("SELECT TotalPrice FROM itemgroups WHERE GroupName = 'Kit'"))
+                Assert.Equal("2", Scalar("SELECT COUNT(*) FROM itemgroups_items"))
+
+                groups.ListGroups.Items(0).Selected = True
+                WhenShown(Of DialogNewItemGroup)(Sub(d)
+                                                     d.ListItems.Items(1).Selected = True
+                                                     d.btnRemoveItem.PerformClick()
+                                                     d.btnSave.PerformClick()
+                                                 End Sub)
+                groups.btnEdit.PerformClick()
+                Assert.Equal("25", Scalar("SELECT TotalPrice FROM itemgroups WHERE GroupName = 'Kit'"))
+                Assert.Equal("Nut", Scalar("SELECT i.ItemName FROM itemgroups_items g, items i WHERE g.ItemID = i.id"))
+
+                groups.ListGroups.Items(0).Selected = True
+                AnswerMsg()
+                groups.btnDelete.PerformClick()
+                Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM itemgroups")) + CInt(Scalar("SELECT COUNT(*) FROM itemgroups_items")))
+                Assert.Equal(0, groups.ListGroups.Items.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DepartmentIsAddedRenamedAndDeletedInPreferences()
+        Run(Sub()
+                FreshDatabase()
+                Dim o As DialogOptions = QualeTix.My.MyProject.Forms.DialogOptions
+                o.Show()
+                ClickTool(o, "btnDepartments_Click")
+                WhenShown(Of DialogNewDepartment)(Sub(d)
+                                                      d.txtName.Text = "Sales"
+                                                      d.btnAdd.PerformClick()
+                                                  End Sub)
+                o.btnNewDepartment.PerformClick()
+                Assert.Equal("Sales", o.ListDepartments.Items(0).Text)
+
+                o.ListDepartments.Items(0).Selected = True
+                WhenShown(Of DialogNewDepartment)(Sub(d)
+                                                      d.txtName.Text = "Retail"
+                                                      d.btnAdd.PerformClick()
+                                                  End Sub)
+                o.btnUpdateDepartment.PerformClick()
+                Assert.Equal("Retail", Scalar("SELECT name FROM departments"))
+                Assert.Equal("Retail", o.ListDepartments.Items(0).Text)
+
+                o.ListDepartments.Items(0).Selected = True
+                AnswerMsg()
+                o.btnDeleteDepartment.PerformClick()
+                Assert.Equal("0", Scalar("SELECT COUNT(*) FROM departments"))
+                Assert.Equal(0, o.ListDepartments.Items.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeIsEditedFoundAndDeletedFromTheMainWindow()
+        Run(Sub()
+                FreshDatabase()
+                SetRegVar("accountWarning", 0)
+                For Each n As String In {"Ann|Lee|Springfield", "Bob|Ray|Shelbyville"}
+                    Dim v() As String = n.Split("|"c)
+                    ExecuteSQL("INSERT INTO employees(FirstName,LastName,DepartmentID,UserID,City) VALUES ('" & v(0) & "','" & v(1) & "',0,0,'" & v(2) & "')")
+                Next
+                Permission.UpdateEmployees = True
+                Permission.DeleteEmployees = True
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                main.UpdateEmployees()
+                main.GridEmployees.Rows(0).Selected = True
+                WhenShown(Of DialogNewEmployee)(Sub(e)
+                                                    e.txtPhone.Text = "555"
+                                                    CloseMessageBox()
+                                                    e.btnSave.PerformClick()
+                                                End Sub)
+                ClickTool(main, "btnEditEmployee_Click")
+                Assert.Equal("Ann|555", Scalar("SELECT FirstName || '|' || Phone FROM employees WHERE id = 1"))
+
+                Dim d As DialogFindEmployee = QualeTix.My.MyProject.Forms.DialogFindEmployee
+                d.Show()
+                d.optPhone.Checked = True
+                d.txtKeyword.Text = "555"
+                d.btnSearch.PerformClick()
+                Assert.Equal(1, d.GridResult.Rows.Count)
+                Assert.Equal("Lee", d.GridResult.Rows(0).Cells(2).Value.ToString)
+                d.Dispose()
+
+                main.GridEmployees.Rows(0).Selected = True
+                AnswerMsg()
+                ClickTool(main, "btnDeleteEmployee_Click")
+                Assert.Equal("Bob", Scalar("SELECT FirstName FROM employees"))
+                Assert.Equal("1", Scalar("SELECT COUNT(*) FROM employees"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VendorIsFoundAndDeletedInTheAdvancedSearch()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO vendors(BusinessName,City) VALUES ('Acme','Springfield')")
+                ExecuteSQL("INSERT INTO vendors(BusinessName,City) VALUES ('Globex','Shelbyville')")
+                Permission.DeleteVendors = True
+                Dim d As DialogFindVendor = QualeTix.My.MyProject.Forms.DialogFindVendor
+                d.Show()
+                d.optCity.Checked = True
+                d.txtKeyword.Text = "Shelbyville"
+                d.btnSearch.PerformClick()
+                Assert.Equal(1, d.GridResult.Rows.Count)
+                Assert.Equal("Globex", d.GridResult.Rows(0).Cells(1).Value.ToString)
+                d.GridResult.Rows(0).Selected = True
+                AnswerMsg()
+                d.btnDeleteVendor.PerformClick()
+                Assert.Equal("Acme", Scalar("SELECT BusinessName FROM vendors"))
+                Assert.Equal("1", Scalar("SELECT COUNT(*) FROM vendors"))
+                d.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LowStockTabListsStockedItemsAtOrBelowTheirMinimumOnly()
+        Run(Sub()
+                FreshDatabase()
+                ' Name, quantity in stock, MinStockLevel, IsService.
+                For Each it As String In {"Low|5|5|0", "Plenty|9|5|0", "Service|0|5|1", "Unwatched|0|-1|0"}
+                    Dim v() As String = it.Split("|"c)
+                    ExecuteSQL("INSERT INTO items(ItemName,SalesPrice,MinStockLevel,IsService,IsActive) VALUES ('" & v(0) & "','1'," & v(2) & "," & v(3) & ",1)")
+                    ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (" & Scalar("SELECT id FROM items WHERE ItemName = '" & v(0) & "'") & ",0,0," & v(1) & "," & v(1) & ")")
+                Next
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                main.LogStockLevel()
+                Assert.Equal({"Low"}, (From r As ListViewItem In main.ListStockWarning.Items Select r.Text).ToArray())
+                Assert.Equal("5", main.ListStockWarning.Items(0).SubItems(1).Text)
             End Sub)
     End Sub
 

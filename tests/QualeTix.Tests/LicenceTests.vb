@@ -38,9 +38,6 @@ Public Class LicenceTests
     Public Sub ActivationCodeIsRefusedAndTheCopyStaysUnregistered()
         Run(Sub()
                 FreshDatabase()
-                ' Its own way to the stand-in: Mono's request queue can deadlock when this request
-                ' shares it with an offer check still running from the main window of another test.
-                Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://localhost:" & ServicePort)
                 Dim wizard As New FrmActivate
                 wizard.Show()
                 wizard.optActivate.Checked = True
