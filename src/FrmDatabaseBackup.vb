@@ -479,14 +479,14 @@ Public Class FrmDatabaseBackup
 
     Private Function getFileName(ByVal strPath As String) As String
         Dim ArrPath() As String
-        ArrPath = strPath.Split("\")
+        ArrPath = strPath.Split("\"c, "/"c)
         Return ArrPath(ArrPath.Length - 1)
     End Function
 
     Private Function getFileDirectory(ByVal strPath As String) As String
         Dim ArrPath() As String
         Dim i As Int16, DirPath As String
-        ArrPath = strPath.Split("\")
+        ArrPath = strPath.Split("\"c, "/"c)
         DirPath = ""
         For i = 0 To CShort(ArrPath.Length - 2)
             DirPath &= ArrPath(i) & "\"
