@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs G (users and permissions), J (preferences), I (companies, backup and restore), the log
-''' (K3, K4) and log out (A9) through the program's own forms and modules.
+''' Jobs G (users and permissions), J (preferences, layout), C12 (categories), I (companies, backup
+''' and restore), the log (K3, K4) and log out (A9) through the program's own forms and modules.
 ''' </summary>
 Public Class AdminTests
 
@@ -216,6 +216,40 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub CategoryIsAddedWithSubCategoriesAndEditedInPreferences()
+        Run(Sub()
+                FreshDatabase()
+                ' Fills the category dialog the pane opens: a new name, then each sub-category through the input box.
+                Dim Fill = Sub(Name As String, SubCategories() As String)
+                               WhenShown(Of DialogNewWarehouseOrCategory)(Sub(w)
+                                                                              If Name IsNot Nothing Then w.txtName.Text = Name
+                                                                              For Each s As String In SubCategories
+                                                                                  WhenShown(Of DialogInput)(Sub(i)
+                                                                                                                i.Input_Text.Text = s
+                                                                                                                i.OK_Button.PerformClick()
+                                                                                                            End Sub)
+                                                                                  w.btnNew.PerformClick()
+                                                                              Next
+                                                                              w.btnSave.PerformClick()
+                                                                          End Sub)
+                           End Sub
+                Dim listed As String = Nothing
+                OnPreferencesPane(DialogOptions.AvailableOptions.ItemCategories,
+                                  Sub(o)
+                                      Fill("Tools", {"Hand", "Power"})
+                                      o.btnNewCategory.PerformClick()
+                                      o.ListCategories.Items(0).Selected = True
+                                      Fill(Nothing, {"Garden"})
+                                      o.btnEditCategory.PerformClick()
+                                      listed = String.Join("|", From r As ListViewItem In o.ListCategories.Items Select r.Text)
+                                  End Sub)
+                Assert.Equal("Tools", listed)
+                Assert.Equal("Tools|Hand" & vbLf & "Tools|Power" & vbLf & "Tools|Garden",
+                             Rows("SELECT Category, SubCategory FROM categories c, subcategories s WHERE c.id = s.CategoryID ORDER BY s.id"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NewCompanyIsCreatedAndChosenOnTheLoginScreen()
         Run(Sub()
                 FreshDatabase()
@@ -245,8 +279,23 @@ Public Class AdminTests
             End Sub)
     End Sub
 
+    ''' <summary>Backs up to File with the password "secret" through the wizard, as MenuDBBackup opens it.</summary>
+    Private Sub BackUpThroughTheWizard(ByVal File As String)
+        WhenShown(Of FrmDatabaseBackup)(Sub(b)
+                                            b.btnNext.PerformClick()
+                                            b.txtBackupLocation.Text = File
+                                            b.btnNext.PerformClick()
+                                            b.chkPassword.Checked = True
+                                            b.txtNewPassword.Text = "secret"
+                                            b.txtConfirmPassword.Text = "secret"
+                                            AnswerMsg()
+                                            b.btnNext.PerformClick()
+                                        End Sub)
+        F.FrmDatabaseBackup.BackupWizard()
+    End Sub
+
     <Fact>
-    Public Sub SqlServerBackupThenRestoreGivesBackTheSameRows()
+    Public Sub SqlServerBackupThenRestoreGivesBackTheSameRowsPicturesAndAttachments()
         Run(Sub()
                 Dim folder As String = FreshDatabase()
                 dbType = DatabaseProvider.SQL_SERVER
@@ -255,16 +304,43 @@ Public Class AdminTests
                 Assert.True(ConnectToDB(True, True), ErrorMessage)
                 ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('O''Brien card')")
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','15%')")
-                Dim before As String = Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users")
+                ' A picture and an attachment: the backup keeps them as files beside it (resources).
+                ExecuteSQL("INSERT INTO items(ItemName,SalesPrice,IsActive) VALUES ('Nut','1',1)")
+                Command.Parameters.Clear()
+                Command.Parameters.AddWithValue("ItemPicture", New Byte() {1, 2, 3})
+                ExecuteSQL("UPDATE items SET ItemPicture = ?")
+                Command.Parameters.Clear()
+                Command.Parameters.AddWithValue("contents", New Byte() {4, 5})
+                ExecuteSQL("INSERT INTO attachments(DocID,DocType,name,contents) VALUES (1,1,'a.txt',?)")
+                Command.Parameters.Clear()
+                Dim Blob = Function(Sql As String) As String
+                               SQLQuery5(Sql, "t")
+                               Return String.Join(",", TryCast(DS5.Tables("t").Rows(0)(0), Byte()))
+                           End Function
+                Dim State = Function() Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users") &
+                                       "|" & Blob("SELECT ItemPicture FROM items") & "|" & Blob("SELECT contents FROM attachments")
+                Dim before As String = State()
+                Assert.EndsWith("|1,2,3|4,5", before)
                 Dim file As String = Path.Combine(folder, "a.backup")
-                DatabaseBackup(file, "secret", New ProgressBar)
+                BackUpThroughTheWizard(file)
                 Assert.Equal(MD5("secret"), GetBackupPassword(file))
 
                 ExecuteSQL("DELETE FROM paymentmethods")
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('GST','5%')")
-                Assert.True(DatabaseRestore(file, New ProgressBar, MD5("secret")))
-                F.FrmDatabaseBackup.Dispose() ' DatabaseRestore set the step of the wizard it runs in; none is open here
-                Assert.Equal(before, Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users"))
+                WhenShown(Of FrmDatabaseBackup)(Sub(r)
+                                                    r.btnNext.PerformClick()
+                                                    r.txtRestoreFile.Text = file
+                                                    r.btnNext.PerformClick()
+                                                    r.txtPassword.Text = "secret"
+                                                    AnswerMsg()
+                                                    Try
+                                                        r.btnNext.PerformClick()
+                                                    Catch ex As NotSupportedException ' Application.Restart, which the test host (no entry assembly) refuses
+                                                    End Try
+                                                End Sub)
+                F.FrmDatabaseBackup.RestoreWizard() ' as MenuDBRestore does
+                Assert.Equal("Database restored successfully. The application will now restart.", LastMsg)
+                Assert.Equal(before, State())
             End Sub)
     End Sub
 
@@ -294,23 +370,36 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub OpenSqlServerCompanyIsDeletedWithItsDatabase()
+        Run(Sub()
+                FreshDatabase()
+                dbType = DatabaseProvider.SQL_SERVER
+                dbServer = "tests" & Guid.NewGuid().ToString("N")
+                dbName = "Gone"
+                Assert.True(ConnectToDB(True, True), ErrorMessage)
+                Dim file As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "QualeTix", "sqlserver", dbServer, "Gone.db")
+                Assert.True(IO.File.Exists(file))
+                IO.File.WriteAllText(COMPANIES_LIST, "Other" & vbCrLf & "Gone" & vbCrLf)
+                LoginIsAdmin = True
+
+                F.DialogOpenCompany.Show()
+                Assert.Equal(2, F.DialogOpenCompany.ListCompany.SelectedIndex)
+                AnswerMsg()
+                F.DialogOpenCompany.btnDelete.PerformClick()
+                Assert.False(IO.File.Exists(file))
+                Assert.Equal("Other" & vbCrLf, IO.File.ReadAllText(COMPANIES_LIST))
+                Assert.Equal(DefaultDatabaseName, dbName)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AccessBackupThenRestoreGivesBackTheSameRows()
         Run(Sub()
                 Dim file As String = Path.Combine(FreshDatabase(), "a.accbackup"), restored As String = Nothing
                 ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('O''Brien card')")
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','15%')")
                 Dim before As String = Rows("SELECT * FROM paymentmethods") & Rows("SELECT * FROM taxes") & Rows("SELECT id, Username FROM users")
-                WhenShown(Of FrmDatabaseBackup)(Sub(b)
-                                                    b.btnNext.PerformClick()
-                                                    b.txtBackupLocation.Text = file
-                                                    b.btnNext.PerformClick()
-                                                    b.chkPassword.Checked = True
-                                                    b.txtNewPassword.Text = "secret"
-                                                    b.txtConfirmPassword.Text = "secret"
-                                                    AnswerMsg()
-                                                    b.btnNext.PerformClick()
-                                                End Sub)
-                F.FrmDatabaseBackup.BackupWizard() ' as MenuDBBackup does
+                BackUpThroughTheWizard(file)
                 Assert.Equal(MD5("secret"), GetBackupPassword(file))
 
                 ExecuteSQL("DELETE FROM paymentmethods")
@@ -353,6 +442,34 @@ Public Class AdminTests
                 Assert.Equal(0, main.ListLogEvents.Items.Count)
                 Assert.Equal("", Rows("SELECT * FROM log"))
                 main.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ButtonRemovedFromTheToolbarStaysRemovedUntilTheLayoutIsReset()
+        Run(Sub()
+                FreshDatabase()
+                Dim layout As String = Path.Combine(Application.StartupPath, "Data", "layout.xml")
+                WhenShown(Of Form)(Sub(c)
+                                       Dim list As CheckedListBox = c.Controls.OfType(Of CheckedListBox)().First()
+                                       list.SetItemChecked(list.Items.IndexOf("Reports"), False)
+                                       c.AcceptButton.PerformClick()
+                                   End Sub)
+                ' "Add or Remove Buttons" at the end of the toolbar, as the user picks it.
+                Dim strip As ToolStrip = F.MainForm.ToolBar.Controls.OfType(Of ToolStrip)().First()
+                strip.Items.OfType(Of ToolStripDropDownButton)().Select(Function(b) b.DropDownItems(0)).First(Function(i) i.Tag Is F.MainForm.CustomizeItem1).PerformClick()
+                Assert.True(IO.File.Exists(layout))
+                IsLoaded = False ' as at the next start, before the main window is shown
+                Using again As New MainForm ' as the next start builds it
+                    Assert.False(again.ToolReports.Visible)
+                End Using
+
+                AnswerMsg()
+                ClickTool(F.MainForm, "btnResetLayout_Click")
+                Assert.False(IO.File.Exists(layout))
+                Using again As New MainForm
+                    Assert.True(again.ToolReports.Visible)
+                End Using
             End Sub)
     End Sub
 

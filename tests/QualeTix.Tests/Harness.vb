@@ -138,4 +138,26 @@ Public Module Harness
                                     If Result = DialogResult.OK Then m.OK_Button.PerformClick() Else m.DialogResult = Result
                                 End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Picks File in the next open-file dialog (Mono shows it as a form of its own), as a user types
+    ''' its path into the file name box and presses Open.
+    ''' </summary>
+    Public Sub ChooseFile(ByVal File As String)
+        Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+        Pending.Add(poll)
+        AddHandler poll.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If f.GetType().DeclaringType Is GetType(CommonDialog) AndAlso f.Visible Then
+                                          poll.Stop()
+                                          For Each box As ComboBox In f.Controls.OfType(Of ComboBox)()
+                                              If box.DropDownStyle = ComboBoxStyle.DropDown Then box.Text = File
+                                          Next
+                                          DirectCast(f.AcceptButton, Button).PerformClick()
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
 End Module

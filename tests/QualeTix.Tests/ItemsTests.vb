@@ -1,8 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs C1–C9, C14, E1–E4, F1–F5: items, stock, item groups, the low-stock tab, vendors, employees
-''' and departments through the program's own dialogs, checked in the database.
+''' Jobs C1–C9, C14, E1–E4, F1–F5 and K5 (recent vendors): items (custom fields, picture, quick
+''' search), stock, item groups, the low-stock tab, vendors, employees and departments through the
+''' program's own dialogs, checked in the database.
 ''' </summary>
 Public Class ItemsTests
 
@@ -370,6 +371,119 @@ Public Class ItemsTests
                     Assert.Same(d.btnSearch, d.AcceptButton)
                 Next
                 d.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickSearchOfTheMainWindowFindsAnItemByBarcodeOrName()
+        Run(Sub()
+                FreshDatabase()
+                For Each it As String In {"Nut|111", "Bolt|222"}
+                    Dim v() As String = it.Split("|"c)
+                    ExecuteSQL("INSERT INTO items(ItemName,Barcode,SalesPrice,IsActive) VALUES ('" & v(0) & "','" & v(1) & "','1',1)")
+                Next
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                Dim Search = Function(Keyword As String) As String()
+                                 main.txtKeyword_Items.Text = Keyword
+                                 ClickTool(main, "btnSearch_Items_Click")
+                                 Return (From r As DataGridViewRow In main.GridItems.Rows Select CStr(r.Cells(1).Value)).ToArray()
+                             End Function
+                Assert.Equal({"Bolt"}, Search("222")) ' Barcode is the option checked at start
+                main.optTypeItemName.Checked = True
+                Assert.Equal({"Nut"}, Search("Nut"))
+                AnswerMsg()
+                Assert.Equal({"Nut", "Bolt"}, Search("Nu")) ' no exact match: the full list again, and a message
+                Assert.Equal(strNoResult, LastMsg)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CustomFieldEnabledInPreferencesIsShownSavedAndLoadedWithTheItem()
+        Run(Sub()
+                FreshDatabase()
+                Dim o As DialogOptions = QualeTix.My.MyProject.Forms.DialogOptions
+                o.Show()
+                ClickTool(o, "btnCustomFields_Click")
+                o.txtCustomField2.Text = "Colour"
+                o.chkShowCustomField2.Checked = True
+                o.OK_Button.PerformClick()
+
+                Dim d As New DialogNewItem
+                d.Show()
+                Assert.False(d.txtCustomField1.Visible)
+                Assert.True(d.txtCustomField2.Visible)
+                Assert.Equal("Colour :", d.LblCustomField2.Text)
+                Assert.Equal(d.txtCustomField1.Location, d.txtCustomField2.Location) ' moved up into the first slot
+                d.txtItemName.Text = "Widget"
+                d.txtCustomField2.Text = "blue"
+                AnswerMsg(DialogResult.Cancel)
+                ClickTool(d, "ToolSave_Click")
+                Assert.Equal("blue", Scalar("SELECT customfield2 FROM items WHERE ItemName = 'Widget'"))
+
+                Dim shown As String = Nothing
+                WhenShown(Of DialogNewItem)(Sub(e)
+                                                shown = e.txtCustomField2.Text
+                                                e.Close()
+                                            End Sub)
+                Dim edit As New DialogNewItem
+                edit.EditRecord("Widget")
+                Assert.Equal("blue", shown)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PictureChosenForAnItemIsSavedAndShownAgainOnEdit()
+        Run(Sub()
+                Dim file As String = IO.Path.Combine(FreshDatabase(), "nut.png")
+                Using b As New Drawing.Bitmap(4, 4)
+                    b.Save(file, Drawing.Imaging.ImageFormat.Png)
+                End Using
+                Dim d As New DialogNewItem
+                d.Show()
+                d.txtItemName.Text = "Nut"
+                ChooseFile(file)
+                ' A click on the Change link, as the link label raises it.
+                GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.lnkChangePicture, {New LinkLabelLinkClickedEventArgs(d.lnkChangePicture.Links(0))})
+                AnswerMsg(DialogResult.Cancel)
+                ClickTool(d, "ToolSave_Click")
+                Dim Saved = Function() As Byte()
+                                SQLQuery5("SELECT ItemPicture FROM items WHERE ItemName = 'Nut'", "t")
+                                Return TryCast(DS5.Tables("t").Rows(0)(0), Byte())
+                            End Function
+                Assert.Equal(IO.File.ReadAllBytes(file), Saved())
+
+                Dim shown As Boolean
+                WhenShown(Of DialogNewItem)(Sub(e)
+                                                shown = e.picItemPicture.BackgroundImage IsNot Nothing AndAlso e.lnkDeletePicture.Enabled
+                                                ClickTool(e, "ToolSave_Click")
+                                            End Sub)
+                Dim edit As New DialogNewItem
+                edit.EditRecord("Nut")
+                Assert.True(shown)
+                Assert.Equal(IO.File.ReadAllBytes(file), Saved()) ' an edit that leaves the picture keeps it
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RecentVendorOpensForEditingOnDoubleClick()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO vendors(BusinessName) VALUES ('Acme')")
+                ExecuteSQL("INSERT INTO vendors(BusinessName) VALUES ('Globex')")
+                Permission.UpdateVendors = True
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                main.LogVendors()
+                Dim h As IntPtr = main.ListRecentVendors.Handle
+                main.ListRecentVendors.Items(0).Selected = True ' the newest first
+                Dim shown As String = Nothing
+                WhenShown(Of DialogNewVendor)(Sub(e)
+                                                  shown = e.txtBusinessName.Text
+                                                  e.txtPhone.Text = "555"
+                                                  e.btnSave.PerformClick()
+                                              End Sub)
+                ClickTool(main, "ListRecentVendors_DoubleClick")
+                Assert.Equal("Globex", shown)
+                Assert.Equal("Globex", Scalar("SELECT BusinessName FROM vendors WHERE Phone = '555'"))
             End Sub)
     End Sub
 End Class

@@ -386,4 +386,59 @@ Public Class SalesTests
                 d.Dispose()
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ChosenGridColumnsAreShownInTheSalesListAndKept()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                SavedInvoice("John", "111")
+                Dim kept As Boolean = True
+                Dim Choose = Sub(ShowDateAndShipping As Boolean)
+                                 WhenShown(Of DialogCustomizeGridFields)(Sub(d)
+                                                                             kept = kept AndAlso d.chkCol2.Checked = Not ShowDateAndShipping
+                                                                             d.chkCol2.Checked = ShowDateAndShipping
+                                                                             d.chkCol5.Checked = ShowDateAndShipping
+                                                                             d.OK_Button.PerformClick()
+                                                                         End Sub)
+                                 ClickTool(Main, "CMenuCustomizeGrid_Click")
+                             End Sub
+                Choose(False)
+                Assert.Equal({"Invoice #", "Customer Name", "Total", "Grand Total"}, (From c As DataGridViewColumn In Main.GridSalesInvoices.Columns Select c.HeaderText).ToArray())
+                Assert.Equal("John Smith", Main.GridSalesInvoices.Rows(0).Cells(1).Value.ToString)
+                Choose(True) ' the choice is read back when the dialog opens again
+                Assert.True(kept)
+                Assert.Equal(6, Main.GridSalesInvoices.Columns.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentAddedToAnInvoiceIsSavedWithItAndLoadedOnEdit()
+        Run(Sub()
+                Dim file As String = IO.Path.Combine(FreshDatabase(), "note.txt")
+                IO.File.WriteAllBytes(file, {1, 2, 3})
+                StockItem("Widget", "111", 10, 50)
+                Dim f As FrmSalesInvoice = Invoice()
+                f.txtFirstName.Text = "John"
+                Scan(f, "111")
+                WhenShown(Of DialogAttachments)(Sub(a)
+                                                    ChooseFile(file)
+                                                    a.btnAddItem.PerformClick()
+                                                    a.btnOK.PerformClick()
+                                                End Sub)
+                ClickTool(f, "ToolAttachments_Click")
+                Dim num As String = f.txtInvNumber.Text
+                ClickTool(f, "ToolSave_Click")
+                Assert.Equal("note.txt", Scalar("SELECT a.name FROM attachments a, sales s WHERE a.DocType = 1 AND a.DocID = s.id"))
+
+                Dim loaded As String = Nothing
+                WhenShown(Of FrmSalesInvoice)(Sub(e)
+                                                  Dim a As Attachment = DirectCast(e.Attachments(0), Attachment)
+                                                  loaded = e.ToolAttachments.Text & "|" & a.Name & "|" & String.Join(",", a.Contents)
+                                                  e.Close()
+                                              End Sub)
+                QualeTix.My.MyProject.Forms.FrmSalesInvoice.EditRecord(num)
+                Assert.Equal("Attachments (1)|note.txt|1,2,3", loaded)
+            End Sub)
+    End Sub
 End Class
