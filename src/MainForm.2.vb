@@ -174,6 +174,19 @@ Partial Public Class MainForm
 
 
   ''' <summary>
+  ''' The designer creates the window disabled. Mono's X11 driver turns that into a "takes no
+  ''' keyboard input" window hint once, at creation, so a window manager never gave the window
+  ''' focus back after a dialog: the window is created enabled there; Enabled still holds input back.
+  ''' </summary>
+  Protected Overrides ReadOnly Property CreateParams() As CreateParams
+    Get
+      Dim cp As CreateParams = MyBase.CreateParams
+      cp.Style = cp.Style And Not &H8000000 ' WS_DISABLED
+      Return cp
+    End Get
+  End Property
+
+  ''' <summary>
   ''' IsLoaded is set on every Shown event. On the first one only, permissions are applied, and then
   ''' either the style dialog opens on first run or a trial copy checks for an offer.
   ''' </summary>

@@ -12,6 +12,8 @@ Module ModModalRestore
     Private ReadOnly ContextField As FieldInfo = GetType(Form).GetField("context", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private ReadOnly MainFormClosed As MethodInfo = GetType(ApplicationContext).GetMethod("OnMainFormClosed", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private ReadOnly Hooked As New List(Of Form)
+    ' Mono's X11 driver keeps a stack of the open modal windows; Windows has no such field.
+    Private ReadOnly ModalWindows As FieldInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11")?.GetField("ModalWindows", BindingFlags.NonPublic Or BindingFlags.Static)
 
     Public Sub HookModalForms(ByVal sender As Object, ByVal e As EventArgs)
         If ContextField Is Nothing Or MainFormClosed Is Nothing Then Exit Sub
@@ -20,6 +22,7 @@ Module ModModalRestore
                 Dim ctx As ApplicationContext = ContextField.GetValue(f)
                 If ctx Is Nothing Then Continue For
                 Hooked.Add(f)
+                Dim handle As IntPtr = f.Handle
                 RemoveHandler f.HandleDestroyed, DirectCast([Delegate].CreateDelegate(GetType(EventHandler), ctx, MainFormClosed), EventHandler)
                 AddHandler f.FormClosed, Sub() Hooked.Remove(f)
                 AddHandler f.HandleDestroyed, Sub()
@@ -27,6 +30,10 @@ Module ModModalRestore
                                                   ' Only while its loop still runs: a form closed the normal way
                                                   ' and disposed later has no loop left to end.
                                                   If ctx.MainForm IsNot f Then Exit Sub
+                                                  ' The loop that ends is the hidden form's, so the driver would keep
+                                                  ' this dialog as its modal window and pass keys to no other window.
+                                                  Dim modal As Stack = ModalWindows?.GetValue(Nothing)
+                                                  If modal IsNot Nothing AndAlso modal.Contains(handle) Then modal.Pop()
                                                   Dim ended As New Form
                                                   Dim created As IntPtr = ended.Handle
                                                   ' The loop looks at its form after each message, so until it
