@@ -62,6 +62,8 @@ Public Module Harness
         Directory.CreateDirectory(Temp)
         File.WriteAllText(Path.Combine(Temp, "asound.conf"), "pcm.!default { type null }" & vbLf)
         Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Path.Combine(Temp, "asound.conf"))
+        ' SQL Server mode keeps its databases under the local application data folder: here, the run's own.
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Temp, "data"))
         ' As the README's start does, the program's web requests go to the web services stand-in.
         ServicePort = New Random().Next(20000, 40000)
         Dim service As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WebServices.exe") & """ " & ServicePort & " """ & Temp & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
