@@ -176,12 +176,12 @@ Partial Public Class MainForm
   ''' <summary>
   ''' The designer creates the window disabled. Mono's X11 driver turns that into a "takes no
   ''' keyboard input" window hint once, at creation, so a window manager never gave the window
-  ''' focus back after a dialog: the window is created enabled there; Enabled still holds input back.
+  ''' focus back after a dialog: under Mono the window is created enabled; Enabled still holds input back.
   ''' </summary>
   Protected Overrides ReadOnly Property CreateParams() As CreateParams
     Get
       Dim cp As CreateParams = MyBase.CreateParams
-      cp.Style = cp.Style And Not &H8000000 ' WS_DISABLED
+      If Type.GetType("Mono.Runtime") IsNot Nothing Then cp.Style = cp.Style And Not &H8000000 ' WS_DISABLED
       Return cp
     End Get
   End Property
