@@ -22,26 +22,6 @@ Public Class AdminTests
         Return String.Join(vbLf, lines)
     End Function
 
-    ''' <summary>A user click on a menu item (its Click handler, as the bar raises it).</summary>
-    Private Sub ClickTool(ByVal Owner As Object, ByVal Handler As String)
-        Owner.GetType().GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Owner, {Nothing, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Answers the next plain MessageBox (Mono shows it as a form of its own) with Result.</summary>
-    Private Sub AnswerMessageBox(ByVal Result As DialogResult)
-        Dim poll As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler poll.Tick, Sub()
-                                  For Each f As Form In Application.OpenForms
-                                      If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
-                                          poll.Dispose()
-                                          f.DialogResult = Result
-                                          Exit For
-                                      End If
-                                  Next
-                              End Sub
-        poll.Start()
-    End Sub
-
     ''' <summary>Fills DialogNewUser as FrmUsers opens it and presses Save.</summary>
     Private Sub SaveUserDialog(ByVal Name As String, ByVal Password As String, ByVal FullAccess As Boolean)
         WhenShown(Of DialogNewUser)(Sub(d)

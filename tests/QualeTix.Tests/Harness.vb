@@ -141,6 +141,34 @@ Public Module Harness
                                 End Sub)
     End Sub
 
+    ''' <summary>A user click on a toolbar or menu item (its Click handler, as the bar raises it).</summary>
+    Public Sub ClickTool(ByVal Owner As Object, ByVal Handler As String)
+        Owner.GetType().GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Owner, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The first column of the first row of Sql, or Nothing when there is no row.</summary>
+    Public Function Scalar(ByVal Sql As String) As String
+        SQLQuery5(Sql, "t")
+        If RecordCount5("t") < 1 Then Return Nothing
+        Return DS5.Tables("t").Rows(0)(0).ToString
+    End Function
+
+    ''' <summary>Answers the next plain MessageBox (Mono shows it as a form of its own) with Result.</summary>
+    Public Sub AnswerMessageBox(ByVal Result As DialogResult)
+        Dim poll As New Windows.Forms.Timer With {.Interval = 50}
+        Pending.Add(poll)
+        AddHandler poll.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms
+                                      If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
+                                          poll.Stop()
+                                          f.DialogResult = Result
+                                          Exit For
+                                      End If
+                                  Next
+                              End Sub
+        poll.Start()
+    End Sub
+
     ''' <summary>
     ''' Picks File in the next open-file dialog (Mono shows it as a form of its own), as a user types
     ''' its path into the file name box and presses Open.

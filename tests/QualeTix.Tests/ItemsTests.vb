@@ -7,32 +7,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class ItemsTests
 
-    ''' <summary>A user click on a toolbar item (its Click handler, as the toolbar raises it).</summary>
-    Private Sub ClickTool(ByVal Dialog As Form, ByVal Handler As String)
-        Dialog.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Dialog, {Nothing, EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Closes the next plain MessageBox (Mono shows it as a form of its own).</summary>
-    Private Sub CloseMessageBox()
-        Dim poll As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler poll.Tick, Sub()
-                                  For Each f As Form In Application.OpenForms
-                                      If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
-                                          poll.Dispose()
-                                          f.Close()
-                                          Exit For
-                                      End If
-                                  Next
-                              End Sub
-        poll.Start()
-    End Sub
-
-    Private Function Scalar(ByVal Sql As String) As String
-        SQLQuery5(Sql, "t")
-        If RecordCount5("t") < 1 Then Return Nothing
-        Return DS5.Tables("t").Rows(0)(0).ToString
-    End Function
-
     Private Sub AddWarehouse(ByVal Name As String, ByVal ParamArray Locations() As String)
         ExecuteSQL("INSERT INTO warehouses(WarehouseName) VALUES ('" & Name & "')")
         Dim id As String = Scalar("SELECT id FROM warehouses WHERE WarehouseName = '" & Name & "'")
@@ -196,7 +170,7 @@ Public Class ItemsTests
                 d.btnSave.PerformClick()
                 Assert.Equal("0", Scalar("SELECT COUNT(*) FROM employees"))
                 d.txtLastName.Text = "Lee"
-                CloseMessageBox()
+                AnswerMessageBox(DialogResult.OK)
                 d.btnSave.PerformClick()
                 Assert.Equal("1", Scalar("SELECT COUNT(*) FROM employees WHERE FirstName = 'Ann' AND LastName = 'Lee'"))
             End Sub)
@@ -295,7 +269,7 @@ Public Class ItemsTests
                 main.GridEmployees.Rows(0).Selected = True
                 WhenShown(Of DialogNewEmployee)(Sub(e)
                                                     e.txtPhone.Text = "555"
-                                                    CloseMessageBox()
+                                                    AnswerMessageBox(DialogResult.OK)
                                                     e.btnSave.PerformClick()
                                                 End Sub)
                 ClickTool(main, "btnEditEmployee_Click")

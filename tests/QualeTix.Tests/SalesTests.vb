@@ -1,15 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Jobs B1–B8, D1–D6 and K5: sales invoices and customers through the program's own forms, checked
 ''' in the database; with the rules they rest on (stock posting, invoice totals and taxes).
 ''' </summary>
 Public Class SalesTests
-
-    ''' <summary>A user click on a toolbar or menu item (its Click handler, as the bar raises it).</summary>
-    Private Sub ClickTool(ByVal Owner As Object, ByVal Handler As String)
-        Owner.GetType().GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Owner, {Nothing, EventArgs.Empty})
-    End Sub
 
     ''' <summary>The main window, as the program's default instance.</summary>
     Private ReadOnly Property Main As MainForm
@@ -17,12 +10,6 @@ Public Class SalesTests
             Return QualeTix.My.MyProject.Forms.MainForm
         End Get
     End Property
-
-    Private Function Scalar(ByVal Sql As String) As String
-        SQLQuery5(Sql, "t")
-        If RecordCount5("t") < 1 Then Return Nothing
-        Return DS5.Tables("t").Rows(0)(0).ToString
-    End Function
 
     ''' <summary>An item in stock at the default warehouse and location (id 0, "N/A").</summary>
     Private Sub StockItem(ByVal Name As String, ByVal Barcode As String, ByVal Price As Double, ByVal Qty As Integer, Optional ByVal TaxID As Integer = 0)
