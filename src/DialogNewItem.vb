@@ -532,7 +532,9 @@ L0:     If btnEditQty.Enabled = True Then btnEditQty.Enabled = False
 
         ToolOrderHistory.Checked = True
         ToolItemInfo.Checked = False
+        ' Mono does not anchor a hidden panel when the form is resized: it takes the shown panel's place.
         panelOrderHistory.Show()
+        If panelItemInfo.Visible Then panelOrderHistory.Bounds = panelItemInfo.Bounds
         panelItemInfo.Hide()
         ' The history view may be resized and maximized. selectToolItemInfo puts back the fixed
         ' style and startupSize.

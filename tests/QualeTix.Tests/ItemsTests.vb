@@ -460,4 +460,67 @@ Public Class ItemsTests
                 Assert.Equal("Globex", Scalar("SELECT BusinessName FROM vendors WHERE Phone = '555'"))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AdvancedItemSearchFindsByNameAndCategoryAndRefusesAnEmptyKeyword()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO categories(Category) VALUES ('Tools')")
+                ExecuteSQL("INSERT INTO items(ItemName,SalesPrice,CategoryID,IsActive) VALUES ('Hammer','10'," & Scalar("SELECT id FROM categories") & ",1)")
+                ExecuteSQL("INSERT INTO items(ItemName,SalesPrice,CategoryID,IsActive) VALUES ('Saw','5',0,1)")
+                Dim refused As Boolean, byName As String = Nothing, byCategory As String = Nothing
+                WhenShown(Of DialogFindItem)(Sub(d)
+                                                 d.btnSearch.PerformClick()
+                                                 refused = d.NoResultFound.Visible AndAlso d.GridResult.Rows.Count = 0
+                                                 Dim Found = Function(Keyword As String) As String
+                                                                 d.txtKeyword.Text = Keyword
+                                                                 d.btnSearch.PerformClick()
+                                                                 Return String.Join("|", From r As DataGridViewRow In d.GridResult.Rows Select CStr(r.Cells(1).Value))
+                                                             End Function
+                                                 byName = Found("Saw")
+                                                 d.optCategory.Checked = True
+                                                 byCategory = Found("Tools")
+                                                 d.btnCancel.PerformClick()
+                                             End Sub)
+                ClickTool(QualeTix.My.MyProject.Forms.MainForm, "ItemSearch_Click") ' Inventory > Find Item
+                Assert.True(refused)
+                Assert.Equal("Saw", byName)
+                Assert.Equal("Hammer", byCategory)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OrderHistoryOfAnItemListsItsSalesWithTotalsInsideTheWindow()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO items(ItemName,Barcode,SalesPrice,PurchasePrice,TaxID,IsService,IsActive) VALUES ('Hammer','111','10','5','0',0,1)")
+                ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (1,0,0,9,9)")
+                For Each scans As Integer In {2, 1}
+                    Dim f As FrmSalesInvoice = QualeTix.My.MyProject.Forms.FrmSalesInvoice
+                    f.Show()
+                    f.txtFirstName.Text = "John"
+                    For i As Integer = 1 To scans
+                        f.txtBarcode.Text = "111"
+                        f.btnAddFromBarcode.PerformClick()
+                    Next
+                    ClickTool(f, "ToolSave_Click")
+                Next
+                Permission.UpdateItems = True
+                Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
+                main.UpdateItems()
+                main.GridItems.Rows(0).Selected = True
+                Dim rows As String = Nothing, totals As String = Nothing, inside As Boolean
+                WhenShown(Of DialogNewItem)(Sub(e)
+                                                ClickTool(e, "ToolOrderHistory_Click")
+                                                rows = String.Join("|", From r As DataGridViewRow In e.GridOrderHistory.Rows Select r.Cells(1).Value & ":" & r.Cells(2).Value)
+                                                totals = e.LblTotalSoldQty.Text & "|" & e.LblPriceGrandTotal.Text
+                                                inside = e.panelOrderHistory.Top + e.LblPriceGrandTotal.Bottom <= e.ClientSize.Height
+                                                e.Close()
+                                            End Sub)
+                ClickTool(main, "btnEditItem_Click")
+                Assert.Equal("1:2|2:1", rows)
+                Assert.Equal("3|" & ConvertToCurrency(30), totals)
+                Assert.True(inside) ' the totals at the foot of the panel are within the window
+            End Sub)
+    End Sub
 End Class
