@@ -467,4 +467,87 @@ Public Class AdminTests
                 Assert.Equal(0, LoginUserID)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LogEventOpensOnDoubleClickWithItsUserAndThePermissionLink()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO users(Username,PWD_Hash,Permission,PWD_Length,PWD_Date,LastLogin,IsAdmin,IsActive) VALUES ('clerk','x','02','1','','N/A',0,1)")
+                ExecuteSQL("INSERT INTO log(IconIndex,DT,UserID,Event,DateValue) VALUES (0,'1/2/2024 10:00:00'," & Rows("SELECT id FROM users") & ",'Invoice #7 Created',0)")
+                LoginIsAdmin = True
+                Dim main As New MainForm
+                main.UpdateLog()
+                Dim h As IntPtr = main.ListLogEvents.Handle
+                main.ListLogEvents.Items(0).Selected = True
+                Dim shown As String = Nothing, link As Boolean
+                WhenShown(Of DialogViewLogEvent)(Sub(v)
+                                                     shown = v.txtEvent.Text & "|" & v.LblUsername.Text & "|" & v.LblTime.Text
+                                                     link = v.LinkChangePermission.Visible AndAlso v.LinkChangePermission.Enabled
+                                                     v.btnClose.PerformClick()
+                                                 End Sub)
+                ClickTool(main, "ListLogEvents_DoubleClick")
+                main.Dispose()
+                Assert.Equal("Invoice #7 Created|clerk|1/2/2024 10:00:00", shown)
+                Assert.True(link)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WarehouseIsRenamedGivenALocationAndDeletedInPreferences()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO warehouses(WarehouseName) VALUES ('Main')")
+                ExecuteSQL("INSERT INTO warehouse_locations(WarehouseID,Location) VALUES (1,'Shelf A')")
+                Dim edited As String = Nothing, listed As Integer = -1
+                OnPreferencesPane(DialogOptions.AvailableOptions.ItemWarehouses,
+                                  Sub(o)
+                                      o.ListWarehouses.Items(0).Selected = True
+                                      WhenShown(Of DialogNewWarehouseOrCategory)(Sub(w)
+                                                                                     w.txtName.Text = "Depot"
+                                                                                     WhenShown(Of DialogInput)(Sub(i)
+                                                                                                                   i.Input_Text.Text = "Shelf B"
+                                                                                                                   i.OK_Button.PerformClick()
+                                                                                                               End Sub)
+                                                                                     w.btnNew.PerformClick()
+                                                                                     w.btnSave.PerformClick()
+                                                                                 End Sub)
+                                      o.btnEditWarehouse.PerformClick()
+                                      edited = Rows("SELECT WarehouseName, Location FROM warehouses, warehouse_locations WHERE warehouses.id = WarehouseID ORDER BY Location")
+                                      o.ListWarehouses.Items(0).Selected = True
+                                      AnswerMsg()
+                                      o.btnDeleteWarehouse.PerformClick()
+                                      listed = o.ListWarehouses.Items.Count
+                                  End Sub)
+                Assert.Equal("Depot|Shelf A" & vbLf & "Depot|Shelf B", edited)
+                Assert.Equal(0, listed)
+                Assert.Equal("0|0", Rows("SELECT (SELECT COUNT(*) FROM warehouses), (SELECT COUNT(*) FROM warehouse_locations)"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TaxIsEditedAndDeletedInPreferences()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','15%')")
+                Dim edited As String = Nothing, listed As Integer = -1
+                OnPreferencesPane(DialogOptions.AvailableOptions.Taxes,
+                                  Sub(o)
+                                      o.ListTaxes.Items(0).Selected = True
+                                      WhenShown(Of DialogNewTax)(Sub(t)
+                                                                     t.txtName.Text = "GST"
+                                                                     t.txtPercentage.Text = "7"
+                                                                     t.OK_Button.PerformClick()
+                                                                 End Sub)
+                                      o.btnEditTax.PerformClick()
+                                      edited = o.ListTaxes.Items(0).Text & "|" & o.ListTaxes.Items(0).SubItems(1).Text
+                                      o.ListTaxes.Items(0).Selected = True
+                                      AnswerMsg()
+                                      o.btnDeleteTax.PerformClick()
+                                      listed = o.ListTaxes.Items.Count
+                                  End Sub)
+                Assert.Equal("GST|7%", edited)
+                Assert.Equal(0, listed)
+                Assert.Equal("0", Rows("SELECT COUNT(*) FROM taxes"))
+            End Sub)
+    End Sub
 End Class
