@@ -199,7 +199,8 @@ Partial Public Class MainForm
 
           UpdateEditDeletePermissions()
           If IsFirstRun = True Then
-            DialogStyle.ShowDialog()
+            ' Queued: this runs inside MainForm.Show() while the splash is still on top of it.
+            BeginInvoke(Sub() DialogStyle.ShowDialog())
           ElseIf licenseStatus = LicStatusEnum.TrialVersion Then
             ' The offer check runs on a separate thread, so the HTTP request does not block the
             ' window.
