@@ -184,9 +184,56 @@ Namespace DevComponents.DotNetBar
             If mStyle = eDotNetBarStyle.Office2000 Then
                 mStrip.RenderMode = ToolStripRenderMode.System
             Else
-                mStrip.RenderMode = ToolStripRenderMode.Professional
+                mStrip.Renderer = New ToolStripProfessionalRenderer(New SchemeColorTable(mStyle))
             End If
         End Sub
+
+        ''' <summary>The bar's background and border in the colour scheme of its style.</summary>
+        Private Class SchemeColorTable
+            Inherits ProfessionalColorTable
+
+            Private ReadOnly mStyle As eDotNetBarStyle
+
+            Public Sub New(ByVal style As eDotNetBarStyle)
+                mStyle = style
+            End Sub
+
+            Public Overrides ReadOnly Property ToolStripGradientBegin() As Color
+                Get
+                    Return SchemeColors.GetColor(eColorSchemePart.BarBackground, mStyle)
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property ToolStripGradientMiddle() As Color
+                Get
+                    Return SchemeColors.GetColor(eColorSchemePart.BarBackground, mStyle)
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property ToolStripGradientEnd() As Color
+                Get
+                    Return SchemeColors.GetColor(eColorSchemePart.BarBackground2, mStyle)
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property MenuStripGradientBegin() As Color
+                Get
+                    Return SchemeColors.GetColor(eColorSchemePart.CommandBarBackground, mStyle)
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property MenuStripGradientEnd() As Color
+                Get
+                    Return SchemeColors.GetColor(eColorSchemePart.CommandBarBackground, mStyle)
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property ToolStripBorder() As Color
+                Get
+                    Return SchemeColors.GetColor(eColorSchemePart.BarDockedBorder, mStyle)
+                End Get
+            End Property
+        End Class
 
         ''' <summary>Recreates every tool strip item from the bar's items.</summary>
         Private Sub Rebuild()

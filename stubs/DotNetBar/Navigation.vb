@@ -47,7 +47,11 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(ByVal value As eDotNetBarStyle)
                 mStyle = value
-                Invalidate()
+                ' The title and the panels paint in the colour scheme of the pane's style.
+                For Each p As PanelEx In Controls.OfType(Of PanelEx)()
+                    p.ColorSchemeStyle = value
+                Next
+                Invalidate(True)
             End Set
         End Property
 
@@ -138,26 +142,26 @@ Namespace DevComponents.DotNetBar
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             Dim g As Graphics = e.Graphics
-            g.Clear(SchemeColors.GetColor(eColorSchemePart.BarBackground))
+            g.Clear(SchemeColors.GetColor(eColorSchemePart.BarBackground, mStyle))
             Dim area As Integer = ButtonAreaHeight()
             If area > 0 Then
                 Dim r As New Rectangle(0, ClientSize.Height - area, ClientSize.Width, area)
-                Using p As New Pen(SchemeColors.GetColor(eColorSchemePart.PanelBorder))
+                Using p As New Pen(SchemeColors.GetColor(eColorSchemePart.PanelBorder, mStyle))
                     g.DrawLine(p, r.Left, r.Top, r.Right, r.Top)
                 End Using
                 Dim vis As List(Of BaseItem) = VisibleItems(mItems)
                 Using bold As New Font(Font, FontStyle.Bold)
                     For i As Integer = 0 To vis.Count - 1
                         Dim br As Rectangle = ButtonRect(i)
-                        ItemPainter.FillGradient(g, br, SchemeColors.GetColor(eColorSchemePart.PanelBackground), SchemeColors.GetColor(eColorSchemePart.PanelBackground2))
-                        ItemPainter.DrawItem(g, br, vis(i), vis(i) Is mHot, bold, SchemeColors.GetColor(eColorSchemePart.PanelText), Enabled)
-                        Using p As New Pen(SchemeColors.GetColor(eColorSchemePart.PanelBorder))
+                        ItemPainter.FillGradient(g, br, SchemeColors.GetColor(eColorSchemePart.PanelBackground, mStyle), SchemeColors.GetColor(eColorSchemePart.PanelBackground2, mStyle))
+                        ItemPainter.DrawItem(g, br, vis(i), vis(i) Is mHot, bold, SchemeColors.GetColor(eColorSchemePart.PanelText, mStyle), Enabled)
+                        Using p As New Pen(SchemeColors.GetColor(eColorSchemePart.PanelBorder, mStyle))
                             g.DrawLine(p, br.Left, br.Bottom - 1, br.Right, br.Bottom - 1)
                         End Using
                     Next
                 End Using
             End If
-            Using p As New Pen(SchemeColors.GetColor(eColorSchemePart.PanelBorder))
+            Using p As New Pen(SchemeColors.GetColor(eColorSchemePart.PanelBorder, mStyle))
                 g.DrawRectangle(p, 0, 0, ClientSize.Width - 1, ClientSize.Height - 1)
             End Using
             MyBase.OnPaint(e)

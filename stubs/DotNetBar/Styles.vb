@@ -4,9 +4,19 @@ Imports System.Drawing.Drawing2D
 
 Namespace DevComponents.DotNetBar
 
-    ' Colours of the blue scheme behind eColorSchemePart values.
+    ' Colours behind eColorSchemePart values: a blue scheme, and a light blue one for the Office 2007 style.
     Friend Module SchemeColors
-        Friend Function GetColor(part As eColorSchemePart) As Color
+        Friend Function GetColor(part As eColorSchemePart, Optional style As eDotNetBarStyle = eDotNetBarStyle.Office2003) As Color
+            If style = eDotNetBarStyle.Office2007 Then
+                Select Case part
+                    Case eColorSchemePart.BarBackground : Return Color.FromArgb(239, 245, 253)
+                    Case eColorSchemePart.BarBackground2 : Return Color.FromArgb(208, 225, 247)
+                    Case eColorSchemePart.BarDockedBorder, eColorSchemePart.PanelBorder : Return Color.FromArgb(141, 178, 227)
+                    Case eColorSchemePart.PanelBackground : Return Color.FromArgb(250, 252, 255)
+                    Case eColorSchemePart.PanelBackground2 : Return Color.FromArgb(218, 232, 250)
+                    Case eColorSchemePart.CommandBarBackground : Return Color.FromArgb(223, 235, 251)
+                End Select
+            End If
             Select Case part
                 Case eColorSchemePart.BarBackground : Return Color.FromArgb(221, 236, 254)
                 Case eColorSchemePart.BarBackground2 : Return Color.FromArgb(129, 169, 226)
@@ -61,9 +71,9 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        ' The colour to paint with: the scheme part's colour when one is set, else Color.
-        Friend Function GetColor() As Color
-            If _part <> 0 Then Return SchemeColors.GetColor(_part)
+        ' The colour to paint with: the scheme part's colour (in the scheme of style) when one is set, else Color.
+        Friend Function GetColor(Optional style As eDotNetBarStyle = eDotNetBarStyle.Office2003) As Color
+            If _part <> 0 Then Return SchemeColors.GetColor(_part, style)
             Return _color
         End Function
     End Class
@@ -241,10 +251,10 @@ Namespace DevComponents.DotNetBar
         Public Property MarginLeft As Integer
 
         ' Paints background, border and (when given) text into r.
-        Friend Sub Paint(g As Graphics, r As Rectangle, text As String, font As Font, defaultFore As Color)
-            SchemeColors.FillBack(g, r, _back1.GetColor(), _back2.GetColor(), GradientAngle)
+        Friend Sub Paint(g As Graphics, r As Rectangle, text As String, font As Font, defaultFore As Color, Optional style As eDotNetBarStyle = eDotNetBarStyle.Office2003)
+            SchemeColors.FillBack(g, r, _back1.GetColor(style), _back2.GetColor(style), GradientAngle)
             If Border = eBorderType.SingleLine Then
-                Dim c As Color = _borderCol.GetColor()
+                Dim c As Color = _borderCol.GetColor(style)
                 If c.IsEmpty Then c = SystemColors.ControlDark
                 Using p As New Pen(c)
                     If (BorderSide And eBorderSide.Left) <> 0 Then g.DrawLine(p, r.Left, r.Top, r.Left, r.Bottom - 1)
@@ -254,7 +264,7 @@ Namespace DevComponents.DotNetBar
                 End Using
             End If
             If String.IsNullOrEmpty(text) Then Return
-            Dim fc As Color = _fore.GetColor()
+            Dim fc As Color = _fore.GetColor(style)
             If fc.IsEmpty Then fc = defaultFore
             Dim tr As New Rectangle(r.Left + 2 + MarginLeft, r.Top + 1, Math.Max(0, r.Width - 4 - MarginLeft), Math.Max(0, r.Height - 2))
             Using sf As New StringFormat()
@@ -288,7 +298,7 @@ Namespace DevComponents.DotNetBar
         Public Property ColorSchemeStyle As eDotNetBarStyle = eDotNetBarStyle.Office2003
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            _style.Paint(e.Graphics, ClientRectangle, Text, Font, ForeColor)
+            _style.Paint(e.Graphics, ClientRectangle, Text, Font, ForeColor, ColorSchemeStyle)
             MyBase.OnPaint(e)
         End Sub
 
