@@ -154,7 +154,12 @@ Public Class DialogNewItem
         ToCurrency(LblPriceGrandTotal)
 
         'load custom fields
+        ' loadCustomFields sets heights and places in the designer's pixels (font 6 x 13), so the
+        ' form, which is scaled to its own font, is scaled back to them meanwhile.
+        Dim factor As New SizeF(CurrentAutoScaleDimensions.Width / 6, CurrentAutoScaleDimensions.Height / 13)
+        Scale(New SizeF(1 / factor.Width, 1 / factor.Height))
         loadCustomFields()
+        Scale(factor)
 
         'set max length for inputs if database type is not the default one
         If dbType > 0 Then
