@@ -118,6 +118,8 @@ Public Module Harness
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}
         Pending.Add(poll)
         AddHandler poll.Tick, Sub()
+                                  ' A user acts once the window has loaded, not while its Load pumps messages.
+                                  If New StackTrace().GetFrames().Any(Function(s) s.GetMethod().Name = "OnLoad") Then Exit Sub
                                   For Each f As Form In Application.OpenForms
                                       If TypeOf f Is T AndAlso f.Visible Then
                                           poll.Stop()
