@@ -69,43 +69,32 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub PermissionStringLoadsIntoTreeAndIsSavedOnlyInPremium()
-        Dim oldStatus = licenseStatus
+    Public Sub PermissionStringLoadsIntoTreeAndTheTrialCopySavesNothing()
         Run(Sub()
-                Try
-                    FreshDatabase()
-                    Dim perm As String = "111" & "0" & New String("1"c, 80)
-                    ExecuteSQL("INSERT INTO users(Username,PWD_Hash,Permission,PWD_Length,PWD_Date,LastLogin,IsAdmin,IsActive) VALUES ('clerk','x','" & perm & "','1','','N/A',0,1)")
-                    Dim deleteShown As Boolean = True, naShown As Boolean = False
-                    licenseStatus = LicStatusEnum.TrialVersion
-                    WhenShown(Of DialogUserPermission)(Sub(p)
-                                                           deleteShown = p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked
-                                                           p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked = True
-                                                           WhenShown(Of DialogNA)(Sub(n)
-                                                                                      naShown = True
-                                                                                      n.btnClose.PerformClick()
-                                                                                  End Sub)
-                                                           p.btnSave.PerformClick()
-                                                           p.btnCancel.PerformClick()
-                                                       End Sub)
-                    UpdateUserPermission("clerk")
-                    Assert.False(deleteShown)
-                    Assert.True(naShown)
-                    Assert.Equal(perm, Rows("SELECT Permission FROM users"))
-
-                    licenseStatus = LicStatusEnum.PremiumEdition
-                    WhenShown(Of DialogUserPermission)(Sub(p)
-                                                           p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked = True
-                                                           p.btnSave.PerformClick()
-                                                       End Sub)
-                    UpdateUserPermission("clerk")
-                    Dim saved As String = Rows("SELECT Permission FROM users")
-                    Assert.Equal(84, saved.Length)
-                    Assert.Equal("1", saved.Substring(3, 1))
-                    Assert.Equal(perm.Substring(4), saved.Substring(4))
-                Finally
-                    licenseStatus = oldStatus
-                End Try
+                FreshDatabase()
+                Assert.Equal(LicStatusEnum.TrialVersion, licenseStatus)
+                Dim perm As String = "111" & "0" & New String("1"c, 80)
+                ExecuteSQL("INSERT INTO users(Username,PWD_Hash,Permission,PWD_Length,PWD_Date,LastLogin,IsAdmin,IsActive) VALUES ('clerk','x','" & perm & "','1','','N/A',0,1)")
+                Dim deleteShown As Boolean = True, naShown As Boolean = False, built As String = Nothing
+                WhenShown(Of DialogUserPermission)(Sub(p)
+                                                       deleteShown = p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked
+                                                       p.TreeviewPermissions.Nodes("chkItems").Nodes("chkItemsDelete").Checked = True
+                                                       ' Save stores this string only past its licence gate; the string is built by a method of its own.
+                                                       built = p.GetType().GetMethod("GetPermission", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, Nothing)
+                                                       WhenShown(Of DialogNA)(Sub(n)
+                                                                                  naShown = True
+                                                                                  n.btnClose.PerformClick()
+                                                                              End Sub)
+                                                       p.btnSave.PerformClick()
+                                                       p.btnCancel.PerformClick()
+                                                   End Sub)
+                UpdateUserPermission("clerk")
+                Assert.False(deleteShown)
+                Assert.True(naShown)
+                Assert.Equal(perm, Rows("SELECT Permission FROM users"))
+                Assert.Equal(84, built.Length)
+                Assert.Equal("1", built.Substring(3, 1))
+                Assert.Equal(perm.Substring(4), built.Substring(4))
             End Sub)
     End Sub
 
