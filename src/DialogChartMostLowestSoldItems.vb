@@ -86,8 +86,9 @@ Public Class DialogChartMostLowestSoldItems
         End If
 
         ' The LEFT OUTER JOIN keeps items that have no sales, and their SUM comes back null.
-        SQL = "SELECT items.ItemName, SUM(sales_items.Qty) AS Qty FROM items LEFT OUTER JOIN sales_items " & _
-            "ON sales_items.ItemID = items.id"
+        ' Each line is joined to its invoice, which holds the warehouse and location the filter reads.
+        SQL = "SELECT items.ItemName, SUM(sales_items.Qty) AS Qty FROM items LEFT OUTER JOIN (sales_items INNER JOIN sales " & _
+            "ON sales.id = sales_items.InvID) ON sales_items.ItemID = items.id"
 
         ReportCriteria = Nothing
 
@@ -105,7 +106,7 @@ Public Class DialogChartMostLowestSoldItems
         End If
 
         If optDateRange.Checked Then
-            ReportCriteria = " AND sales_items.DateValue >= " & GetDateValue(InputDateFrom.Value.Date) & " AND sales_items.DateValue <= " & GetDateValue(InputDateTo.Value.Date)
+            ReportCriteria = ReportCriteria & " AND sales_items.DateValue >= " & GetDateValue(InputDateFrom.Value.Date) & " AND sales_items.DateValue <= " & GetDateValue(InputDateTo.Value.Date)
 
             ReportDateFrom = InputDateFrom.Value.Date
             ReportDateTo = InputDateTo.Value.Date
