@@ -220,7 +220,7 @@ Public Class FrmReport
                 ' Money columns pass through ConvertToCurrency before display; the totals are read
                 ' straight from the sales row, not summed from the line items.
                 SetReportTextField("txtSubTotal", ConvertToCurrency(RecordData3("Total", "sales")), SalesInvoice)
-                SetReportTextField("txtTaxTotal", ConvertToCurrency(RecordData3("txtTax", "sales")), SalesInvoice)
+                SetReportTextField("txtTaxTotal", ConvertToCurrency(RecordData3("SecTax", "sales")), SalesInvoice)
                 SetReportTextField("txtShippingTotal", ConvertToCurrency(RecordData3("Shipping", "sales")), SalesInvoice)
                 SetReportTextField("txtGrandTotal", ConvertToCurrency(RecordData3("GrandTotal", "sales")), SalesInvoice)
 
