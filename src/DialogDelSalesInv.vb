@@ -47,7 +47,9 @@ Public Class DialogDelSalesInv
 
         If RemoveSelected Then
             Try
-                MainForm.GridSalesInvoices.Rows.Remove(MainForm.GridSalesInvoices.SelectedRows(0))
+                ' The row leaves the grid's table: under Mono, Rows.Remove on a bound grid removes the
+                ' grid's last row and keeps the table's.
+                DirectCast(MainForm.GridSalesInvoices.SelectedRows(0).DataBoundItem, DataRowView).Row.Delete()
             Catch ex As Exception
             End Try
         End If

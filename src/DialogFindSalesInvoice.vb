@@ -339,10 +339,13 @@ Public Class DialogFindSalesInvoice
             Exit Sub
         End Try
 
-        ' On success, the current row of the main form's invoice grid is removed; this dialog's
-        ' result grid is not queried again.
+        ' On success, the invoice's row leaves this dialog's result grid and the main form's invoice
+        ' grid (found there by its number), through their tables as DialogDelSalesInv does.
         If DeleteSalesInvoice(mInvNum, False) Then
-            MainForm.GridSalesInvoices.Rows.Remove(MainForm.GridSalesInvoices.CurrentRow)
+            DirectCast(GridResult.SelectedRows(0).DataBoundItem, DataRowView).Row.Delete()
+            For Each r As DataGridViewRow In MainForm.GridSalesInvoices.Rows
+                If CStr(r.Cells(0).Value) = mInvNum Then DirectCast(r.DataBoundItem, DataRowView).Row.Delete() : Exit For
+            Next
         End If
     End Sub
 
