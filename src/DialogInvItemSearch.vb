@@ -206,12 +206,14 @@ Public Class DialogInvItemSearch
         AcceptButton = Nothing
     End Sub
 
+    ' Under Mono, Enter first makes the accept button the active control, so the box loses the focus
+    ' before the button is pressed: the accept button stays while the focus goes to it.
     Private Sub txtItemName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemName.GotFocus
         AcceptButton = btnSearch
     End Sub
 
     Private Sub txtItemName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemName.LostFocus
-        AcceptButton = Nothing
+        If ActiveControl IsNot btnSearch Then AcceptButton = Nothing
     End Sub
 
     Private Sub txtDescription_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescription.GotFocus
@@ -219,7 +221,7 @@ Public Class DialogInvItemSearch
     End Sub
 
     Private Sub txtDescription_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDescription.LostFocus
-        AcceptButton = Nothing
+        If ActiveControl IsNot btnSearch Then AcceptButton = Nothing
     End Sub
 
     Private Sub txtBarcode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBarcode.GotFocus
@@ -227,7 +229,7 @@ Public Class DialogInvItemSearch
     End Sub
 
     Private Sub txtBarcode_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBarcode.LostFocus
-        AcceptButton = Nothing
+        If ActiveControl IsNot btnSearch Then AcceptButton = Nothing
     End Sub
 
     Private Sub txtPrice_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPrice.GotFocus
