@@ -69,8 +69,8 @@ Partial Public Class MainForm
             ColumnData = "1,1,1,1,1,1".Split(CType(",", Char))
         End If
 
-        ' The presets are offsets from TodayNumber. For example, if it is 45000, Yesterday matches
-        ' 44999, LastWeek matches 44993 through 45000, and LastMonth matches 44970 through 45000.
+        ' The presets count days back from today before turning the date into a number. For example,
+        ' on 12/18, LastMonth matches 20261118 through 20261218, and on 3/1 Yesterday matches 20260228.
         TodayNumber = GetDateValue(Now.Date)
         query = " WHERE "
         If btnSales_All.Checked = True Then
@@ -80,11 +80,11 @@ Partial Public Class MainForm
         ElseIf btnSales_Today.Checked = True Then
             query = query & "InvDateFilter = " & TodayNumber
         ElseIf btnSales_Yesterday.Checked = True Then
-            query = query & "InvDateFilter = " & TodayNumber - 1
+            query = query & "InvDateFilter = " & GetDateValue(Today.AddDays(-1))
         ElseIf btnSales_LastWeek.Checked = True Then
-            query = query & "InvDateFilter >= " & TodayNumber - 7 & " AND InvDateFilter <= " & TodayNumber
+            query = query & "InvDateFilter >= " & GetDateValue(Today.AddDays(-7)) & " AND InvDateFilter <= " & TodayNumber
         ElseIf btnSales_LastMonth.Checked = True Then
-            query = query & "InvDateFilter >= " & TodayNumber - 30 & " AND InvDateFilter <= " & TodayNumber
+            query = query & "InvDateFilter >= " & GetDateValue(Today.AddDays(-30)) & " AND InvDateFilter <= " & TodayNumber
         ElseIf (Len(FilterFrom) > 0 And Len(FilterTo) > 0) Then
             ' Formatting with the invariant culture keeps the numbers in the SQL text free of
             ' locale separators.
