@@ -336,13 +336,20 @@ Public Class ItemsTests
     Public Sub SearchBoxesOfTheInvoiceItemSearchPressSearchOnEnter()
         Run(Sub()
                 FreshDatabase()
+                ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,TaxID,IsActive) VALUES ('Nut','steel','111','1',0,1)")
                 Dim d As New DialogInvItemSearch
                 d.Show()
-                For Each box As Control In {d.txtItemName, d.txtDescription, d.txtBarcode}
-                    d.AcceptButton = Nothing
+                ' Typed into each box in turn (the description narrows the name), Enter finds Nut. The
+                ' key goes in as the message loop hands it over (SendKeys needs a window manager).
+                Dim typed() As String = {"Nut", "steel", "111"}
+                For i As Integer = 0 To 2
+                    Dim box As TextBox = {d.txtItemName, d.txtDescription, d.txtBarcode}(i)
+                    d.GridResult.DataSource = Nothing
+                    d.txtItemName.Text = If(i < 2, "Nut", "")
+                    box.Text = typed(i)
                     box.Focus()
-                    Application.DoEvents()
-                    Assert.Same(d.btnSearch, d.AcceptButton)
+                    box.PreProcessControlMessage(Message.Create(box.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+                    Assert.Equal(1, d.GridResult.Rows.Count)
                 Next
                 d.Dispose()
             End Sub)

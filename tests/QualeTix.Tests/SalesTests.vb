@@ -160,6 +160,40 @@ Public Class SalesTests
             End Sub)
     End Sub
 
+    ''' <summary>The first column of each row of a grid: the invoice numbers of the sales lists.</summary>
+    Private Function Listed(ByVal Grid As DataGridView) As String()
+        Return (From r As DataGridViewRow In Grid.Rows Select CStr(r.Cells(0).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub InvoiceDeletedFromTheSalesListOrTheFindDialogLeavesBothLists()
+        Run(Sub()
+                FreshDatabase()
+                StockItem("Widget", "111", 10, 50)
+                For Each n As String In {"John", "Mary", "Ann", "Bob"}
+                    SavedInvoice(n, "111")
+                Next
+                ClickTool(Main, "btnSales_All_Click")
+                Main.GridSalesInvoices.CurrentCell = Main.GridSalesInvoices.Rows(2).Cells(0)
+                AnswerMsg(DialogResult.OK)
+                ClickTool(Main, "btnDeleteSalesInvoice_Click")
+                Assert.Equal({"4", "3", "1"}, Listed(Main.GridSalesInvoices))
+
+                ' The invoice deleted in the dialog (4) is not the main list's current row.
+                Dim d As New DialogFindSalesInvoice
+                d.Show()
+                d.optLastName.Checked = True
+                d.txtKeyword.Text = "Smith"
+                d.btnSearch.PerformClick()
+                d.GridResult.CurrentCell = d.GridResult.Rows(2).Cells(0)
+                AnswerMsg(DialogResult.OK)
+                ClickTool(d, "btnDeleteInvoice_Click")
+                Assert.Equal({"1", "3"}, Listed(d.GridResult))
+                Assert.Equal({"3", "1"}, Listed(Main.GridSalesInvoices))
+                d.Dispose()
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub TotalsTakeItemTaxDiscountShippingAndSecondaryTax()
         Run(Sub()
@@ -181,6 +215,47 @@ Public Class SalesTests
                 Assert.Equal("216", Scalar("SELECT GrandTotal FROM sales"))
                 Assert.Equal("10", Scalar("SELECT Discount FROM sales"))
                 Assert.Equal("VAT (10%)", Scalar("SELECT TaxRate FROM sales_items"))
+            End Sub)
+    End Sub
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal Name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11.so.6" (ByVal Display As IntPtr, ByVal Window As IntPtr, ByVal RevertTo As Integer, ByVal Time As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal Display As IntPtr) As Integer
+
+    ''' <summary>What a window manager does to activate a window: it gives the window the X input focus.</summary>
+    Private Sub Activate(ByVal Window As Form)
+        Dim x As IntPtr = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(x, Window.Handle, 1, IntPtr.Zero)
+        XCloseDisplay(x)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedInvoiceShowsItsSecondaryTaxAndTheLoadingWindowCloses()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("UPDATE settings SET EnableSecTax = 1, ApplySecTax = 1, SecTaxPercentage = '5%'")
+                StockItem("Widget", "111", 100, 50)
+                Dim tax As String = Nothing
+                Dim loading As DialogLoadingReport = Nothing
+                WhenShown(Of FrmSalesInvoice)(Sub(f)
+                                                  Scan(f, "111")
+                                                  ' A window manager gives the focus back to the modal invoice window.
+                                                  WhenShown(Of DialogLoadingReport)(Sub(l)
+                                                                                        loading = l
+                                                                                        Activate(f)
+                                                                                    End Sub)
+                                                  WhenShown(Of FrmReport)(Sub(r)
+                                                                              Activate(r)
+                                                                              Dim report As Object = r.ReportViewer.ReportSource
+                                                                              tax = report.ReportDefinition.ReportObjects("txtTaxTotal").Text
+                                                                              r.Close()
+                                                                          End Sub)
+                                                  ClickTool(f, "ToolPrint_Click")
+                                                  f.Close()
+                                              End Sub)
+                ClickTool(Main, "MenuSalesInv_Click")
+                Assert.Equal(ConvertToCurrency(5), tax)
+                Assert.True(loading.IsDisposed)
             End Sub)
     End Sub
 
@@ -219,9 +294,14 @@ Public Class SalesTests
                 StockItem("Widget", "111", 10, 50)
                 SavedInvoice("John", "111")
                 SavedInvoice("Mary", "111")
+                SavedInvoice("Ann", "111")
                 ExecuteSQL("UPDATE sales SET InvDateFilter = 20200105 WHERE FirstName = 'Mary'")
+                ' The last day of the month before (or, on the 31st, the 1st): within the last 30 days.
+                ExecuteSQL("UPDATE sales SET InvDateFilter = " & GetDateValue(Today.AddDays(-Math.Min(Today.Day, 30))) & " WHERE FirstName = 'Ann'")
                 ClickTool(Main, "btnSales_Today_Click")
                 Assert.Equal(1, Main.GridSalesInvoices.Rows.Count)
+                ClickTool(Main, "btnSales_LastMonth_Click")
+                Assert.Equal({"3", "1"}, Listed(Main.GridSalesInvoices))
                 WhenShown(Of DialogCustomDate)(Sub(c)
                                                    c.InputDateFrom.Value = #1/1/2020#
                                                    c.InputDateTo.Value = #1/10/2020#
@@ -231,7 +311,7 @@ Public Class SalesTests
                 Assert.Equal(1, Main.GridSalesInvoices.Rows.Count)
                 Assert.Equal("2", Main.GridSalesInvoices.Rows(0).Cells(0).Value.ToString)
                 ClickTool(Main, "btnSales_All_Click")
-                Assert.Equal(2, Main.GridSalesInvoices.Rows.Count)
+                Assert.Equal(3, Main.GridSalesInvoices.Rows.Count)
             End Sub)
     End Sub
 
@@ -371,6 +451,32 @@ Public Class SalesTests
                 Assert.Equal(2, CInt(ReportInvID))
                 Assert.Equal("Gadget", Scalar("SELECT ItemName FROM report_sales_items"))
                 d.Dispose()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MostSoldItemsChartCountsTheChosenWarehouseWithinTheDates()
+        Run(Sub()
+                FreshDatabase()
+                ExecuteSQL("INSERT INTO warehouses(WarehouseName) VALUES ('North')")
+                StockItem("Widget", "111", 10, 50)
+                StockItem("Gadget", "222", 20, 50)
+                SavedInvoice("John", "111", "111")
+                SavedInvoice("Mary", "222", "222", "222")
+                ExecuteSQL("UPDATE sales SET WarehouseID = '1' WHERE FirstName = 'John'")
+                ' The Reports window's chart button lets only the premium edition on to this dialog.
+                QualeTix.My.MyProject.Forms.FrmNewReport.Show()
+                WhenShown(Of DialogChartMostLowestSoldItems)(Sub(d)
+                                                                 d.ComboWarehouse.SelectedIndex = 1
+                                                                 d.optDateRange.Checked = True
+                                                                 d.InputDateFrom.Value = Today
+                                                                 d.InputDateTo.Value = Today
+                                                                 WhenShown(Of FrmReport)(Sub(r) r.Close())
+                                                                 d.btnGenerate.PerformClick()
+                                                             End Sub)
+                QualeTix.My.MyProject.Forms.DialogChartMostLowestSoldItems.NewReport(DialogChartMostLowestSoldItems.ReportTypeEnum.MostSoldItems)
+                Assert.Equal("1", Scalar("SELECT COUNT(*) FROM charts"))
+                Assert.Equal("Widget", Scalar("SELECT Name FROM charts WHERE ChartValue = 2"))
             End Sub)
     End Sub
 
