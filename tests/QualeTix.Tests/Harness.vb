@@ -102,6 +102,8 @@ Public Module Harness
         loadSettings()
         ' Not the program's first run: the first-run style dialog (its own job) does not open.
         IsFirstRun = False
+        ' A fresh database has no users: the session is the automatic administrator's (user 0), as the start makes it.
+        LoginUserID = 0
         dbType = DatabaseProvider.MS_ACCESS
         dbPath = Path.Combine(folder, "db.mdb")
         COMPANIES_LIST = Path.Combine(folder, "companies.lst")
