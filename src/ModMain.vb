@@ -960,10 +960,21 @@ TryAgain:
     End Sub
 
     Public Sub BuyNow(Optional ByVal strParameters As String = "")
-        System.Diagnostics.Process.Start("http://www.shop.example/inventory/order.php?app_version=" & 2.2 & "&upgrade_standard=" & IsRegistered & IIf(strParameters.Length > 0, "&" & strParameters, Nothing))
+        OpenAddress("http://www.shop.example/inventory/order.php?app_version=" & 2.2 & "&upgrade_standard=" & IsRegistered & IIf(strParameters.Length > 0, "&" & strParameters, Nothing))
     End Sub
     Public Sub TechnicalSupport()
-        System.Diagnostics.Process.Start("http://www.shop.example/contact.php")
+        OpenAddress("http://www.shop.example/contact.php")
+    End Sub
+    ''' <summary>
+    ''' Opens Address in the browser. Mono's shell execute finds xdg-open but does not start it, so
+    ''' under Mono xdg-open (package xdg-utils) is started with the address itself.
+    ''' </summary>
+    Private Sub OpenAddress(ByVal Address As String)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            System.Diagnostics.Process.Start("xdg-open", """" & Address & """")
+        Else
+            System.Diagnostics.Process.Start(Address)
+        End If
     End Sub
     Public Function HttpPost(ByVal URI As String, ByVal Parameters As String) As String
         Try
@@ -986,8 +997,11 @@ TryAgain:
             If resp Is Nothing Then
                 Return Nothing
             End If
-            Dim sr As System.IO.StreamReader = New System.IO.StreamReader(resp.GetResponseStream())
-            Return sr.ReadToEnd().Trim()
+            ' Closed after reading: an open response keeps its connection, and with two of them
+            ' taken the next request waits until it times out.
+            Using sr As System.IO.StreamReader = New System.IO.StreamReader(resp.GetResponseStream())
+                Return sr.ReadToEnd().Trim()
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try
