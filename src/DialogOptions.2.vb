@@ -26,6 +26,8 @@ Partial Public Class DialogOptions
         ' here, before the else branch runs, keeps their empty controls from being saved over the
         ' stored values.
         If UpdateDBMode Then
+            ' Cleared first: under Mono, Dispose raises FormClosing as a user close, which would end the program.
+            UpdateDBMode = False
             Me.Dispose()
             SplashScreen.UseWaitCursor = True
             SplashScreen.ConnectToDatabase()

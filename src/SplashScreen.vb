@@ -379,6 +379,8 @@ Public NotInheritable Class SplashScreen
             sOptions(1) = "Connect to MS Access database"
         End If
         sOptions(2) = "Exit"
+        ' The splash may not have been activated yet: the choice list and what it opens go above it.
+        Me.TopMost = False
         ShowMsg("Unable to connect to " & dbTypeText & " database.", _
                 "", MessageBoxIcon.Error, MessageBoxButtons.OK, ErrorMessage, True, sOptions, False)
 
@@ -400,7 +402,6 @@ Public NotInheritable Class SplashScreen
                 ConnectToDatabase()
             Case 2
                 Me.Dispose()
-                MainForm.Dispose()
                 Application.Exit()
         End Select
     End Sub
@@ -468,6 +469,10 @@ Public NotInheritable Class SplashScreen
                 ' Settings are saved only after a successful connection. The users check then
                 ' mirrors the end of the startup sequence.
                 SaveDBSettings()
+                ' The main window is built again on the chosen company's data, as Open Company does.
+                IsLoaded = False
+                MainForm.Dispose()
+                MainForm.loadData()
                 SQLQuery("SELECT * FROM users", "users")
                 If RecordCount("users") < 1 Then
                     Me.UseWaitCursor = False
