@@ -215,7 +215,7 @@ Public Class DialogAttachments
                 writer.Close()
                 stream.Close()
 
-                System.Diagnostics.Process.Start(tfile)
+                OpenAddress(tfile)
             End If
         Catch ex As Exception
 

@@ -59,7 +59,7 @@ Public Class DialogContactUs
             ' Any other reply offers to open the online contact form in the default browser.
             Dim resContact As DialogResult = MessageBox.Show("Unable to send your message. Would you like to send your message through online contact form?", "Contact Us", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
             If resContact = DialogResult.OK Then
-                System.Diagnostics.Process.Start("http://www.velrotro.example/contact.php")
+                OpenAddress("http://www.velrotro.example/contact.php")
             End If
 
         Catch ex As Exception
@@ -70,7 +70,7 @@ Public Class DialogContactUs
             Dim result As DialogResult = MessageBox.Show("Error occured. Would you like to send your message through online contact form?", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
 
             If result = DialogResult.OK Then
-                System.Diagnostics.Process.Start("http://www.velrotro.example/contact.php")
+                OpenAddress("http://www.velrotro.example/contact.php")
             End If
 
         End Try

@@ -258,7 +258,7 @@ Public Class FrmNewReport
                 End Try
             Else
 task2:
-                Process.Start("http://www.softwarevendor.example/inventory/cr-runtime.php?product=inventory&version=" & My.Application.Info.Version.ToString)
+                OpenAddress("http://www.softwarevendor.example/inventory/cr-runtime.php?product=inventory&version=" & My.Application.Info.Version.ToString)
             End If
         End If
     End Sub

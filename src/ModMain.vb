@@ -966,12 +966,13 @@ TryAgain:
         OpenAddress("http://www.shop.example/contact.php")
     End Sub
     ''' <summary>
-    ''' Opens Address in the browser. Mono's shell execute finds xdg-open but does not start it, so
-    ''' under Mono xdg-open (package xdg-utils) is started with the address itself.
+    ''' Opens Address (a web address or a file) with its program. Mono's shell execute finds xdg-open
+    ''' but does not start it, so under Mono xdg-open (package xdg-utils) is started with the address
+    ''' itself, a file's path with '/' between its folders.
     ''' </summary>
-    Private Sub OpenAddress(ByVal Address As String)
+    Public Sub OpenAddress(ByVal Address As String)
         If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            System.Diagnostics.Process.Start("xdg-open", """" & Address & """")
+            System.Diagnostics.Process.Start("xdg-open", """" & Address.Replace("\", "/") & """")
         Else
             System.Diagnostics.Process.Start(Address)
         End If

@@ -492,6 +492,6 @@ Public NotInheritable Class SplashScreen
     End Sub
 
     Private Sub LinkWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkWebsite.LinkClicked
-        System.Diagnostics.Process.Start("http://www.velrotro.example")
+        OpenAddress("http://www.velrotro.example")
     End Sub
 End Class

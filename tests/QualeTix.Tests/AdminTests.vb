@@ -6,13 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class AdminTests
 
-    ''' <summary>The program's default form instances, which its code joins through.</summary>
-    Private ReadOnly Property F As QualeTix.My.MyProject.MyForms
-        Get
-            Return QualeTix.My.MyProject.Forms
-        End Get
-    End Property
-
     Private Function Rows(ByVal Sql As String) As String
         SQLQuery5(Sql, "t")
         Dim lines As New List(Of String)

@@ -89,6 +89,22 @@ Public Module Harness
         ready.WaitOne()
     End Sub
 
+    ''' <summary>The program's default form instances, which its code joins through.</summary>
+    Friend ReadOnly Property F As QualeTix.My.MyProject.MyForms
+        Get
+            Return QualeTix.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Pumps the UI thread's messages until Done, or for at most 30 seconds.</summary>
+    Public Sub WaitFor(ByVal Done As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(30)
+        Do While Not Done() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     ''' <summary>
     ''' Loads the settings as the start does, then connects the program to a new copy of Data\db.mdb (Access mode) and points the company lists
     ''' into the same temporary folder. Call on the UI thread.

@@ -4,14 +4,6 @@
 ''' </summary>
 Public Class LicenceTests
 
-    Private Sub WaitFor(ByVal Done As Func(Of Boolean))
-        Dim until As Date = Now.AddSeconds(30)
-        Do While Not Done() AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub ContinuingTheTrialOpensTheMainWindowAsAdministrator()
         Run(Sub()

@@ -8,12 +8,6 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 Public Class ReportsTests
 
-    Private ReadOnly Property F As QualeTix.My.MyProject.MyForms
-        Get
-            Return QualeTix.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>The report last shown (its document with the text objects, title and rows) and the first failure in a window.</summary>
     Private Doc As ReportDocument, Title As String, Shown As DataTable, err As Exception
 

@@ -514,12 +514,22 @@ Public Class SalesTests
                 Dim f As FrmSalesInvoice = Invoice()
                 f.txtFirstName.Text = "John"
                 Scan(f, "111")
+                ' Open hands the attachment to xdg-open: here a script first in PATH that copies what it is given.
+                Dim opened As String = file & ".opened", path As String = Environment.GetEnvironmentVariable("PATH")
+                IO.File.WriteAllText(IO.Path.Combine(IO.Path.GetDirectoryName(file), "xdg-open"), "#!/bin/sh" & vbLf & "cp ""$1"" " & opened & vbLf)
+                Process.Start("chmod", "+x " & IO.Path.Combine(IO.Path.GetDirectoryName(file), "xdg-open")).WaitForExit()
+                Environment.SetEnvironmentVariable("PATH", IO.Path.GetDirectoryName(file) & ":" & path)
                 WhenShown(Of DialogAttachments)(Sub(a)
                                                     ChooseFile(file)
                                                     a.btnAddItem.PerformClick()
+                                                    a.ListAttachments.Items(0).Selected = True
+                                                    a.btnOpen.PerformClick()
                                                     a.btnOK.PerformClick()
                                                 End Sub)
                 ClickTool(f, "ToolAttachments_Click")
+                WaitFor(Function() IO.File.Exists(opened))
+                Environment.SetEnvironmentVariable("PATH", path)
+                Assert.Equal({CByte(1), CByte(2), CByte(3)}, IO.File.ReadAllBytes(opened))
                 Dim num As String = f.txtInvNumber.Text
                 ClickTool(f, "ToolSave_Click")
                 Assert.Equal("note.txt", Scalar("SELECT a.name FROM attachments a, sales s WHERE a.DocType = 1 AND a.DocID = s.id"))

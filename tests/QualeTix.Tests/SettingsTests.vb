@@ -4,21 +4,6 @@
 ''' </summary>
 Public Class SettingsTests
 
-    Private ReadOnly Property F As QualeTix.My.MyProject.MyForms
-        Get
-            Return QualeTix.My.MyProject.Forms
-        End Get
-    End Property
-
-    ''' <summary>Pumps messages until Done, as the program's loop runs on between a user's clicks.</summary>
-    Private Sub WaitFor(ByVal Done As Func(Of Boolean))
-        Dim until As Date = Now.AddSeconds(30)
-        Do While Not Done() AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub FirstRunStyleDialogOpensOnceTheSplashIsGoneAndTheChoiceIsSavedAndApplied()
         Run(Sub()

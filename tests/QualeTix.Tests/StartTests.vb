@@ -7,20 +7,6 @@ Imports System.IO
 ''' </summary>
 Public Class StartTests
 
-    Private ReadOnly Property F As QualeTix.My.MyProject.MyForms
-        Get
-            Return QualeTix.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Sub WaitFor(ByVal Done As Func(Of Boolean))
-        Dim until As Date = Now.AddSeconds(30)
-        Do While Not Done() AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     ''' <summary>A new empty company as New Company makes it: a copy of db_null in Data beside the program, listed.</summary>
     Private Function NewCompany(ByVal Folder As String) As String
         Dim name As String = "Co" & Guid.NewGuid().ToString("N").Substring(0, 8)
