@@ -62,6 +62,9 @@ Public Module Harness
         Directory.CreateDirectory(Temp)
         File.WriteAllText(Path.Combine(Temp, "asound.conf"), "pcm.!default { type null }" & vbLf)
         Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Path.Combine(Temp, "asound.conf"))
+        ' Mono's file dialog opens in the folder it was last used in (kept in the home folder) and waits
+        ' forever when that folder is gone: the tests' file dialogs open in the run's own folder.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")?.GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Temp})
         ' SQL Server mode keeps its databases under the local application data folder: here, the run's own.
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Temp, "data"))
         ' As the README's start does, the program's web requests go to the web services stand-in.
