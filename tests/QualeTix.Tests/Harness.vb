@@ -155,6 +155,13 @@ Public Module Harness
         poll.Start()
     End Sub
 
+    ''' <summary>An item with Qty in stock at the default warehouse and location (id 0, "N/A"), bought at half its price.</summary>
+    Public Sub StockItem(ByVal Name As String, ByVal Barcode As String, ByVal Price As Double, ByVal Qty As Integer, Optional ByVal TaxID As Integer = 0)
+        ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,ExpireDate,IsActive,ExpireDateValue) VALUES ('" &
+                   Name & "','','" & Barcode & "','" & Price & "','" & Price / 2 & "','" & TaxID & "','0','0','0',0,0,0,'','1',0)")
+        ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (" & Scalar("SELECT id FROM items WHERE ItemName = '" & Name & "'") & ",0,0," & Qty & "," & Qty & ")")
+    End Sub
+
     ''' <summary>Answers the next ShowMsg box with its OK button, or closes it with Result; its text goes to LastMsg.</summary>
     Public LastMsg As String
     Public Sub AnswerMsg(Optional ByVal Result As DialogResult = DialogResult.OK)

@@ -11,12 +11,6 @@ Public Class ReportsTests
     ''' <summary>The report last shown (its document with the text objects, title and rows) and the first failure in a window.</summary>
     Private Doc As ReportDocument, Title As String, Shown As DataTable, err As Exception
 
-    Private Sub StockItem(ByVal Name As String, ByVal Barcode As String, ByVal Price As Double)
-        ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,ExpireDate,IsActive,ExpireDateValue) VALUES ('" &
-                   Name & "','','" & Barcode & "','" & Price & "','" & Price / 2 & "','0','0','0','0',0,0,0,'','1',0)")
-        ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (" & Scalar("SELECT id FROM items WHERE ItemName = '" & Name & "'") & ",0,0,50,50)")
-    End Sub
-
     ''' <summary>Saves an invoice through the invoice window, one unit per barcode scanned.</summary>
     Private Sub Sale(ByVal Day As Date, ByVal First As String, ByVal Last As String, ByVal CustomerID As Integer, ByVal ParamArray Barcodes() As String)
         Dim inv As FrmSalesInvoice = F.FrmSalesInvoice
@@ -38,9 +32,9 @@ Public Class ReportsTests
     ''' invoice 2, 5 March: Mary, a Gadget (20); invoice 3, 4 April: Mary, a Widget (10).
     ''' </summary>
     Private Sub Sales()
-        StockItem("Widget", "111", 10)
-        StockItem("Gadget", "222", 20)
-        StockItem("Gizmo", "333", 5)
+        StockItem("Widget", "111", 10, 50)
+        StockItem("Gadget", "222", 20, 50)
+        StockItem("Gizmo", "333", 5, 50)
         ExecuteSQL("INSERT INTO customers(CustomerName,FirstName,LastName,Discount) VALUES ('Mary Jones','Mary','Jones','0')")
         Sale(#3/3/2024#, "John", "Smith", 0, "111", "111", "222")
         Sale(#3/5/2024#, "Mary", "Jones", 1, "222")
@@ -200,8 +194,8 @@ Public Class ReportsTests
     Public Sub VendorItemListsEachItemsVendorStockAndCost()
         Run(Sub()
                 FreshDatabase()
-                StockItem("Widget", "111", 10)
-                StockItem("Gadget", "222", 20)
+                StockItem("Widget", "111", 10, 50)
+                StockItem("Gadget", "222", 20, 50)
                 ExecuteSQL("INSERT INTO vendors(BusinessName) VALUES ('Acme')")
                 ExecuteSQL("UPDATE items SET VendorID = '1' WHERE ItemName = 'Widget'")
                 ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (1,1,0,4,4)")
@@ -241,9 +235,9 @@ Public Class ReportsTests
     Public Sub ItemsExpirationListsTheItemsExpiringByADate()
         Run(Sub()
                 FreshDatabase()
-                StockItem("Milk", "1", 1)
-                StockItem("Cheese", "2", 1)
-                StockItem("Salt", "3", 1)
+                StockItem("Milk", "1", 1, 50)
+                StockItem("Cheese", "2", 1, 50)
+                StockItem("Salt", "3", 1, 50)
                 ExecuteSQL("UPDATE items SET ExpireDate = '1/10/2024', ExpireDateValue = 20240110 WHERE ItemName = 'Milk'")
                 ExecuteSQL("UPDATE items SET ExpireDate = '6/1/2030', ExpireDateValue = 20300601 WHERE ItemName = 'Cheese'")
                 Tile(Of DialogRepItemsExpiration)("RepItemsExpiration_Click", Sub(d)

@@ -11,13 +11,6 @@ Public Class SalesTests
         End Get
     End Property
 
-    ''' <summary>An item in stock at the default warehouse and location (id 0, "N/A").</summary>
-    Private Sub StockItem(ByVal Name As String, ByVal Barcode As String, ByVal Price As Double, ByVal Qty As Integer, Optional ByVal TaxID As Integer = 0)
-        ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,PurchasePrice,TaxID,CategoryID,SubCategoryID,VendorID,MinStockLevel,WarrantyReturns,IsService,IsActive) VALUES ('" &
-                   Name & "','','" & Barcode & "','" & Price & "','" & Price / 2 & "','" & TaxID & "','0','0','0',0,0,0,'1')")
-        ExecuteSQL("INSERT INTO items_qty(ItemID,WarehouseID,LocationID,OpenQty,Qty) VALUES (" & Scalar("SELECT id FROM items WHERE ItemName = '" & Name & "'") & ",0,0," & Qty & "," & Qty & ")")
-    End Sub
-
     Private Function Stock(ByVal Name As String) As Integer
         Return CInt(Scalar("SELECT q.Qty FROM items_qty q, items i WHERE q.ItemID = i.id AND i.ItemName = '" & Name & "'"))
     End Function
