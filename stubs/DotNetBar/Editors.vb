@@ -68,6 +68,12 @@ Namespace DevComponents.Editors
             LayoutParts()
         End Sub
 
+        ' Parts shown while the window was still hidden count as hidden until then: they take their room once it shows.
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            LayoutParts()
+        End Sub
+
         Protected Overrides Sub OnFontChanged(e As EventArgs)
             MyBase.OnFontChanged(e)
             If Box Is Nothing Then Return
@@ -497,6 +503,17 @@ Namespace DevComponents.Editors
             End Sub
         End Class
 
+        ' The drop-down that holds the calendar. Mono sends the keyboard to a shown drop-down until a click
+        ' outside it or an item click lets it go; closed by a picked date it lets the keyboard go as well.
+        Friend Class CalendarDropDown
+            Inherits ToolStripDropDown
+
+            Protected Overrides Sub OnClosed(e As ToolStripDropDownClosedEventArgs)
+                MyBase.OnClosed(e)
+                OnItemClicked(New ToolStripItemClickedEventArgs(Nothing))
+            End Sub
+        End Class
+
         ' Holds and edits a date: typed in, or picked from a drop-down calendar. Empty while no date is set.
         Public Class DateTimeInput
             Inherits InputBoxBase
@@ -654,7 +671,7 @@ Namespace DevComponents.Editors
                 Dim grid As New CalendarGrid(_calendar, If(_empty, Date.Today, _value), _empty, AllowEmptyState)
                 grid.Picked = AddressOf PickDate
                 Dim host As New ToolStripControlHost(grid) With {.AutoSize = False, .Size = grid.Size, .Margin = Padding.Empty, .Padding = Padding.Empty}
-                _popup = New ToolStripDropDown() With {.Padding = Padding.Empty}
+                _popup = New CalendarDropDown() With {.Padding = Padding.Empty}
                 _popup.Items.Add(host)
                 host.Font = Font
                 grid.Font = Font

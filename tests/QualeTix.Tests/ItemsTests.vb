@@ -92,6 +92,40 @@ Public Class ItemsTests
     End Sub
 
     <Fact>
+    Public Sub ExpireDatePickedFromTheCalendarIsSavedAndTheNextKeyGoesOn()
+        Run(Sub()
+                FreshDatabase()
+                Dim picked As New Date(Today.Year, Today.Month, 1)
+                Dim keyTaken As Boolean
+                WhenShown(Of DialogNewItem)(Sub(d)
+                                                d.txtItemName.Text = "Milk"
+                                                d.InputExpireDate.Controls.OfType(Of CheckBox)().Single().Checked = True
+                                                d.InputExpireDate.Controls.OfType(Of Button)().Single().PerformClick()
+                                                ' A day clicked in the calendar that has opened (the grid hands it to Picked).
+                                                Dim popup As ToolStripDropDown = d.InputExpireDate.GetType().GetField("_popup", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d.InputExpireDate)
+                                                Dim grid As Control = DirectCast(popup.Items(0), ToolStripControlHost).Control
+                                                DirectCast(grid.GetType().GetField("Picked", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(grid), Action(Of Date))(picked)
+                                                ' The next key goes in as the dialog's message loop hands it over (SendKeys needs a
+                                                ' window manager); then the item is saved.
+                                                Dim box As TextBox = d.InputExpireDate.Controls.OfType(Of TextBox)().Single()
+                                                Dim post As MethodInfo = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(BindingFlags.NonPublic Or BindingFlags.Static).Single(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
+                                                post.Invoke(Nothing, {box.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, &H100), New IntPtr(Keys.Tab), IntPtr.Zero})
+                                                Dim save As New Windows.Forms.Timer With {.Interval = 500}
+                                                AddHandler save.Tick, Sub()
+                                                                          save.Dispose()
+                                                                          keyTaken = Not box.Focused
+                                                                          AnswerMsg(DialogResult.Cancel)
+                                                                          ClickTool(d, "ToolSave_Click")
+                                                                      End Sub
+                                                save.Start()
+                                            End Sub)
+                ClickTool(F.MainForm, "btnNewItem_Click")
+                Assert.True(keyTaken)
+                Assert.Equal(GetDateValue(picked).ToString(), Scalar("SELECT ExpireDateValue FROM items WHERE ItemName = 'Milk'"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StockIsReceivedReducedAndTransferredPerLocation()
         Run(Sub()
                 FreshDatabase()

@@ -96,6 +96,17 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub ShippedDateOfTheInvoiceTakesAClickOnItsCheckBoxAndCalendarArrow()
+        Run(Sub()
+                FreshDatabase()
+                Dim d As Control = Invoice().InputShippedDate
+                For Each part As Control In {d.Controls.OfType(Of CheckBox)().Single(), d.Controls.OfType(Of Button)().Single()}
+                    Assert.Same(part, d.GetChildAtPoint(New Point(part.Left + part.Width \ 2, part.Top + part.Height \ 2)))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub InvoiceRefusesMoreThanInStock()
         Run(Sub()
                 FreshDatabase()
