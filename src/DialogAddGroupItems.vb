@@ -4,6 +4,9 @@
 ''' </summary>
 Public Class DialogAddGroupItems
 
+    ' True while btnAdd_Click is adding a group's items to the invoice.
+    Private Adding As Boolean = False
+
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Disposes the form directly rather than waiting for the designer-set Cancel dialog result
         ' to close it.
@@ -59,42 +62,48 @@ Public Class DialogAddGroupItems
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
-        Dim Finished As Boolean = False
-        ' The group is found by its display name, with single quotes doubled so a name such as
-        ' O'Neil stays inside the SQL literal as O''Neil.
-        ModDatabase.SQLQuery5("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(ListGroups.SelectedItems(0).SubItems(0).Text, "'", "''") & "'", "itemgroups")
+        If Adding Then Return
+        Adding = True
+        Try
+            Dim Finished As Boolean = False
+            ' The group is found by its display name, with single quotes doubled so a name such as
+            ' O'Neil stays inside the SQL literal as O''Neil.
+            ModDatabase.SQLQuery5("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(ListGroups.SelectedItems(0).SubItems(0).Text, "'", "''") & "'", "itemgroups")
 
-        Dim Count As Single = ModDatabase.RecordCount5("itemgroups")
-        If Count > 0 Then
-            Dim GID As Single = CSng(ModDatabase.RecordData5("id", "itemgroups"))
+            Dim Count As Single = ModDatabase.RecordCount5("itemgroups")
+            If Count > 0 Then
+                Dim GID As Single = CSng(ModDatabase.RecordData5("id", "itemgroups"))
 
-            ' The group's id selects its member rows from itemgroups_items.
-            ModDatabase.SQLQuery2("SELECT * FROM itemgroups_items WHERE GroupID = '" & CStr(GID) & "'", "itemgroups_items")
-            Dim Count2 As Single = ModDatabase.RecordCount2("itemgroups_items")
-            If Count2 > 0 Then
+                ' The group's id selects its member rows from itemgroups_items.
+                ModDatabase.SQLQuery2("SELECT * FROM itemgroups_items WHERE GroupID = '" & CStr(GID) & "'", "itemgroups_items")
+                Dim Count2 As Single = ModDatabase.RecordCount2("itemgroups_items")
+                If Count2 > 0 Then
 
-                Dim ItemID As Single
-                Dim Price, Qty As String
+                    Dim ItemID As Single
+                    Dim Price, Qty As String
 
-                For i As Integer = 0 To CType(Count2 - 1, Integer)
-                    ItemID = CSng(ModDatabase.DS2.Tables("itemgroups_items").Rows(i).Item("ItemID"))
-                    Qty = CStr(ModDatabase.DS2.Tables("itemgroups_items").Rows(i).Item("Qty"))
-                    Price = CStr(ModDatabase.DS2.Tables("itemgroups_items").Rows(i).Item("Price"))
+                    For i As Integer = 0 To CType(Count2 - 1, Integer)
+                        ItemID = CSng(ModDatabase.DS2.Tables("itemgroups_items").Rows(i).Item("ItemID"))
+                        Qty = CStr(ModDatabase.DS2.Tables("itemgroups_items").Rows(i).Item("Qty"))
+                        Price = CStr(ModDatabase.DS2.Tables("itemgroups_items").Rows(i).Item("Price"))
 
-                    ' Finished turns True once any single item is accepted by the invoice.
-                    If My.Forms.FrmSalesInvoice.AddItem(ItemID, CLng(Qty), CDbl(Price)) Then
-                        Finished = True
-                    End If
+                        ' Finished turns True once any single item is accepted by the invoice.
+                        If My.Forms.FrmSalesInvoice.AddItem(ItemID, CLng(Qty), CDbl(Price)) Then
+                            Finished = True
+                        End If
 
-                    Application.DoEvents()
-                Next
+                        Application.DoEvents()
+                    Next
+                End If
             End If
-        End If
 
-        ' The dialog stays open when the group has no items or the invoice accepted none of them.
-        If Finished Then
-            Dispose()
-        End If
+            ' The dialog stays open when the group has no items or the invoice accepted none of them.
+            If Finished Then
+                Dispose()
+            End If
+        Finally
+            Adding = False
+        End Try
 
     End Sub
 
