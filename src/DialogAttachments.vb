@@ -94,6 +94,7 @@ Public Class DialogAttachments
         op.Title = "Add attachment"
         op.Filter = "All files (*.*)|*.*"
         op.Multiselect = True
+        Dim countBefore As Integer = ListAttachments.Items.Count
         op.ShowDialog()
         If op.FileNames.Length > 0 Then
             Dim attach As Attachment = New Attachment
@@ -118,12 +119,13 @@ Public Class DialogAttachments
                 Application.DoEvents()
             Next
         End If
-        ' The changed flag is set after every run of the file dialog. This includes a cancelled
-        ' dialog and a run where every file was too large.
-        If CDocType = DocTypeEnum.InvoiceDoc Then
-            FrmSalesInvoice.isAttachmentsChanged = True
-        Else
-            DialogNewItem.isAttachmentsChanged = True
+        ' The changed flag is set only when at least one file was added to the list.
+        If ListAttachments.Items.Count > countBefore Then
+            If CDocType = DocTypeEnum.InvoiceDoc Then
+                FrmSalesInvoice.isAttachmentsChanged = True
+            Else
+                DialogNewItem.isAttachmentsChanged = True
+            End If
         End If
     End Sub
 
@@ -192,8 +194,8 @@ Public Class DialogAttachments
     End Function
     ''' <summary>
     ''' Writes the selected attachment into the Data\tmp folder under the startup path. It then lets
-    ''' the shell open the file with its associated program. Any exception is caught and ignored, so
-    ''' a failure shows nothing to the user.
+    ''' the shell open the file with its associated program. Any exception is caught and shown to
+    ''' the user as a message.
     ''' </summary>
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         Try
@@ -210,15 +212,18 @@ Public Class DialogAttachments
 
                 Dim writer As System.IO.BinaryWriter
                 Dim stream As System.IO.FileStream = New System.IO.FileStream(tfile, System.IO.FileMode.Create, System.IO.FileAccess.Write)
-                writer = New System.IO.BinaryWriter(stream)
-                writer.Write(SelectedAttachment.Contents)
-                writer.Close()
-                stream.Close()
+                Try
+                    writer = New System.IO.BinaryWriter(stream)
+                    writer.Write(SelectedAttachment.Contents)
+                    writer.Close()
+                Finally
+                    stream.Close()
+                End Try
 
                 OpenAddress(tfile)
             End If
         Catch ex As Exception
-
+            ShowMsg("The attachment could not be opened: " & ex.Message, "", MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
         End Try
     End Sub
 
