@@ -114,6 +114,8 @@ Public Class DialogChartInvoicesAndActiveCustomers
         Dim customerID, customerName, Condition As String
         Dim invoicesCount As Single
         Dim populated As Boolean
+        Dim counts As New List(Of Single)
+        Dim names As New List(Of String)
 
         ' Get Available Customers
         SQLQuery("SELECT * FROM customers", "customers")
@@ -155,28 +157,35 @@ Public Class DialogChartInvoicesAndActiveCustomers
             ' DS.Tables("customers").
             invoicesCount = RecordCount2("sales")
 
-            ' If customer has invoices, insert into chart table
+            ' If customer has invoices, keep it for the chart table
             If invoicesCount > 0 Then
-                ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(customerName, "'", "''") & "'," & invoicesCount & ")")
+                counts.Add(invoicesCount)
+                names.Add(customerName)
                 ' Records that at least one row was written, which decides below whether any
                 ' report is shown.
                 If populated = False Then
                     populated = True
                 End If
-                ' The counter is tested after the row has been inserted and before the counter is
-                ' incremented.
-                If chartArraySize >= chartMaxCustomers Then
-                    ' Chart table reached its maximum length
-                    Application.DoEvents()
-                    Exit For
-                End If
-                chartArraySize = chartArraySize + 1
             End If
 
             ' Lets the UI process pending messages between database round trips, so the dialog
             ' stays responsive during the loop.
             Application.DoEvents()
 
+        Next
+
+        ' Insert the customers with the most invoices first, up to the chart maximum
+        Dim countArray() As Single = counts.ToArray()
+        Dim nameArray() As String = names.ToArray()
+        Array.Sort(countArray, nameArray)
+        For i = countArray.Length - 1 To 0 Step -1
+            If chartArraySize >= chartMaxCustomers Then
+                ' Chart table reached its maximum length
+                Exit For
+            End If
+            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(nameArray(i), "'", "''") & "'," & countArray(i).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
+            chartArraySize = chartArraySize + 1
+            Application.DoEvents()
         Next
 
         If populated = False Then
@@ -264,12 +273,12 @@ Public Class DialogChartInvoicesAndActiveCustomers
             ' as text.
             GrandTotal = DS.Tables("sales").Rows(i).Item("GrandTotal")
 
-            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(chartLabel, "'", "''") & "'," & GrandTotal & ")")
             If chartArraySize >= chartMaxInvoices Then
                 ' Chart table reached its maximum length
                 Application.DoEvents()
                 Exit For
             End If
+            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(chartLabel, "'", "''") & "'," & GrandTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
             chartArraySize = chartArraySize + 1
 
             Application.DoEvents()
