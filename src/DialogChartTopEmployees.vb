@@ -7,8 +7,8 @@ Imports DevComponents.DotNetBar
 Public Class DialogChartTopEmployees
 
     ''' <summary>
-    ''' Caps how many rows are written to charts; the loop below stops once this many employees with
-    ''' at least one matching sale have been added.
+    ''' Caps how many rows are written to charts; only this many employees with at least one
+    ''' matching sale and the highest totals are added.
     ''' </summary>
     Const chartMaxEmployees As Short = 10  'Display only top 10 employees
 
@@ -60,6 +60,7 @@ Public Class DialogChartTopEmployees
         Dim GroupMeUserID As Single
         Dim i, n, RecordCounter As Integer
         Dim dateValue As Date
+        Dim ChartRows As New List(Of KeyValuePair(Of String, Double))
 
         If optDateRange.Checked = True Then
 
@@ -139,16 +140,7 @@ Public Class DialogChartTopEmployees
                     Application.DoEvents()
                 Next
 
-                ' Single quotes in names are doubled for the SQL literal; employees without
-                ' matching sales get no row.
-                ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(GroupMeName, "'", "''") & "'," & TotalSales & ")")
-
-                RecordCounter += 1
-
-                If RecordCounter >= chartMaxEmployees Then
-                    Application.DoEvents()
-                    Exit For
-                End If
+                ChartRows.Add(New KeyValuePair(Of String, Double)(GroupMeName, TotalSales))
 
             End If
 
@@ -156,6 +148,22 @@ Public Class DialogChartTopEmployees
             Application.DoEvents()
 
         Next i
+
+        ChartRows.Sort(Function(a, b) b.Value.CompareTo(a.Value))
+        For Each ChartRow As KeyValuePair(Of String, Double) In ChartRows
+
+            ' Single quotes in names are doubled for the SQL literal; employees without
+            ' matching sales get no row.
+            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(ChartRow.Key, "'", "''") & "'," & ChartRow.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
+
+            RecordCounter += 1
+
+            If RecordCounter >= chartMaxEmployees Then
+                Application.DoEvents()
+                Exit For
+            End If
+
+        Next
 
         'Query database
         SQLQuery("SELECT * FROM charts", "charts")
