@@ -38,7 +38,7 @@ Public Class DialogContactUs
         Me.Cursor = Cursors.WaitCursor
 
         Try
-            Dim parameters As String = "Action=send&Name=" & txtName.Text.Trim() & "&Email=" & txtEmail.Text.Trim() & "&Message=" & txtMessage.Text.Trim().Trim()
+            Dim parameters As String = "Action=send&Name=" & Uri.EscapeDataString(txtName.Text.Trim()) & "&Email=" & Uri.EscapeDataString(txtEmail.Text.Trim()) & "&Message=" & Uri.EscapeDataString(txtMessage.Text.Trim().Trim())
             Dim result As String = HttpPost("http://www.velrotro.example/inventory/contact.php", parameters)
 
             Me.Cursor = Cursors.Default
@@ -82,7 +82,7 @@ Public Class DialogContactUs
     End Sub
 
     Function ValidateEmail(ByVal strEmail As String) As Boolean
-        Dim pattern As String = "^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"
+        Dim pattern As String = "^[a-zA-Z0-9](?:[\w\.-]*[a-zA-Z0-9])?@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"
         Dim emailAddressMatch As Match = Regex.Match(strEmail, pattern)
         If emailAddressMatch.Success Then
             Return True

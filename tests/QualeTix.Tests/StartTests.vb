@@ -80,6 +80,9 @@ Public Class StartTests
                 Next
                 Assert.Equal({"First " & id, "Second " & id, "Third " & id}, File.ReadAllLines(messages).Where(Function(l) l.EndsWith(id)))
                 Assert.Contains("Name: Ann" & vbLf & "Email: ann@example.com" & vbLf & "First " & id, File.ReadAllText(messages))
+                ' Signs that form data itself uses arrive as they were typed.
+                Send("ann@example.com", "Nuts & bolts = 2+2")
+                Assert.Contains(vbLf & "Nuts & bolts = 2+2 " & id & vbLf, File.ReadAllText(messages))
             End Sub)
     End Sub
 

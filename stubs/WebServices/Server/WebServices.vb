@@ -95,15 +95,11 @@ Module WebServices
         End Select
     End Function
 
-    ''' <summary>
-    ''' The dialog sends the fields unescaped, so Message is everything after "&amp;Message=".
-    ''' </summary>
     Private Function Contact(ByVal strBody As String) As String
-        Dim iMsg As Integer = strBody.IndexOf("&Message=")
-        If Not strBody.StartsWith("Action=send&") Or iMsg < 0 Then Return "error:Unknown request."
-        Dim form As Dictionary(Of String, String) = ParseForm(strBody.Substring(0, iMsg), False)
-        Dim strMessage As String = strBody.Substring(iMsg + "&Message=".Length)
-        Dim strName As String = "", strEmail As String = ""
+        Dim form As Dictionary(Of String, String) = ParseForm(strBody)
+        Dim strAction As String = "", strName As String = "", strEmail As String = "", strMessage As String = ""
+        form.TryGetValue("Action", strAction)
+        If strAction <> "send" Or Not form.TryGetValue("Message", strMessage) Then Return "error:Unknown request."
         form.TryGetValue("Name", strName)
         form.TryGetValue("Email", strEmail)
         If Len(Trim(strName)) < 1 Then Return "error:Please enter your name."
@@ -114,13 +110,13 @@ Module WebServices
         Return "success"
     End Function
 
-    Private Function ParseForm(ByVal strBody As String, Optional ByVal Unescape As Boolean = True) As Dictionary(Of String, String)
+    Private Function ParseForm(ByVal strBody As String) As Dictionary(Of String, String)
         Dim form As New Dictionary(Of String, String)
         For Each strPair As String In strBody.Split("&"c)
             Dim i As Integer = strPair.IndexOf("="c)
             If i > 0 Then
                 Dim strValue As String = strPair.Substring(i + 1)
-                If Unescape Then strValue = Uri.UnescapeDataString(strValue.Replace("+", " "))
+                strValue = Uri.UnescapeDataString(strValue.Replace("+", " "))
                 form(strPair.Substring(0, i)) = strValue
             End If
         Next
