@@ -145,7 +145,7 @@ Public Class DialogFindCustomer
     End Sub
 
     Private Sub btnNewInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewInvoice.Click
-        Dim InvCustomerID As Single
+        Dim InvCustomerID As Long
 
         Try
             InvCustomerID = GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value
@@ -193,7 +193,7 @@ Public Class DialogFindCustomer
 
     Private Sub btnUpdateDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateDetails.Click
         ' Update button
-        Dim InvCustomerID As Single
+        Dim InvCustomerID As Long
 
         Try
             InvCustomerID = GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value
@@ -208,7 +208,7 @@ Public Class DialogFindCustomer
     Private Sub btnDeleteCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteCustomer.Click
         'Delete button
         Dim Ans As DialogResult
-        Dim InvCustomerID As Single
+        Dim InvCustomerID As Long
 
         Try
             InvCustomerID = GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value

@@ -6,7 +6,7 @@ Public Class DialogNewCustomer
     ''' EditCustomerName go unused.
     ''' </summary>
     Dim EditMode As Boolean
-    Dim EditCustomerID As Single
+    Dim EditCustomerID As Long
     Dim EditCustomerName As String
 
     Private Sub DialogNewCustomer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -137,7 +137,7 @@ Public Class DialogNewCustomer
     ''' Opens the dialog for editing. It fills the fields, switches to edit mode and then shows
     ''' itself modally, so callers use this instead of ShowDialog.
     ''' </summary>
-    Public Sub EditRecord(ByVal customerID As Single)
+    Public Sub EditRecord(ByVal customerID As Long)
         Command.Parameters.Clear()
         Command.Parameters.AddWithValue("?", CLng(customerID))
         SQLQuery("SELECT * FROM customers WHERE id = ?", "customers")

@@ -74,7 +74,7 @@ Partial Public Class FrmSalesInvoice
     ''' Public, so code outside the form can read or set it directly; it is 0 until assigned and,
     ''' being a Single, shares the exact-whole-number limit noted for the invoice IDs.
     ''' </summary>
-    Public InvCustomerID As Single = 0
+    Public InvCustomerID As Long = 0
 
     ''' <summary>
     ''' Created with New at declaration, so it is never Nothing unless something reassigns this
