@@ -286,13 +286,16 @@ Public Class DialogFindSalesInvoice
             txtKeyword.BackColor = Color.White
 
         Else
-            ' Only the grid is reset when nothing matches; LblCount and PanelFunctions keep their
-            ' state from the previous search.
+            ' When nothing matches, the grid is reset, LblCount shows zero and PanelFunctions is
+            ' disabled.
             GridResult.Columns.Clear()
 
             GridResult.DataSource = Nothing
 
             UpdateGridHeader()
+
+            PanelFunctions.Enabled = False
+            LblCount.Text = "Found Invoices: 0"
 
         End If
 
