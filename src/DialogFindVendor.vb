@@ -150,7 +150,7 @@ Public Class DialogFindVendor
     End Sub
 
     Private Sub btnUpdateDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateDetails.Click
-        Dim SelectedVendor As Single
+        Dim SelectedVendor As Long
 
         Try
             SelectedVendor = GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value
@@ -163,7 +163,7 @@ Public Class DialogFindVendor
 
     Private Sub btnDeleteVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteVendor.Click
         Dim Result As System.Windows.Forms.DialogResult
-        Dim SelectedVendor As Single
+        Dim SelectedVendor As Long
 
         Try
             SelectedVendor = GridResult.Rows(GridResult.SelectedRows(0).Index).Cells(0).Value

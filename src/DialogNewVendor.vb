@@ -6,7 +6,7 @@ Public Class DialogNewVendor
     ''' unused.
     ''' </summary>
     Dim EditMode As Boolean
-    Dim EditVendorID As Single
+    Dim EditVendorID As Long
     Dim EditBusinessName As String
 
     Private Sub DialogNewVendor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -84,7 +84,7 @@ Public Class DialogNewVendor
     ''' Opens the dialog for editing. It fills the fields, switches to edit mode and then shows
     ''' itself modally, so callers use this instead of ShowDialog.
     ''' </summary>
-    Sub EditRecord(ByVal VendorID As Single)
+    Sub EditRecord(ByVal VendorID As Long)
         SQLQuery("SELECT * FROM vendors WHERE id = " & VendorID, "vendors")
         ' When no row has this id, the dialog is disposed without being shown.
         If RecordCount("vendors") < 1 Then
