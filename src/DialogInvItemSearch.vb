@@ -68,7 +68,12 @@ Public Class DialogInvItemSearch
             WhereQuery = WhereQuery & " OR Barcode = '" & txtBarcode.Text.Trim.Replace("'", "''") & "'"
         End If
 
-        Call SQLQuery3("SELECT id,ItemName,Barcode,SalesPrice,TaxID FROM items WHERE ItemName = '" & txtItemName.Text.Trim.Replace("'", "''") & DescriptionQuery & "'" & WhereQuery, "items")
+        ' The name matches any item name that holds it. A barcode typed with no name is searched
+        ' alone, since an empty name would match every item.
+        Dim NameQuery As String = "ItemName LIKE '%" & txtItemName.Text.Trim.Replace("'", "''") & "%"
+        If Len(txtItemName.Text.Trim) = 0 And Len(txtBarcode.Text.Trim) > 0 Then NameQuery = "ItemName = '"
+
+        Call SQLQuery3("SELECT id,ItemName,Barcode,SalesPrice,TaxID FROM items WHERE " & NameQuery & DescriptionQuery & "'" & WhereQuery, "items")
 
         If RecordCount3("items") > 0 Then
             GridResult.Columns.Clear()

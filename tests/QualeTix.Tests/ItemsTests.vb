@@ -371,6 +371,7 @@ Public Class ItemsTests
         Run(Sub()
                 FreshDatabase()
                 ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,TaxID,IsActive) VALUES ('Nut','steel','111','1',0,1)")
+                ExecuteSQL("INSERT INTO items(ItemName,Description,Barcode,SalesPrice,TaxID,IsActive) VALUES ('Bolt','zinc','222','1',0,1)")
                 Dim d As New DialogInvItemSearch
                 d.Show()
                 ' Typed into each box in turn (the description narrows the name), Enter finds Nut. The
@@ -385,6 +386,13 @@ Public Class ItemsTests
                     box.PreProcessControlMessage(Message.Create(box.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
                     Assert.Equal(1, d.GridResult.Rows.Count)
                 Next
+                ' Part of a name finds the item.
+                AnswerMsg()
+                d.txtItemName.Text = "ut"
+                d.txtBarcode.Text = ""
+                d.btnSearch.PerformClick()
+                Assert.Equal(1, d.GridResult.Rows.Count)
+                Assert.Equal("Nut", d.GridResult.Rows(0).Cells(1).Value.ToString)
                 d.Dispose()
             End Sub)
     End Sub
