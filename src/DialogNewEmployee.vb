@@ -24,7 +24,7 @@ Public Class DialogNewEmployee
 
     ''' <summary>
     ''' Raw bytes of the last chosen image file, bound as the PersonalPicture parameter; the
-    ''' displayed image is loaded separately from the same path.
+    ''' displayed image is made from the same bytes.
     ''' </summary>
     Dim loadedPictureBytes() As Byte
 
@@ -148,15 +148,18 @@ Public Class DialogNewEmployee
 
             ' FileName stays empty when the file dialog is cancelled, so nothing changes.
             If Picture.FileName.Length > 0 Then
-                loadedPictureBytes = LoadFileBytes(Picture.FileName)
+                Dim newBytes() As Byte = LoadFileBytes(Picture.FileName)
 
-                picEmpPicture.BackgroundImage = Image.FromFile(Picture.FileName)
+                Dim oldImage As Image = picEmpPicture.BackgroundImage
+                picEmpPicture.BackgroundImage = Image.FromStream(New IO.MemoryStream(newBytes))
+                loadedPictureBytes = newBytes
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 lnkDeletePicture.Enabled = True
                 isPictureAttached = True
                 isPictureChanged = True
             End If
         Catch ex As Exception
-
+            ShowMsg(ex.Message, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
         End Try
     End Sub
 
@@ -198,7 +201,7 @@ Public Class DialogNewEmployee
         ' gives "UserID = 5 AND UserID <> 5", which matches no row.
         SQLQuery5("SELECT * FROM employees WHERE UserID = " & selectedEmpUserID & " AND UserID <> " & EditEmpUserID, "employees")
 
-        If Not RecordCount5("employees") <= 0 Then
+        If comboUsers.Text.Length > 0 AndAlso Not RecordCount5("employees") <= 0 Then
             Dim empEmp As String = RecordData5("FirstName", "employees") & Space(1) & RecordData5("LastName", "employees")
 
             ShowMsg("The selected user account is currently assigned to the employee '" & empEmp & "'.", "Employees", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)

@@ -292,22 +292,27 @@ Public Class ItemsTests
         Run(Sub()
                 FreshDatabase()
                 SetRegVar("accountWarning", 0)
-                For Each n As String In {"Ann|Lee|Springfield", "Bob|Ray|Shelbyville"}
+                ExecuteSQL("INSERT INTO users(Username,IsAdmin,IsActive) VALUES ('ann',0,1)")
+                For Each n As String In {"Ann|Lee|Springfield|1", "Bob|Ray|Shelbyville|0"}
                     Dim v() As String = n.Split("|"c)
-                    ExecuteSQL("INSERT INTO employees(FirstName,LastName,DepartmentID,UserID,City) VALUES ('" & v(0) & "','" & v(1) & "',0,0,'" & v(2) & "')")
+                    ExecuteSQL("INSERT INTO employees(FirstName,LastName,DepartmentID,UserID,City) VALUES ('" & v(0) & "','" & v(1) & "',0," & v(3) & ",'" & v(2) & "')")
                 Next
                 Permission.UpdateEmployees = True
                 Permission.DeleteEmployees = True
                 Dim main As MainForm = QualeTix.My.MyProject.Forms.MainForm
                 main.UpdateEmployees()
                 main.GridEmployees.Rows(0).Selected = True
+                ' Her account is taken away, while Bob has none either.
                 WhenShown(Of DialogNewEmployee)(Sub(e)
                                                     e.txtPhone.Text = "555"
+                                                    e.comboUsers.SelectedIndex = -1
                                                     AnswerMessageBox(DialogResult.OK)
+                                                    AnswerMsg()
                                                     e.btnSave.PerformClick()
+                                                    If Not e.IsDisposed Then e.btnCancel.PerformClick()
                                                 End Sub)
                 ClickTool(main, "btnEditEmployee_Click")
-                Assert.Equal("Ann|555", Scalar("SELECT FirstName || '|' || Phone FROM employees WHERE id = 1"))
+                Assert.Equal("Ann|555|0", Scalar("SELECT FirstName || '|' || Phone || '|' || UserID FROM employees WHERE id = 1"))
 
                 Dim d As DialogFindEmployee = QualeTix.My.MyProject.Forms.DialogFindEmployee
                 d.Show()
