@@ -80,7 +80,7 @@ Public Class DialogNewItem
         Dim ItemID As Single
 
         'get item id
-        SQLQuery("SELECT * FROM items WHERE ItemName = '" & SqlText(txtItemName.Text) & "'", "items")
+        SQLQuery("SELECT * FROM items WHERE ItemName = '" & SqlText(txtItemName.Text.Trim) & "'", "items")
         ItemID = RecordData("id", "items")
 
         'remove old records of item qty
@@ -207,6 +207,12 @@ Public Class DialogNewItem
         'hide all custom fields
         HideCustomFields()
 
+        ' Slot 2 and slot 3 positions as laid out before any field is moved.
+        Dim slot2LblLocation As Point = LblCustomField2.Location
+        Dim slot2TxtLocation As Point = txtCustomField2.Location
+        Dim slot3LblLocation As Point = LblCustomField3.Location
+        Dim slot3TxtLocation As Point = txtCustomField3.Location
+
         If CustomField1Text.Length > 0 And CustomField1Visible = 1 Then
             LblCustomField1.Show()
             txtCustomField1.Show()
@@ -239,8 +245,8 @@ Public Class DialogNewItem
                 LblCustomField3.Location = LblCustomField1.Location
                 txtCustomField3.Location = txtCustomField1.Location
             ElseIf visibleCustomFields = 1 Then
-                LblCustomField3.Location = LblCustomField2.Location
-                txtCustomField3.Location = txtCustomField2.Location
+                LblCustomField3.Location = slot2LblLocation
+                txtCustomField3.Location = slot2TxtLocation
             End If
             visibleCustomFields += 1
         End If
@@ -255,11 +261,11 @@ Public Class DialogNewItem
                 LblCustomField4.Location = LblCustomField1.Location
                 txtCustomField4.Location = txtCustomField1.Location
             ElseIf visibleCustomFields = 1 Then
-                LblCustomField4.Location = LblCustomField2.Location
-                txtCustomField4.Location = txtCustomField2.Location
+                LblCustomField4.Location = slot2LblLocation
+                txtCustomField4.Location = slot2TxtLocation
             ElseIf visibleCustomFields = 2 Then
-                LblCustomField4.Location = LblCustomField3.Location
-                txtCustomField4.Location = txtCustomField3.Location
+                LblCustomField4.Location = slot3LblLocation
+                txtCustomField4.Location = slot3TxtLocation
             End If
 
             visibleCustomFields += 1
@@ -585,9 +591,9 @@ L0:     If btnEditQty.Enabled = True Then btnEditQty.Enabled = False
         End If
 
         'check for item name in database
-        If EditMode = False OrElse (EditMode = True And txtItemName.Text <> EditItemName) Then
+        If EditMode = False OrElse (EditMode = True And txtItemName.Text.Trim <> EditItemName) Then
             'compare name with existed items
-            SQLQuery("SELECT * FROM items WHERE ItemName = '" & SqlText(txtItemName.Text) & "'", "items")
+            SQLQuery("SELECT * FROM items WHERE ItemName = '" & SqlText(txtItemName.Text.Trim) & "'", "items")
             If RecordCount("items") > 0 Then
                 ShowMsg("Item name is already exists.", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)
                 ItemNameError()
@@ -680,7 +686,7 @@ L0:     If btnEditQty.Enabled = True Then btnEditQty.Enabled = False
         End If
 
         Dim ExpireDateValue As Integer
-        If InputExpireDate.IsEmpty = False Then
+        If InputExpireDate.LockUpdateChecked = True AndAlso InputExpireDate.IsEmpty = False Then
             ' Numeric form of the expiry date, taken from its date part only. It is 0 when no date
             ' is set.
             ExpireDateValue = GetDateValue(InputExpireDate.Value.Date)
@@ -875,14 +881,16 @@ L0:     If btnEditQty.Enabled = True Then btnEditQty.Enabled = False
             ' they were.
             If ofd.FileName.Length > 0 Then
                 'load item picture
+                Dim newPicture As Image = Bitmap.FromFile(ofd.FileName)
                 loadedPictureBytes = LoadFileBytes(ofd.FileName)
 
-                picItemPicture.BackgroundImage = Bitmap.FromFile(ofd.FileName)
+                picItemPicture.BackgroundImage = newPicture
                 lnkDeletePicture.Enabled = True
                 isPictureAttached = True
                 isPictureChanged = True
             End If
         Catch ex As Exception
+            ShowMsg(ex.Message, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
         End Try
     End Sub
 
