@@ -205,16 +205,16 @@ Public Class DialogNewItemGroup
             Tax = 0
             TaxID = RecordData("TaxID", "items")
             If TaxID = 0 Then
-                Me.ListItems.Items(SelectedIndex).SubItems(3).Text = "None (0%)"
+                Me.ListItems.Items(SelectedIndex).SubItems(2).Text = "None (0%)"
                 Tax = 0
             Else
                 SQLQuery3("SELECT * FROM taxes WHERE id = " & TaxID, "taxes")
                 If RecordCount3("taxes") < 1 Then
-                    Me.ListItems.Items(SelectedIndex).SubItems(3).Text = "None (0%)"
+                    Me.ListItems.Items(SelectedIndex).SubItems(2).Text = "None (0%)"
                 Else
                     TaxStrForm = RecordData3("TaxName", "taxes")
                     Tax = RecordData3("Percentage", "taxes")
-                    Me.ListItems.Items(SelectedIndex).SubItems(3).Text = TaxStrForm & " (" & Tax & ")"
+                    Me.ListItems.Items(SelectedIndex).SubItems(2).Text = TaxStrForm & " (" & Tax & ")"
                 End If
             End If
             If NewPrice = 0 Then
@@ -308,9 +308,9 @@ Public Class DialogNewItemGroup
         End If
 
         'Check for existing name
-        SQLQuery("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(Me.txtGroupName.Text, "'", "''") & "'", "itemgroups")
-        ' The check uses the untrimmed text, but the INSERT and UPDATE below store the trimmed
-        ' name.
+        SQLQuery("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(Me.txtGroupName.Text.Trim, "'", "''") & "'", "itemgroups")
+        ' The check uses the trimmed text, the same name that the INSERT and UPDATE below
+        ' store.
         If RecordCount("itemgroups") > 0 Then
             ShowMsg("Group name is already exists.", , 64)
             Me.txtGroupName.BackColor = Color.WhiteSmoke
