@@ -24,7 +24,7 @@ Public Class DialogNewVendor
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' A business name is required. The name is checked before any database query runs.
-        If txtBusinessName.TextLength < 1 Then
+        If txtBusinessName.Text.Trim.Length < 1 Then
             ShowMsg("Enter Business Name", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)
             txtBusinessName.Focus()
             Exit Sub
@@ -33,8 +33,8 @@ Public Class DialogNewVendor
         ' The duplicate lookup is skipped only when editing and the name is unchanged. For
         ' example, editing "Acme" and keeping "Acme" skips the query. Renaming it to "Acme Ltd"
         ' runs the query, and any existing row with that name blocks the save.
-        If Not (EditMode AndAlso txtBusinessName.Text = EditBusinessName) Then
-            SQLQuery("SELECT * FROM vendors WHERE BusinessName = '" & SqlText(txtBusinessName.Text) & "'", "vendors")
+        If Not (EditMode AndAlso txtBusinessName.Text.Trim = EditBusinessName) Then
+            SQLQuery("SELECT * FROM vendors WHERE BusinessName = '" & SqlText(txtBusinessName.Text.Trim) & "'", "vendors")
             If RecordCount("vendors") > 0 Then
                 ShowMsg("Business name is already exists.", "Vendors", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)
                 Exit Sub
