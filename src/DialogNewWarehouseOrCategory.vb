@@ -56,6 +56,10 @@ Public Class DialogNewWarehouseOrCategory
                 Exit Sub
             End If
         End If
+        ' Both buttons stay off while the rows are written, since the loops below yield to the
+        ' message queue between inserts.
+        btnSave.Enabled = False
+        btnCancel.Enabled = False
         If IsWarehouseCreator = True Then
             If EditMode = False Then
                 ExecuteSQL("INSERT INTO warehouses(WarehouseName) VALUES ('" + SqlText(txtName.Text) + "')")
@@ -67,7 +71,7 @@ Public Class DialogNewWarehouseOrCategory
             If EditMode = False Then
                 ' The INSERT gives back no id, so the new row is read back by the name just saved,
                 ' and its id column is taken from that result.
-                SQLQuery("SELECT * FROM warehouses WHERE WarehouseName = '" + SqlText(txtName.Text) + "'", "warehouses")
+                SQLQuery("SELECT * FROM warehouses WHERE WarehouseName = '" + SqlText(txtName.Text) + "' ORDER BY id DESC", "warehouses")
                 WarehouseID = CType(RecordData("id", "warehouses"), Single)
             Else
                 WarehouseID = EditID
@@ -97,7 +101,7 @@ Public Class DialogNewWarehouseOrCategory
             Dim CategoryID As Single
             If EditMode = False Then
                 ' As with warehouses, the new category id is found by looking up the saved name.
-                SQLQuery("SELECT * FROM categories WHERE Category = '" + SqlText(txtName.Text) + "'", "categories")
+                SQLQuery("SELECT * FROM categories WHERE Category = '" + SqlText(txtName.Text) + "' ORDER BY id DESC", "categories")
                 CategoryID = CType(RecordData("id", "categories"), Single)
             Else
                 CategoryID = EditID
