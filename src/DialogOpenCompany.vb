@@ -112,24 +112,28 @@ Public Class DialogOpenCompany
             If dbPath.Trim.ToLower <> dbSelected.Trim.ToLower Then
                 dbPath = dbSelected.Trim
             Else
+                MainForm.Enabled = True
                 Me.Dispose()
                 Return
             End If
         Else
             If ListCompany.Text.Trim.ToLower = dbName.ToLower Then
+                MainForm.Enabled = True
                 Me.Dispose()
                 Return
             Else
+                Dim sSelectedDb As String
                 If ListCompany.SelectedIndex = 0 Then
                     ' For server providers, Default maps to the InventoryDefault database.
-                    dbName = "InventoryDefault"
+                    sSelectedDb = "InventoryDefault"
                 Else
-                    dbName = ListCompany.Text.Trim
+                    sSelectedDb = ListCompany.Text.Trim
                 End If
-                If IsDBExisted(dbName) = False Then
+                If IsDBExisted(sSelectedDb) = False Then
                     ShowMsg(strUnableToLoadCompany, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
                     Return
                 End If
+                dbName = sSelectedDb
             End If
         End If
 
@@ -142,6 +146,7 @@ Public Class DialogOpenCompany
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        MainForm.Enabled = True
         Me.Dispose()
     End Sub
 
@@ -185,7 +190,7 @@ Public Class DialogOpenCompany
         End If
 
         If Len(sQueryText) > 0 Then
-            Dim fs As New FileStream(FileLocation, FileMode.OpenOrCreate, FileAccess.Write)
+            Dim fs As New FileStream(FileLocation, FileMode.Create, FileAccess.Write)
             Dim sw As New StreamWriter(fs)
             sw.Write(sQueryText)
             sw.Close()
