@@ -7,6 +7,7 @@ Partial Public Class DialogOptions
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' The connection fields go into the shared db* variables before SaveDBSettings, because
         ' SaveDBSettings takes no arguments and persists whatever those variables hold.
+        Dim runningDBType As Integer = dbType
         dbType = ComboDBType.SelectedIndex
         dbPath = txtDatabasePath.Text
         dbServer = txtServer.Text
@@ -16,9 +17,9 @@ Partial Public Class DialogOptions
         ' A type change does not switch the running session. For example, if the session runs on
         ' MS Access (index 0) and MS SQL Server (index 1) is chosen, CDBType becomes 1 and dbType
         ' goes back to 0. Load then preselects 1 the next time the dialog opens.
-        If dbType <> CurrentDBType Then
+        If dbType <> runningDBType Then
             CDBType = dbType
-            dbType = CurrentDBType
+            dbType = runningDBType
         Else
             If CDBType <> -1 Then dbType = ComboDBType.SelectedIndex
         End If
