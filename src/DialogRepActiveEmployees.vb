@@ -105,6 +105,7 @@ Public Class DialogRepActiveEmployees
         End If
 
         ' The report table is emptied before the loop so it holds only this run's counts.
+        Me.btnGenerate.Enabled = False
         ExecuteSQL("DELETE FROM report_active_employees")
 
         For j2 = 0 To RecordCount("employees") - 1
@@ -151,7 +152,9 @@ NextRecord:
             ' Pumping messages on every pass keeps the window responsive while the per-employee
             ' queries run.
             System.Windows.Forms.Application.DoEvents()
+            If Me.IsDisposed Then Exit Sub
         Next
+        Me.btnGenerate.Enabled = True
 
         ' The report table is re-read so that a run in which nobody had activity ends with the
         ' no-result message instead of an empty report.
