@@ -89,6 +89,8 @@ Public Class DialogRepCustomerSalesOrStatement
         End If
 
         ' The table is cleared only after rows were found, then refilled with one row per invoice.
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_customer_statement")
 
         RSTotal = 0
@@ -171,7 +173,9 @@ Public Class DialogRepCustomerSalesOrStatement
             Exit Sub
         End If
 
-        ' Cleared only when sales were found; an empty result keeps the old report rows.
+        ' Cleared only when sales were found; an empty result keeps the old report rows. The form
+        ' stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_customer_sales")
 
         For RSCount = 0 To RSNumber - 1
@@ -299,9 +303,9 @@ Public Class DialogRepCustomerSalesOrStatement
             For I = 0 To ComboCustomer.Items.Count - 1
                 PObj = New Person
 
-                PObj = ComboCustomer.Items(I)
+                If TypeOf ComboCustomer.Items(I) Is Person Then PObj = ComboCustomer.Items(I)
 
-                If PObj.ID = customerID Then
+                If TypeOf ComboCustomer.Items(I) Is Person AndAlso PObj.ID = customerID Then
                     ComboCustomer.SelectedIndex = I
                     Return True
                 End If
