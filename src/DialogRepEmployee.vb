@@ -141,6 +141,8 @@ Public Class DialogRepEmployee
 
                 ' The table is emptied on every run so the report shows only this query's
                 ' invoices.
+                btnGenerate.Enabled = False
+                btnCancel.Enabled = False
                 ExecuteSQL("DELETE FROM report_invoices_profit")
 
                 ' The shared totals restart at zero and are summed from the raw columns, while the
