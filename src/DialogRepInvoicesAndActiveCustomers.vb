@@ -122,17 +122,16 @@ Public Class DialogRepInvoicesAndActiveCustomers
         VTotalProfit = 0
 
         If ComboShowResult.SelectedIndex > 0 Then
-            ' "Top 10" becomes "10", giving iLimit 10; with index 0 iLimit stays 0, which the loop
-            ' treats as unlimited.
+            ' "Top 10" becomes "10", giving iLimit 10; with index 0 iLimit stays 0, which the report
+            ' query treats as unlimited.
             iLimit = Val(Replace(ComboShowResult.Text, "Top ", Nothing))
         End If
 
         Dim i As Integer
         Dim i2 As Integer
 
-        ' The limit counts customers in the order the customers table returns them; ranking by
-        ' invoice count happens only in the ORDER BY of the report query, so "Top 10" keeps the
-        ' first ten customers who have sales.
+        ' Every customer who has sales gets a row; ranking by invoice count and the limit are both
+        ' applied in the report query, so "Top 10" keeps the ten customers with the most invoices.
         For i = 0 To RecordCount("customers") - 1
             VTotalSales = 0
             VTotalPurchases = 0
@@ -181,14 +180,6 @@ Public Class DialogRepInvoicesAndActiveCustomers
                     bFound = True
                 End If
 
-                ' The check comes after the insert, so exactly iLimit rows are written: with Top 5
-                ' the fifth row is inserted and then the loop stops.
-                If iLimit > 0 Then
-                    If iSerial >= iLimit Then
-                        Exit For
-                    End If
-                End If
-
                 iSerial = iSerial + 1
             End If
 
@@ -209,7 +200,13 @@ Public Class DialogRepInvoicesAndActiveCustomers
         ' it.
         Dispose()
 
-        FrmNewReport.GenerateReport("MostActiveCustomers", "SELECT * FROM report_active_customers Order By NumberOfInvoices DESC", "report_active_customers")
+        Dim sReportQuery As String = "SELECT * FROM report_active_customers Order By NumberOfInvoices DESC"
+
+        If iLimit > 0 Then
+            sReportQuery = "SELECT TOP " & iLimit & " * FROM report_active_customers Order By NumberOfInvoices DESC, Serial"
+        End If
+
+        FrmNewReport.GenerateReport("MostActiveCustomers", sReportQuery, "report_active_customers")
     End Sub
 
     ''' <summary>
