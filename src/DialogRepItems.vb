@@ -233,15 +233,28 @@ Public Class DialogRepItems
                 End If
             End If
 
-            ' SerialCounter is always one past the number of rows written. With "Top 10", the
-            ' tenth insert makes it 11, and 11 - 1 >= 10 ends the loop. Otherwise DoEvents keeps
+            ' SerialCounter is always one past the number of rows written. For the unsold report
+            ' with "Top 10", the tenth insert makes it 11, and 11 - 1 >= 10 ends the loop. The sold
+            ' reports read every item and are trimmed after the loop. Otherwise DoEvents keeps
             ' the window responsive between items.
-            If ShowResult > 0 And (SerialCounter - 1) >= ShowResult Then
+            If cReportType = ReportTypeEnum.UnsoldItems And ShowResult > 0 And (SerialCounter - 1) >= ShowResult Then
                 Exit For
             Else
                 Application.DoEvents()
             End If
         Next CountItems
+
+        'Keep only the Top N rows by Qty for the sold reports
+        If cReportType <> ReportTypeEnum.UnsoldItems And ShowResult > 0 Then
+            If cReportType = ReportTypeEnum.MostSoldItems Then
+                SQLQuery("SELECT * FROM report_items Order By Qty DESC", "report_items")
+            Else
+                SQLQuery("SELECT * FROM report_items Order By Qty", "report_items")
+            End If
+            For CountItems = CInt(ShowResult) To DS.Tables("report_items").Rows.Count - 1
+                ExecuteSQL("DELETE FROM report_items WHERE Serial = " & DS.Tables("report_items").Rows(CountItems)("Serial"))
+            Next CountItems
+        End If
 
         'Check results
         SQLQuery("SELECT * FROM report_items", "report_items")

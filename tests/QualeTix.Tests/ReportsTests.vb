@@ -383,6 +383,13 @@ Public Class ReportsTests
                 Assert.Equal("Mary Jones|2", Cells("Name", "ChartValue"))
                 Generate(Of Form)(Sub(w) GetType(FrmNewReport).GetMethod("GenerateMostActiveWarehouseChart", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, Nothing), Nothing, True)
                 Assert.Equal("Main|2" & vbLf & "Back|0", Cells("Name", "ChartValue"))
+                ' Top 10 of the lowest sold, with twelve more items sold 12 down to 1 on invoice 1: the ten lowest quantities.
+                For q As Integer = 12 To 1 Step -1
+                    StockItem("Part" & q, "9" & q, 1, 50)
+                    ExecuteSQL("INSERT INTO sales_items(InvID,ItemID,Qty) VALUES (1," & Scalar("SELECT id FROM items WHERE ItemName = 'Part" & q & "'") & "," & q & ")")
+                Next
+                Generate(Of DialogRepItems)(Sub(w) F.DialogRepItems.NewReport(DialogRepItems.ReportTypeEnum.LowestSoldItems), Sub(d) d.ComboShowResult.SelectedIndex = 1)
+                Assert.Equal("1|2|2|3|3|4|5|6|7|8", Cells("Qty").Replace(vbLf, "|"))
                 Assert.Equal(LicStatusEnum.TrialVersion, licenseStatus)
             End Sub)
     End Sub
