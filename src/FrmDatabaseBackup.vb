@@ -133,6 +133,7 @@ Public Class FrmDatabaseBackup
                         HideAll()
                         Me.PanelBackup_Password.Visible = True
                         Me.CurrentStep = 1
+                        EnableButtons()
                         ShowMsg("Please make sure that all the other applications are closed and then try again", "Error", vbOKOnly + vbCritical)
                     End If
 
@@ -145,10 +146,12 @@ Public Class FrmDatabaseBackup
     End Sub
 
     Private Function FileCopyWithProgress(ByVal Source As String, ByVal Destination As String, ByVal Progress As Object) As Boolean
+        Dim FSr As FileStream = Nothing
+        Dim FSw As FileStream = Nothing
         Try
             Progress.Value = 0
-            Dim FSr As New FileStream(Source, FileMode.Open)
-            Dim FSw As New FileStream(Destination, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+            FSr = New FileStream(Source, FileMode.Open)
+            FSw = New FileStream(Destination, FileMode.OpenOrCreate, FileAccess.ReadWrite)
             Dim L As Long = FSr.Length
             Dim buffer(L - 1) As Byte
             Progress.Maximum = FSr.Length / 100 + 1000
@@ -175,6 +178,8 @@ Public Class FrmDatabaseBackup
             FSw.Close()
             Return True
         Catch ex As Exception
+            If FSr IsNot Nothing Then FSr.Close()
+            If FSw IsNot Nothing Then FSw.Close()
             Return False
         End Try
     End Function
@@ -294,6 +299,7 @@ Public Class FrmDatabaseBackup
             Exit Sub
         End If
 
+        Dim previousDb As String = Nothing
         Try
             HideAll()
             Me.PanelInProgress.Visible = True
@@ -303,24 +309,37 @@ Public Class FrmDatabaseBackup
             'Release the lock from current database
             CNN.Close()
 
+            'Keep a copy of the current database until the restore has finished
+            Dim savedDb As String = System.IO.Path.GetTempFileName()
+            System.IO.File.Copy(dbPath, savedDb, True)
+            previousDb = savedDb
+
             'Copy Database
             DeleteFile(dbPath)
             success = FileCopyWithProgress(txtRestoreFile.Text, dbPath, Me.ProgressProcessing)
 
             If success Then
                 If Not boolCancelled Then
+                    DeleteFile(previousDb)
+                    previousDb = Nothing
                     'we should dispose before restart the application
                     Me.Dispose()
                     ShowMsg("Database restored successfully. The application will now restart.", , MsgBoxStyle.Information)
                     System.Windows.Forms.Application.Restart()
                 Else
                     cancelOperation()
+                    System.IO.File.Copy(previousDb, dbPath, True)
+                    DeleteFile(previousDb)
+                    ConnectToDB(True)
                     Me.Dispose()
                 End If
             Else
-                Exit Sub
+                Throw New IOException("Unable to copy the backup file.")
             End If
         Catch ex As Exception
+            If previousDb IsNot Nothing Then System.IO.File.Copy(previousDb, dbPath, True)
+            ConnectToDB(True)
+            EnableButtons()
             HideAll()
             Me.PanelRestore_SelectFile.Visible = True
             Me.CurrentStep = 1
@@ -332,7 +351,7 @@ Public Class FrmDatabaseBackup
         Dim LoopCo As Integer
         Dim ImageData() As Byte
         Dim dirPath As String
-        Dim imgid As Single, employeeid As Single, attachmentid As Single
+        Dim imgid As Long, employeeid As Long, attachmentid As Long
         Dim itemcount As Single, employeecount As Single, attachmentcount As Single
         Dim countall As Single
         Me.LblBackupStatus.Text = "Backing up resources..."
@@ -364,11 +383,12 @@ Public Class FrmDatabaseBackup
                     ImageData = DS.Tables("items").Rows(LoopCo).Item("ItemPicture")
                     Dim Filepath As String = dirPath & "item_" & imgid
                     If System.IO.File.Exists(Filepath) Then DeleteFile(Filepath)
-                    Dim fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-                    Dim bw As New System.IO.BinaryWriter(fs)
-                    bw.Write(ImageData)
-                    bw.Close()
-                    fs.Close()
+                    Using fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+                        Dim bw As New System.IO.BinaryWriter(fs)
+                        bw.Write(ImageData)
+                        bw.Close()
+                        fs.Close()
+                    End Using
 
                     'Report
                     Me.ProgressProcessing.Value += 1
@@ -391,11 +411,12 @@ Public Class FrmDatabaseBackup
                     ImageData = DS.Tables("employees").Rows(LoopCo).Item("PersonalPicture")
                     Dim Filepath As String = dirPath & "employee_" & employeeid
                     If System.IO.File.Exists(Filepath) Then DeleteFile(Filepath)
-                    Dim fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-                    Dim bw As New System.IO.BinaryWriter(fs)
-                    bw.Write(ImageData)
-                    bw.Close()
-                    fs.Close()
+                    Using fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+                        Dim bw As New System.IO.BinaryWriter(fs)
+                        bw.Write(ImageData)
+                        bw.Close()
+                        fs.Close()
+                    End Using
 
                     'Report
                     Me.ProgressProcessing.Value += 1
@@ -418,11 +439,12 @@ Public Class FrmDatabaseBackup
                     ImageData = DS.Tables("attachments").Rows(LoopCo).Item("contents")
                     Dim Filepath As String = dirPath & "attachment_" & attachmentid
                     If System.IO.File.Exists(Filepath) Then DeleteFile(Filepath)
-                    Dim fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-                    Dim bw As New System.IO.BinaryWriter(fs)
-                    bw.Write(ImageData)
-                    bw.Close()
-                    fs.Close()
+                    Using fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+                        Dim bw As New System.IO.BinaryWriter(fs)
+                        bw.Write(ImageData)
+                        bw.Close()
+                        fs.Close()
+                    End Using
 
                     'Report
                     Me.ProgressProcessing.Value += 1
@@ -438,7 +460,7 @@ Public Class FrmDatabaseBackup
         Dim File() As String
         Dim ImageData() As Byte
         Dim FileName As String
-        Dim FilePublicId As Single, FileType As String
+        Dim FilePublicId As Long, FileType As String
 
         Dim dirPath As String
         dirPath = getFileDirectory(txtRestoreFile.Text) & "resources\"

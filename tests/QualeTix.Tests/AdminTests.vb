@@ -366,6 +366,23 @@ Public Class AdminTests
 
                 ExecuteSQL("DELETE FROM paymentmethods")
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('GST','5%')")
+                Dim changed As String = Rows("SELECT * FROM taxes"), retry As Boolean
+                ' A backup file gone before the copy: the database in use stays, and so do Next and Back.
+                WhenShown(Of FrmDatabaseBackup)(Sub(r)
+                                                    r.btnNext.PerformClick()
+                                                    r.txtRestoreFile.Text = file
+                                                    r.btnNext.PerformClick()
+                                                    r.txtPassword.Text = "secret"
+                                                    r.txtRestoreFile.Text = file & ".gone"
+                                                    AnswerMsg()
+                                                    r.btnNext.PerformClick()
+                                                    retry = r.btnNext.Enabled And r.btnBack.Enabled
+                                                    r.Dispose()
+                                                End Sub)
+                F.FrmDatabaseBackup.RestoreWizard()
+                Assert.StartsWith("Unable to restore database.", LastMsg)
+                Assert.True(retry)
+                Assert.Equal(changed, Rows("SELECT * FROM taxes"))
                 WhenShown(Of FrmDatabaseBackup)(Sub(r)
                                                     r.btnNext.PerformClick()
                                                     r.txtRestoreFile.Text = file
