@@ -446,21 +446,21 @@ task2:
         End If
 
         ' The left outer join keeps warehouses that have no sales, and their COUNT of
-        ' sales.WarehouseID is 0. Rows come back sorted by warehouse name, descending.
-        SQLStr = "SELECT warehouses.WarehouseName, COUNT(sales.WarehouseID) AS ChartValue FROM warehouses LEFT OUTER JOIN sales ON " & JoinStr & " = warehouses.id GROUP BY warehouses.WarehouseName ORDER BY warehouses.WarehouseName DESC"
+        ' sales.WarehouseID is 0. Rows come back sorted by sales count, descending.
+        SQLStr = "SELECT warehouses.WarehouseName, COUNT(sales.WarehouseID) AS ChartValue FROM warehouses LEFT OUTER JOIN sales ON " & JoinStr & " = warehouses.id GROUP BY warehouses.WarehouseName ORDER BY COUNT(sales.WarehouseID) DESC"
         SQLQuery(SQLStr, "warehouses")
         NumOfRecordsToAdd = 10
         i = 0
-        ' The cap check runs after each insert, with i counting from 0. At j = 10, i is also 10,
-        ' so the loop exits after the eleventh insert. With 5 warehouses, all 5 rows are inserted.
-        ' The cap follows the name order from the query, not the counts.
+        ' The cap check runs after each insert, with i counting from 0. At j = 9, i is also 9,
+        ' so the loop exits after the tenth insert. With 5 warehouses, all 5 rows are inserted.
+        ' The cap follows the count order from the query.
         For j = 0 To CInt(RecordCount("warehouses") - 1)
             WarehouseID = DS.Tables("warehouses").Rows(j).Item("WarehouseName").ToString
             ChartValue = Val(DS.Tables("warehouses").Rows(j).Item("ChartValue").ToString)
             ' ChartValue is written unquoted, as a number. The warehouse name is quoted, with
             ' single quotes doubled.
             ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(WarehouseID, "'", "''") & "'," & ChartValue & ")")
-            If i >= NumOfRecordsToAdd Then
+            If i >= NumOfRecordsToAdd - 1 Then
                 Application.DoEvents()
                 Exit For
             End If
