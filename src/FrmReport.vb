@@ -131,6 +131,7 @@ Public Class FrmReport
                 "", MessageBoxIcon.Information, MessageBoxButtons.OK, _
                         "", False, Nothing, False)
 
+            Me.Dispose()
             Exit Sub
         End If
 
