@@ -86,9 +86,11 @@ Partial Public Class FrmSalesInvoice
 
         End If
 
-        ' With no rows, the button text is left as it was.
+        ' With no rows, the button text shows a count of zero.
         If count > 0 Then
             ToolAttachments.Text = "Attachments (" & count & ")"
+        Else
+            ToolAttachments.Text = "Attachments (0)"
         End If
     End Sub
 
@@ -184,7 +186,9 @@ Partial Public Class FrmSalesInvoice
         loadMe()
         ' loadMe does not refill a warehouse list that is already filled, so the selection is
         ' forced back to the first entry here.
-        ComboWarehouse.SelectedIndex = 0
+        If ComboWarehouse.Items.Count > 0 Then
+            ComboWarehouse.SelectedIndex = 0
+        End If
 
         ActivatedEvent()
 
