@@ -158,12 +158,13 @@ Partial Public Class MainForm
 
         ' When all five recent-activity rights are off, the whole tab control is disabled and each
         ' tab's visibility is left as it was. Otherwise each tab shows or hides on its own. For
-        ' example, with 40 nonzero and 41 to 44 zero, the control stays as it was and only the
+        ' example, with 40 nonzero and 41 to 44 zero, the control is enabled and only the
         ' recent sales tab is visible.
         If Permission.RecentSalesInv = False And Permission.RecentAddedCustomers = False And Permission.RecentAddedVendors = False And Permission.LogEvents = False And Permission.StockLevelWarning = False Then
             TabRecentData.Enabled = False
 
         Else
+            TabRecentData.Enabled = True
             TabRecentSales.Visible = LoginUserPerm(40)
             TabRecentCustomers.Visible = LoginUserPerm(41)
             TabRecentVendors.Visible = LoginUserPerm(42)
