@@ -358,7 +358,7 @@ Partial Public Class MainForm
             fieldName = "SalesPrice"
             ' The price is normalised through FormatNumber and Val. For example, "12.5" becomes
             ' "12.50" and then 12.5, which is stored back as the text "12.5".
-            keyword = Val(FormatNumber(keyword, , , , ))
+            keyword = Val(FormatNumber(keyword, , , , TriState.False))
         End If
 
         ' The id is compared as a number through Val, without quotes; for example, "42x" becomes
