@@ -48,7 +48,7 @@ Partial Public Class MainForm
         ElseIf Permission.Customers Then
             viewCustomers(True)
         ElseIf Permission.Vendors Then
-            viewVendors(False)
+            viewVendors(True)
         ElseIf Permission.Items Then
             viewItems(True)
         ElseIf Permission.Employees Then
