@@ -22,6 +22,10 @@ Public Class ReportStyleEditor
     ''' been hidden or docked, even though this field already says TemplateA.
     ''' </summary>
     Dim _template As Template = Template.TemplateA
+    ''' <summary>
+    ''' Source stream of the current logo image, kept open while the image is in use.
+    ''' </summary>
+    Dim logoStream As MemoryStream
 
     Public Property ReportTemplate() As Template
         Get
@@ -65,7 +69,11 @@ Public Class ReportStyleEditor
         HideAll()
 
         'Clear logo bg img
+        Dim oldLogo As Image = picLogo.BackgroundImage
         picLogo.BackgroundImage = Nothing
+        If oldLogo IsNot Nothing Then oldLogo.Dispose()
+        If logoStream IsNot Nothing Then logoStream.Dispose()
+        logoStream = Nothing
 
         ' The logo is cleared first, so only the TemplateInv branch shows a picture. If loading
         ' fails, the logo stays empty rather than showing a stale image.
@@ -109,6 +117,7 @@ Public Class ReportStyleEditor
                 ' stay open for as long as the image is used.
                 Dim ms As MemoryStream = New MemoryStream(arrImageD)
                 picLogo.BackgroundImage = Image.FromStream(ms)
+                logoStream = ms
             End If
         Catch ex As Exception
 
