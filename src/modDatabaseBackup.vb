@@ -72,7 +72,7 @@ Module ModDatabaseBackup
         'Write backup file
         fs = New FileStream(SaveTo, FileMode.Create, FileAccess.Write)
         w = New BinaryWriter(fs)
-        bytBackup = System.Text.Encoding.ASCII.GetBytes(strBackup)
+        bytBackup = System.Text.Encoding.UTF8.GetBytes(strBackup)
         w.Write(bytBackup)
         fs.Flush()
         fs.Close()
@@ -91,7 +91,10 @@ Module ModDatabaseBackup
         Dim uOL As String
         GetColData = "("
         For i = 0 To UBound(cData)
-            If CDbl(cData(i).Split(";")(0)) = 167 Or CDbl(cData(i).Split(";")(0)) = 35 Then
+            If CDbl(cData(i).Split(";")(0)) = 167 Or CDbl(cData(i).Split(";")(0)) = 35 Or _
+               CDbl(cData(i).Split(";")(0)) = 231 Or CDbl(cData(i).Split(";")(0)) = 175 Or _
+               CDbl(cData(i).Split(";")(0)) = 239 Or CDbl(cData(i).Split(";")(0)) = 99 Or _
+               CDbl(cData(i).Split(";")(0)) = 61 Then
                 uOL = "'"
             Else
                 If DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString <> vbNullString Then
@@ -100,7 +103,11 @@ Module ModDatabaseBackup
                     uOL = "'"
                 End If
             End If
-            GetColData = GetColData & uOL & Replace(DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString, "'", "''") & uOL & ","
+            If IsDBNull(DS.Tables(0).Rows(Row)(cData(i).Split(";")(1))) Then
+                GetColData = GetColData & "NULL,"
+            Else
+                GetColData = GetColData & uOL & Replace(DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString, "'", "''") & uOL & ","
+            End If
             Application.DoEvents()
         Next
         GetColData = Mid$(GetColData, 1, Len(GetColData) - 1)
@@ -118,7 +125,7 @@ Module ModDatabaseBackup
         Dim fs As New FileStream(FileLocation, FileMode.Open, FileAccess.Read)
         Dim r As New BinaryReader(fs)
         Dim bytBackup() As Byte = r.ReadBytes(fs.Length)
-        Dim strBackup As String = System.Text.Encoding.ASCII.GetString(bytBackup)
+        Dim strBackup As String = System.Text.Encoding.UTF8.GetString(bytBackup)
         fs.Flush()
         fs.Close()
         Dim strParts() As String = Split(DecryptBackup(strBackup), ";")
@@ -140,10 +147,12 @@ Module ModDatabaseBackup
         If Len(strParts(2)) > 0 Then
             If BackupPassword <> vbNullString Then
                 If BackupPassword <> strParts(2) Then
+                    FrmDatabaseBackup.EnableButtons()
                     ShowMsg(strMsgBackupInvalidPassword, , MessageBoxIcon.Error, , , , , False)
                     Return False
                 End If
             Else
+                FrmDatabaseBackup.EnableButtons()
                 Return False
             End If
         End If
