@@ -12,6 +12,8 @@ Module ModFieldsConverter
             DA.Fill(ConverterDS, TableName)
             Return True
         Catch ex As Exception
+            ConverterDS = New DataSet
+            ConverterDS.Tables.Add(TableName)
             Return False
         End Try
     End Function
@@ -60,6 +62,7 @@ Module ModFieldsConverter
     Public Function SubCategoryNameToID(ByVal SubCategoryName As String, ByVal CategoryName As String) As String
         If SubCategoryName = "N/A" Then Return 0
         Dim CategoryID As String = CategoryNameToID(CategoryName)
+        If CategoryID = "" Then Return ""
         SQLQuery0("SELECT * FROM subcategories WHERE SubCategory = '" & Replace(SubCategoryName, "'", "''") & "' AND CategoryID = " & CategoryID, "subcategories")
         If RecordCount0("subcategories") > 0 Then
             SubCategoryNameToID = RecordData0("id", "subcategories")
@@ -87,7 +90,8 @@ Module ModFieldsConverter
     End Function
     Public Function LocationNameToID(ByVal LocationName As String, ByVal WarehouseName As String) As String
         If LocationName = "N/A" Then Return 0
-        Dim WarehouseID As Single = WarehouseNameToID(WarehouseName)
+        Dim WarehouseID As String = WarehouseNameToID(WarehouseName)
+        If WarehouseID = "" Then Return ""
         SQLQuery0("SELECT * FROM warehouse_locations WHERE Location = '" & Replace(LocationName, "'", "''") & "' " & "AND WarehouseID = " & WarehouseID, "warehouse_locations")
         If RecordCount0("warehouse_locations") > 0 Then
             LocationNameToID = RecordData0("id", "warehouse_locations")
