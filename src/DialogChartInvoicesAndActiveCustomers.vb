@@ -128,6 +128,9 @@ Public Class DialogChartInvoicesAndActiveCustomers
         End If
 
         ' Empty the report table
+        ' The form stays disabled while rows are written; it is disposed right after, or enabled
+        ' again when nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM charts")
 
         ' Construct the condition string
@@ -189,6 +192,7 @@ Public Class DialogChartInvoicesAndActiveCustomers
         Next
 
         If populated = False Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If
@@ -262,6 +266,8 @@ Public Class DialogChartInvoicesAndActiveCustomers
         End If
 
         ' Empty the report table
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM charts")
 
         ' Loop on the invoices list and get paid invoices

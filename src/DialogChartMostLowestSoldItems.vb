@@ -128,6 +128,8 @@ Public Class DialogChartMostLowestSoldItems
         End If
 
         ' The charts table is emptied so that the report shows only this run's rows.
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM charts")
 
         For rt = 0 To RecordCount("items") - 1

@@ -120,6 +120,9 @@ Public Class DialogChartTopEmployees
         If optDateRange.Checked = True Then WhereDateRange = " AND InvDateFilter >= " & ReportDateFromValue & " AND InvDateFilter <= " & ReportDateToValue
 
         'Delete previous records
+        ' The form stays disabled while rows are written; it is disposed right after, or enabled
+        ' again when nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM charts")
 
         'Add records
@@ -170,6 +173,7 @@ Public Class DialogChartTopEmployees
 
         'Do we have a result?
         If RecordCount("charts") < 1 Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If

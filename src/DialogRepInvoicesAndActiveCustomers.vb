@@ -99,6 +99,9 @@ Public Class DialogRepInvoicesAndActiveCustomers
 
         ' The table is emptied first so that serials restart at 1 and the report, which reads the
         ' whole table, holds only this run.
+        ' The form stays disabled while rows are written; it is disposed right after, or enabled
+        ' again when nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_active_customers")
 
         Dim whereClause As String = ""
@@ -189,6 +192,7 @@ Public Class DialogRepInvoicesAndActiveCustomers
         ' bFound stays False when the customers table has rows but none of them has a sale
         ' matching the filters.
         If bFound = False Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If
@@ -266,6 +270,8 @@ Public Class DialogRepInvoicesAndActiveCustomers
 
         ' The old rows are removed only after a non-empty result, so an empty search leaves the
         ' previous report data in place.
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_invoices")
 
         iSerial = 1

@@ -95,6 +95,8 @@ Public Class DialogRepItemSales
         Next
 
         'Delete Temp Data
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_items_sales")
 
         For Each key In buyers

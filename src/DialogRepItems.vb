@@ -190,6 +190,9 @@ Public Class DialogRepItems
         ReportLocation = ComboLocation.Text
 
         'Delete Temp Data
+        ' The form stays disabled while rows are written; it is disposed right after, or enabled
+        ' again when nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_items")
 
         'Extract required data and build temp database
@@ -261,6 +264,7 @@ Public Class DialogRepItems
         ' When no rows were written, a message is shown and the dialog stays open so the filters
         ' can be changed.
         If RecordCount("report_items") < 1 Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         Else

@@ -40,6 +40,8 @@ Public Class DialogRepItemsExpiration
         End If
 
         'Delete Temp Data
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_items_expiration")
 
         Dim i As Double

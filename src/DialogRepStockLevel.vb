@@ -53,6 +53,9 @@ Public Class DialogRepStockLevel
         End If
 
         'Delete Temp Data
+        ' The form stays disabled while rows are written; it is disposed right after, or enabled
+        ' again when nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_stock_level")
 
         Dim i As Double
@@ -108,6 +111,7 @@ Public Class DialogRepStockLevel
         Next
 
         If rowsCount < 1 Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If

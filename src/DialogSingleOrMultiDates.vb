@@ -131,6 +131,8 @@ Public Class DialogSingleOrMultiDates
         Next
 
         ' The table is emptied on every run so the report shows only this period.
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_items_profit")
 
         Dim itemName, itemBarcode As String
@@ -174,6 +176,8 @@ Public Class DialogSingleOrMultiDates
         End If
 
         ' The table is emptied on every run so the report shows only this period's invoices.
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_invoices_profit")
 
         ReportTotalSales = 0
