@@ -114,6 +114,8 @@ Public Class DialogChartInvoicesAndActiveCustomers
         Dim customerID, customerName, Condition As String
         Dim invoicesCount As Single
         Dim populated As Boolean
+        Dim counts As New List(Of Single)
+        Dim names As New List(Of String)
 
         ' Get Available Customers
         SQLQuery("SELECT * FROM customers", "customers")
@@ -126,6 +128,9 @@ Public Class DialogChartInvoicesAndActiveCustomers
         End If
 
         ' Empty the report table
+        ' The form stays disabled while rows are written; it is disposed right after, or enabled
+        ' again when nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM charts")
 
         ' Construct the condition string
@@ -155,22 +160,15 @@ Public Class DialogChartInvoicesAndActiveCustomers
             ' DS.Tables("customers").
             invoicesCount = RecordCount2("sales")
 
-            ' If customer has invoices, insert into chart table
+            ' If customer has invoices, keep it for the chart table
             If invoicesCount > 0 Then
-                ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(customerName, "'", "''") & "'," & invoicesCount & ")")
+                counts.Add(invoicesCount)
+                names.Add(customerName)
                 ' Records that at least one row was written, which decides below whether any
                 ' report is shown.
                 If populated = False Then
                     populated = True
                 End If
-                ' The counter is tested after the row has been inserted and before the counter is
-                ' incremented.
-                If chartArraySize >= chartMaxCustomers Then
-                    ' Chart table reached its maximum length
-                    Application.DoEvents()
-                    Exit For
-                End If
-                chartArraySize = chartArraySize + 1
             End If
 
             ' Lets the UI process pending messages between database round trips, so the dialog
@@ -179,7 +177,22 @@ Public Class DialogChartInvoicesAndActiveCustomers
 
         Next
 
+        ' Insert the customers with the most invoices first, up to the chart maximum
+        Dim countArray() As Single = counts.ToArray()
+        Dim nameArray() As String = names.ToArray()
+        Array.Sort(countArray, nameArray)
+        For i = countArray.Length - 1 To 0 Step -1
+            If chartArraySize >= chartMaxCustomers Then
+                ' Chart table reached its maximum length
+                Exit For
+            End If
+            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(nameArray(i), "'", "''") & "'," & countArray(i).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
+            chartArraySize = chartArraySize + 1
+            Application.DoEvents()
+        Next
+
         If populated = False Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If
@@ -253,6 +266,8 @@ Public Class DialogChartInvoicesAndActiveCustomers
         End If
 
         ' Empty the report table
+        ' The form stays disabled while rows are written, since it is disposed right after.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM charts")
 
         ' Loop on the invoices list and get paid invoices
@@ -264,12 +279,12 @@ Public Class DialogChartInvoicesAndActiveCustomers
             ' as text.
             GrandTotal = DS.Tables("sales").Rows(i).Item("GrandTotal")
 
-            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(chartLabel, "'", "''") & "'," & GrandTotal & ")")
             If chartArraySize >= chartMaxInvoices Then
                 ' Chart table reached its maximum length
                 Application.DoEvents()
                 Exit For
             End If
+            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(chartLabel, "'", "''") & "'," & GrandTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
             chartArraySize = chartArraySize + 1
 
             Application.DoEvents()
