@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs G (users and permissions), J (preferences, layout), C12 (categories), I (companies, backup
-''' and restore), the log (K3, K4) and log out (A9) through the program's own forms and modules.
+''' Users and permissions, preferences and layout, categories, companies, backup and restore, the
+''' log and log out through the program's own forms and modules.
 ''' </summary>
 Public Class AdminTests
 

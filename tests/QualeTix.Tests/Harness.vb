@@ -119,7 +119,7 @@ Public Module Harness
         File.Copy(Path.Combine(dataDir, "db.mdb"), Path.Combine(folder, "db.mdb"))
         File.Copy(Path.Combine(dataDir, "db_null"), Path.Combine(folder, "db_null"))
         loadSettings()
-        ' Not the program's first run: the first-run style dialog (its own job) does not open.
+        ' Not the program's first run: the first-run style dialog (tested on its own) does not open.
         IsFirstRun = False
         ' A fresh database has no users: the session is the automatic administrator's (user 0), as the start makes it.
         LoginUserID = 0

@@ -1,9 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs C1–C9, C14, E1–E4, F1–F5 and K5 (recent vendors): items (custom fields, picture, quick
-''' search), stock, item groups, the low-stock tab, vendors, employees and departments through the
-''' program's own dialogs, checked in the database.
+''' Items (custom fields, picture, quick search), stock, item groups, the low-stock tab, vendors
+''' (recent ones too), employees and departments through the program's own dialogs, checked in the
+''' database.
 ''' </summary>
 Public Class ItemsTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs A1–A3: the start through the activation wizard's trial, and an activation attempt, which
+''' The start through the activation wizard's trial, and an activation attempt, which
 ''' the vendor's activation service (its stand-in here) refuses.
 ''' </summary>
 Public Class LicenceTests

@@ -1,4 +1,4 @@
-''' <summary>Job A6: log in on the splash screen's login panel with a user made in Security.</summary>
+''' <summary>Log in on the splash screen's login panel with a user made in Security.</summary>
 Public Class LoginTests
 
     Private Sub AddUser(ByVal Name As String, ByVal Password As String, ByVal Active As Integer)

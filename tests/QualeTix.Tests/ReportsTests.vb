@@ -1,7 +1,7 @@
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
-''' Jobs H (reports and charts): each report opened from its tile in the report window, as the main
+''' Reports and charts: each report opened from its tile in the report window, as the main
 ''' window opens it, on invoices saved through the invoice window; checked in the rows and text
 ''' objects of the report shown. Then the licence gates of the ranking reports, charts and report
 ''' styles in the trial copy, and the report dialogs behind those gates.

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs B1–B8, D1–D6 and K5: sales invoices and customers through the program's own forms, checked
+''' Sales invoices and customers through the program's own forms, checked
 ''' in the database; with the rules they rest on (stock posting, invoice totals and taxes).
 ''' </summary>
 Public Class SalesTests

@@ -1,9 +1,9 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs A5 (Buy Now, Purchase a license, Technical Support), A8 (company chosen on the login
-''' panel), A10 (repairing the database connection at start), A11 (About), I1 (Open Company), I4
-''' (Preferences → Database), K1 (Contact Us), K2 (offer check) and K6 (Live Update).
+''' Buy Now, Purchase a license and Technical Support, the company chosen on the login panel,
+''' repairing the database connection at start, About, Open Company, Preferences → Database,
+''' Contact Us, the offer check and Live Update.
 ''' </summary>
 Public Class StartTests
 
