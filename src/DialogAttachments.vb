@@ -102,9 +102,9 @@ Public Class DialogAttachments
             For i = 0 To op.FileNames.Length - 1
                 attach = New Attachment
                 Dim fi As System.IO.FileInfo = New System.IO.FileInfo(op.FileNames(i))
-                ' 10485760 bytes is 10 × 1024 × 1024, or 10 MB. A larger file only raises a
-                ' warning, and the loop goes on to the next file.
-                If fi.Length <= 10485760 Then
+                ' A file over maxAttachmentFileSize (10 MB) only raises a warning, and the loop goes on to
+                ' the next file.
+                If fi.Length <= maxAttachmentFileSize Then
                     attach.Name = getFileName(op.FileNames(i))
                     attach.Contents = LoadFileBytes(op.FileNames(i))
                     If CDocType = DocTypeEnum.InvoiceDoc Then

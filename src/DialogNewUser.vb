@@ -155,7 +155,7 @@ Public Class DialogNewUser
         If optUser.Checked = True Then
             LinkChangePermission.Visible = True
             If Len(TmpPermission) < 1 Then
-                For i As Int16 = 0 To 83
+                For i As Int16 = 0 To permissionsCount - 1
                     TmpPermission = TmpPermission & "1"
                     Application.DoEvents()
                 Next
