@@ -66,7 +66,7 @@ Public Class DialogNewItemGroup
             Dim TaxAmount As Double
             Dim Qty As Double
             Dim TaxStrForm As String
-            Dim TaxRate As String
+            Dim TaxID As String
             ' Rows are read from the DS2 table that SQLQuery2 just filled.
             For xx As Double = 0 To ItemCount - 1
                 ItemID = DS2.Tables("itemgroups_items").Rows(xx)("ItemID")
@@ -79,12 +79,12 @@ Public Class DialogNewItemGroup
                 ' A missing item or a TaxID of 0 shows "None (0%)"; a TaxID with no tax row gives
                 ' zero tax and an empty tax cell.
                 If RecordCount3("items") > 0 Then
-                    TaxRate = RecordData3("TaxID", "items")
-                    If TaxRate = 0 Then
+                    TaxID = RecordData3("TaxID", "items")
+                    If TaxID = 0 Then
                         Tax = 0
                         TaxStrForm = "None (0%)"
                     Else
-                        SQLQuery4("SELECT * FROM taxes WHERE id = " & TaxRate, "taxes")
+                        SQLQuery4("SELECT * FROM taxes WHERE id = " & TaxID, "taxes")
                         If RecordCount4("taxes") > 0 Then
                             Tax = RecordData4("Percentage", "taxes")
                             TaxStrForm = RecordData4("TaxName", "taxes") & " (" & RecordData4("Percentage", "taxes") & ")"

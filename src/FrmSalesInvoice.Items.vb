@@ -215,27 +215,27 @@ itemExist:
 
             ' The quantity becomes the row's first column text. The remaining columns are appended
             ' in the fixed order above.
-            Dim ItemPrice As New ListViewItem(Qty)
-            ItemPrice.SubItems.Add(RecordData("ItemName", "items"))    'Item name
-            ItemPrice.SubItems.Add(RecordData("Barcode", "items"))   'Barcode
-            Dim TaxPercent_ As String = 0
+            Dim NewRow As New ListViewItem(Qty)
+            NewRow.SubItems.Add(RecordData("ItemName", "items"))    'Item name
+            NewRow.SubItems.Add(RecordData("Barcode", "items"))   'Barcode
+            Dim TaxPercentage As String = 0
 
             'If TaxID = 0 then the total of the taxes=0
             TaxID = RecordData("TaxID", "items")
             ' A TaxID of 0 means untaxed. A TaxID whose taxes row is missing gets the same "None
-            ' (0%)" label and keeps TaxPercent_ at 0, so no tax is added.
+            ' (0%)" label and keeps TaxPercentage at 0, so no tax is added.
             If TaxID = 0 Then
-                ItemPrice.SubItems.Add("None (0%)")
-                TaxPercent_ = 0
+                NewRow.SubItems.Add("None (0%)")
+                TaxPercentage = 0
             Else
                 'Read the tax info
                 SQLQuery3("SELECT * FROM taxes WHERE id = " & TaxID, "taxes")
                 If recordcount3("taxes") < 1 Then
-                    ItemPrice.SubItems.Add("None (0%)")
+                    NewRow.SubItems.Add("None (0%)")
                 Else    'there is a tax
                     TaxName = RecordData3("TaxName", "taxes")
-                    TaxPercent_ = RecordData3("Percentage", "taxes")
-                    ItemPrice.SubItems.Add(TaxName & " (" & TaxPercent_ & ")")
+                    TaxPercentage = RecordData3("Percentage", "taxes")
+                    NewRow.SubItems.Add(TaxName & " (" & TaxPercentage & ")")
                 End If
             End If
 
@@ -249,12 +249,12 @@ itemExist:
             ' Tax is worked out per unit and then multiplied by the quantity. For example, a price
             ' of 10 with a percentage that PercentValue reads as 15 gives a tax of 1.5, and 3
             ' units give a line total of (10 + 1.5) * 3 = 34.5.
-            TaxAmount = Price * PercentValue(TaxPercent_) / 100
+            TaxAmount = Price * PercentValue(TaxPercentage) / 100
             SubTotal = (Price + TaxAmount) * Qty
 
-            ItemPrice.SubItems.Add(ConvertToCurrency(Price))                'SalesPrice
-            ItemPrice.SubItems.Add(ConvertToCurrency(SubTotal))          'Total
-            ListItems.Items.Add(ItemPrice)  'Add the new prices
+            NewRow.SubItems.Add(ConvertToCurrency(Price))                'SalesPrice
+            NewRow.SubItems.Add(ConvertToCurrency(SubTotal))          'Total
+            ListItems.Items.Add(NewRow)  'Add the new prices
 
             ' Adding the first row locks the warehouse and location boxes.
             UpdateButtons()
@@ -278,10 +278,10 @@ itemExist:
 
             '// Change the taxes
             TaxID = RecordData("TaxID", "items")
-            Dim TaxPercent_ As String = 0
+            Dim TaxPercentage As String = 0
             If TaxID = 0 Then
                 ListItems.Items(index).SubItems(3).Text = "None (0%)"
-                TaxPercent_ = 0
+                TaxPercentage = 0
             Else
                 'Read the tax info
                 SQLQuery3("SELECT * FROM taxes WHERE id = " & TaxID, "taxes")
@@ -289,8 +289,8 @@ itemExist:
                     ListItems.Items(index).SubItems(3).Text = "None (0%)"
                 Else    'there is a tax
                     TaxName2 = RecordData3("TaxName", "taxes")
-                    TaxPercent_ = RecordData3("Percentage", "taxes")
-                    ListItems.Items(index).SubItems(3).Text = TaxName2 & " (" & TaxPercent_ & ")"
+                    TaxPercentage = RecordData3("Percentage", "taxes")
+                    ListItems.Items(index).SubItems(3).Text = TaxName2 & " (" & TaxPercentage & ")"
                 End If
             End If
 
@@ -303,7 +303,7 @@ itemExist:
                 Price = NewPrice
             End If
 
-            TaxAmount2 = Price * PercentValue(TaxPercent_) / 100
+            TaxAmount2 = Price * PercentValue(TaxPercentage) / 100
             ' The line total is recomputed from the full updated quantity in column 0. It uses the
             ' same per-unit tax formula as a new row.
             SubTotal2 = (Price + TaxAmount2) * CDbl(ListItems.Items(index).SubItems(0).Text)

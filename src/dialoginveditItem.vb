@@ -82,16 +82,16 @@ Public Class DialogInvEditItem
             ItemName = DialogNewItemGroup.ListItems.Items(idx).SubItems(1).Text
         End If
 
-        ' GET BARCODE OF EVERY ITEM
+        ' GET THE ITEM'S ID
         SQLQuery("SELECT * FROM items WHERE ItemName = '" & ItemName.Replace("'", "''") & "'", "items")
         ' The item's id is read from the "items" result set and used as the key for the stock
         ' check.
-        Dim GetBarcode As Single = RecordData("id", "items")
+        Dim ItemID As Single = RecordData("id", "items")
 
         If FormId = 0 Then
             ' Only invoice lines are checked against stock. When the check fails, the handler
             ' exits with the dialog still open and the row unchanged.
-            If FrmSalesInvoice.IsAvailable(GetBarcode, InputQty.Value) = False Then Exit Sub
+            If FrmSalesInvoice.IsAvailable(ItemID, InputQty.Value) = False Then Exit Sub
             FrmSalesInvoice.ListItems.Items(idx).SubItems(0).Text = InputQty.Value
         Else
             DialogNewItemGroup.ListItems.Items(idx).SubItems(0).Text = InputQty.Value
