@@ -55,9 +55,9 @@ Public Class DialogChartTopEmployees
     Private Sub btnGenerate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnGenerate.Click
 
         Dim DepartmentWhere As String
-        Dim GroupMeName, WhereDateRange As String
+        Dim EmployeeName, WhereDateRange As String
         Dim TotalSales As Double
-        Dim GroupMeUserID As Single
+        Dim EmployeeUserID As Single
         Dim i, n, RecordCounter As Integer
         Dim dateValue As Date
         Dim ChartRows As New List(Of KeyValuePair(Of String, Double))
@@ -130,11 +130,11 @@ Public Class DialogChartTopEmployees
         For i = 0 To RecordCount("employees") - 1
 
             TotalSales = 0
-            GroupMeUserID = DS.Tables("employees").Rows(i).Item("UserID")
-            GroupMeName = DS.Tables("employees").Rows(i).Item("FirstName").ToString & Space(1) & DS.Tables("employees").Rows(i).Item("LastName").ToString
+            EmployeeUserID = DS.Tables("employees").Rows(i).Item("UserID")
+            EmployeeName = DS.Tables("employees").Rows(i).Item("FirstName").ToString & Space(1) & DS.Tables("employees").Rows(i).Item("LastName").ToString
 
             ' Sales go into DS2 so the employees table in DS stays intact while the loop reads it.
-            SQLQuery2("SELECT * FROM sales WHERE UserID = " & GroupMeUserID & WhereDateRange, "sales")
+            SQLQuery2("SELECT * FROM sales WHERE UserID = " & EmployeeUserID & WhereDateRange, "sales")
             If RecordCount2("sales") > 0 Then
 
                 For n = 0 To DS2.Tables("sales").Rows.Count - 1
@@ -143,7 +143,7 @@ Public Class DialogChartTopEmployees
                     Application.DoEvents()
                 Next
 
-                ChartRows.Add(New KeyValuePair(Of String, Double)(GroupMeName, TotalSales))
+                ChartRows.Add(New KeyValuePair(Of String, Double)(EmployeeName, TotalSales))
 
             End If
 

@@ -941,18 +941,18 @@ Public Class FrmReport
     ''' Fill colours for text and field objects are set on their Border, the same property boxes
     ''' use.
     ''' </summary>
-    Private Sub ReportTextBackColor(ByVal boxName As String, ByVal TextColor As System.Drawing.Color, ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        If TextColor = Color.Empty Then Exit Sub
+    Private Sub ReportTextBackColor(ByVal boxName As String, ByVal BackgroundColor As System.Drawing.Color, ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If BackgroundColor = Color.Empty Then Exit Sub
         Dim ReportText As CrystalDecisions.CrystalReports.Engine.TextObject
         ReportText = Report.ReportDefinition.ReportObjects(boxName)
-        ReportText.Border.BackgroundColor = TextColor
+        ReportText.Border.BackgroundColor = BackgroundColor
     End Sub
 
-    Private Sub ReportFieldBackColor(ByVal boxName As String, ByVal TextColor As System.Drawing.Color, ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        If TextColor = Color.Empty Then Exit Sub
+    Private Sub ReportFieldBackColor(ByVal boxName As String, ByVal BackgroundColor As System.Drawing.Color, ByVal Report As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If BackgroundColor = Color.Empty Then Exit Sub
         Dim ReportField As CrystalDecisions.CrystalReports.Engine.FieldObject
         ReportField = Report.ReportDefinition.ReportObjects(boxName)
-        ReportField.Border.BackgroundColor = TextColor
+        ReportField.Border.BackgroundColor = BackgroundColor
     End Sub
 
     ''' <summary>
