@@ -20,10 +20,10 @@ Public Class DialogDailyChart
     ''' DailySales.
     ''' </summary>
     Private ReportType As AvailableReports
-    Private Sub DialogRepMonthlyProfit_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub DialogDailyChart_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Me.Dispose()
     End Sub
-    Private Sub DialogRepMonthlyProfit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DialogDailyChart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         ComboMonth.Items.Clear()

@@ -18,7 +18,7 @@ Public Class DialogStockLevel
 
 #Region "Form Events"
 
-    Private Sub DialogReceiveStock_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub DialogStockLevel_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.Dispose()
     End Sub
 
@@ -26,7 +26,7 @@ Public Class DialogStockLevel
         Me.Dispose()
     End Sub
 
-    Private Sub DialogReceiveStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DialogStockLevel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         FillList_Warehouse(Me.ComboWarehouse, True, True)
         ' Locations are loaded only when at least one warehouse exists. Otherwise both lists stay
         ' empty and Update Stock stops at the warehouse check.
@@ -174,11 +174,11 @@ Public Class DialogStockLevel
         Me.AcceptButton = btnUpdateStock
     End Sub
 
-    Private Sub ComboCategory_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboWarehouse.GotFocus
+    Private Sub ComboWarehouse_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboWarehouse.GotFocus
         Me.AcceptButton = btnUpdateStock
     End Sub
 
-    Private Sub ComboSubCategory_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboLocation.GotFocus
+    Private Sub ComboLocation_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboLocation.GotFocus
         Me.AcceptButton = btnUpdateStock
     End Sub
 

@@ -23,7 +23,7 @@ Public Class DialogTransferStock
     ''' Only the warehouse lists are filled here; each location list stays empty until its warehouse
     ''' selection changes.
     ''' </summary>
-    Private Sub DialogReceiveStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DialogTransferStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill Warehouse Combo boxes
         ModFillFromDB.FillList_Warehouse(ComboFromWarehouse, True, True)
         ModFillFromDB.FillList_Warehouse(ComboToWarehouse, True, True)
@@ -125,10 +125,10 @@ Public Class DialogTransferStock
     Private Sub GridResult_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridResult.CellClick
         Me.AcceptButton = btnTransferStock
     End Sub
-    Private Sub ComboCategory_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboFromWarehouse.GotFocus
+    Private Sub ComboFromWarehouse_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboFromWarehouse.GotFocus
         Me.AcceptButton = btnTransferStock
     End Sub
-    Private Sub ComboSubCategory_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboFromLocation.GotFocus
+    Private Sub ComboFromLocation_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboFromLocation.GotFocus
         Me.AcceptButton = btnTransferStock
     End Sub
     Private Sub InputQty_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputQty.GotFocus
@@ -138,14 +138,14 @@ Public Class DialogTransferStock
     ''' Location names are listed per warehouse, so each change of source warehouse refills the
     ''' source locations.
     ''' </summary>
-    Private Sub ComboWarehouse_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboFromWarehouse.SelectedIndexChanged
+    Private Sub ComboFromWarehouse_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboFromWarehouse.SelectedIndexChanged
         ModFillFromDB.FillList_Locations(ComboFromLocation, ComboFromWarehouse.Text, True)
     End Sub
     ''' <summary>
     ''' Checks the four lists in order: source warehouse, source location, destination warehouse,
     ''' destination location. The first empty one flashes its marker and stops the transfer.
     ''' </summary>
-    Private Sub btnUpdateStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransferStock.Click
+    Private Sub btnTransferStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransferStock.Click
         'Stop if user didn't select dropdowns
         If Len(ComboFromWarehouse.Text) < 1 Then
             'Error

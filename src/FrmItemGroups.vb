@@ -6,7 +6,7 @@ Public Class FrmItemGroups
         Me.Dispose()
     End Sub
 
-    Private Sub bntNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         DialogNewItemGroup.ShowDialog()
     End Sub
 
