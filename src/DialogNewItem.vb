@@ -679,7 +679,7 @@ L0:     If btnEditQty.Enabled = True Then btnEditQty.Enabled = False
         Command.Parameters.Clear()
         If isPictureAttached = True Then
             Command.Parameters.AddWithValue("ItemPicture", loadedPictureBytes)
-        ElseIf dbType = 0 Then
+        ElseIf dbType = DatabaseProvider.MS_ACCESS Then
             Command.Parameters.AddWithValue("ItemPicture", DBNull.Value)
         Else
             Command.Parameters.AddWithValue("ItemPicture", Nothing)

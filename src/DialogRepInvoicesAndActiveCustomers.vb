@@ -250,7 +250,7 @@ Public Class DialogRepInvoicesAndActiveCustomers
 
         ' GrandTotal is converted to a number for sorting so that 1000 ranks above 900; compared
         ' as text, "900" would come first.
-        If dbType = 0 Then
+        If dbType = DatabaseProvider.MS_ACCESS Then
             '0 for Access
             SqlQueryMssg = SqlQueryMssg & " Order By val(GrandTotal) DESC"
         Else

@@ -110,9 +110,9 @@ Module ModDatabase
                     connStr = "Provider=SQLOLEDB;Server=" & dbServer & ";UID=" & dbUsername & ";Password=" & dbPassword & ";Integrated Security=SSPI;Timeout=10"
                     dbTypeText = "SQL Server"
                 Case Else
-                    ' An unknown provider falls back to Access and retries. Because 0 matches
-                    ' MS_ACCESS, the recursion always ends after one extra call.
-                    dbType = 0
+                    ' An unknown provider falls back to Access and retries. Because MS_ACCESS is one of the
+                    ' cases above, the recursion always ends after one extra call.
+                    dbType = DatabaseProvider.MS_ACCESS
                     Return ConnectToDB(SELECT_DB, boolCheckTables)
             End Select
 

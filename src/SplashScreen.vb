@@ -373,7 +373,7 @@ Public NotInheritable Class SplashScreen
     Sub DBConnectionError()
         Dim sOptions(2) As String
         sOptions(0) = "Settings"
-        If dbType = 0 Then
+        If dbType = DatabaseProvider.MS_ACCESS Then
             sOptions(1) = "Connect to SQL Server database"
         Else
             sOptions(1) = "Connect to MS Access database"
@@ -391,11 +391,11 @@ Public NotInheritable Class SplashScreen
             Case 1
                 'reconnect
                 Me.UseWaitCursor = True
-                ' Flips dbType between 0 and 1, so the retry targets the kind that option 1 named.
-                If dbType = 0 Then
-                    dbType = 1
+                ' Flips dbType between MS Access and SQL Server, so the retry targets the kind that option 1 named.
+                If dbType = DatabaseProvider.MS_ACCESS Then
+                    dbType = DatabaseProvider.SQL_SERVER
                 Else
-                    dbType = 0
+                    dbType = DatabaseProvider.MS_ACCESS
                 End If
 
                 SaveDBSettings()

@@ -203,7 +203,7 @@ Module ModDatabaseBackup
         Return uPartsParentheses(0).Trim
     End Function
     Public Function GetBackupPassword(ByVal BackupLocation As String) As String
-        If dbType <> 0 Then
+        If dbType <> DatabaseProvider.MS_ACCESS Then
             Dim s As New FileStream(BackupLocation, FileMode.Open, FileAccess.Read)
             Dim r As New BinaryReader(s)
             Dim bytBackup() As Byte = r.ReadBytes(s.Length)
