@@ -96,7 +96,7 @@ Public Class DialogInvItemSearch
             SetFoundResult(0)
             CalcItemTotal()
             AcceptButton = btnSearch
-            ShowMsg(strNoResult, "", 64, 0, "", False, Nothing, False)
+            ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
         End If
     End Sub
 

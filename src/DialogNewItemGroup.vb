@@ -31,7 +31,7 @@ Public Class DialogNewItemGroup
     ''' </summary>
     Private Sub DialogNewItemGroup_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If IsSaved = False And EditMode = False And ListItems.Items.Count > 0 Then
-            If ShowMsg("Are you sure you want to cancel the current group items?", "", 48, 1) = Windows.Forms.DialogResult.Cancel Then
+            If ShowMsg("Are you sure you want to cancel the current group items?", "", MessageBoxIcon.Exclamation, MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.Cancel Then
                 e.Cancel = True
                 Exit Sub
             End If
@@ -50,7 +50,7 @@ Public Class DialogNewItemGroup
         SQLQuery("SELECT * FROM itemgroups WHERE GroupName = '" & Replace(GroupName, "'", "''") & "'", "itemgroups")
         ' With no matching group, the form is released without ever being shown.
         If RecordCount("itemgroups") < 1 Then
-            ShowMsg(strNOTFoundRecord, strError, 16)
+            ShowMsg(strNOTFoundRecord, strError, MessageBoxIcon.Error)
             Me.Dispose()
             Exit Sub
         End If
@@ -152,7 +152,7 @@ Public Class DialogNewItemGroup
         Dim TaxID As Single
         Dim lvi As ListViewItem
         If RecordCount("items") < 1 Then
-            ShowMsg(strNOTFoundRecord, strError, 16)
+            ShowMsg(strNOTFoundRecord, strError, MessageBoxIcon.Error)
             Exit Sub
         End If
         TaxID = 0
@@ -312,7 +312,7 @@ Public Class DialogNewItemGroup
         ' The check uses the trimmed text, the same name that the INSERT and UPDATE below
         ' store.
         If RecordCount("itemgroups") > 0 Then
-            ShowMsg("Group name is already exists.", , 64)
+            ShowMsg("Group name is already exists.", , MessageBoxIcon.Information)
             Me.txtGroupName.BackColor = Color.WhiteSmoke
             Me.txtGroupName.Width = 605
             Me.txtGroupName.Focus()
