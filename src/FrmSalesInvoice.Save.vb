@@ -168,8 +168,8 @@ Skip:
                 itemDiscount = ListItems.Items.Item(si).SubItems(3).Text
                 ' Column 3 is written as TaxRate, column 4 as Price and column 5 as the line
                 ' total, with currency text turned into values by GetCurrencyValue.
-                itemPrice = GetCurrencyValue(ListItems.Items.Item(si).SubItems(4).Text.ToString)
-                itemPT = GetCurrencyValue(ListItems.Items.Item(si).SubItems(5).Text.ToString)
+                itemPrice = GetCurrencyValue(ListItems.Items.Item(si).SubItems(4).Text)
+                itemPT = GetCurrencyValue(ListItems.Items.Item(si).SubItems(5).Text)
                 ' Purchase cost is the item's PurchasePrice times quantity. Example: qty 2 at 12.5
                 ' gives 25; a line total of 40 gives a profit of 15.
                 itemPP = RecordData3("PurchasePrice", "items") * Val(itemQty)

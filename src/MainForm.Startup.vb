@@ -38,7 +38,7 @@ Partial Public Class MainForm
 
         ' Example: flags "1,0,1,1,0,1" build "InvNum,CustomerName,Total,GrandTotal", and
         ' "1,1,0,0,0,0" builds "InvNum,InvDate," whose trailing comma is cut off below.
-        ColumnData = ColumnsData.Split(CType(",", Char))
+        ColumnData = ColumnsData.Split(","c)
         If ColumnData.Length >= 6 Then
             Columns = ""
             If ColumnData(0) = 1 Then
@@ -66,7 +66,7 @@ Partial Public Class MainForm
             ' With fewer than six flags, every flag is set to 1 and Columns keeps the full list,
             ' so the header loop below still matches the selected columns.
             ReDim ColumnData(5)
-            ColumnData = "1,1,1,1,1,1".Split(CType(",", Char))
+            ColumnData = "1,1,1,1,1,1".Split(","c)
         End If
 
         ' The presets count days back from today before turning the date into a number. For example,
