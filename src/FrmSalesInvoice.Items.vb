@@ -385,7 +385,7 @@ itemExist:
         'Reset the InvCustomerID value
         InvCustomerID = Nothing
         'Reset the transfer effect
-        cEffect = Nothing
+        NoItemsFlashCount = Nothing
         'reset EditMode
         EditMode = Nothing
         'set isformloaded

@@ -154,8 +154,8 @@ Skip:
             Dim itemID As String
             Dim itemPrice As String
             Dim itemDiscount As String
-            Dim itemPP As String
-            Dim itemPT As String
+            Dim itemPurchaseCost As String
+            Dim itemTotal As String
             Dim itemProfit As String
 
             ' Each line is matched to items by name; lines with no match are not written.
@@ -169,13 +169,13 @@ Skip:
                 ' Column 3 is written as TaxRate, column 4 as Price and column 5 as the line
                 ' total, with currency text turned into values by GetCurrencyValue.
                 itemPrice = GetCurrencyValue(ListItems.Items.Item(si).SubItems(4).Text)
-                itemPT = GetCurrencyValue(ListItems.Items.Item(si).SubItems(5).Text)
+                itemTotal = GetCurrencyValue(ListItems.Items.Item(si).SubItems(5).Text)
                 ' Purchase cost is the item's PurchasePrice times quantity. Example: qty 2 at 12.5
                 ' gives 25; a line total of 40 gives a profit of 15.
-                itemPP = RecordData3("PurchasePrice", "items") * Val(itemQty)
-                itemProfit = itemPT - itemPP
+                itemPurchaseCost = RecordData3("PurchasePrice", "items") * Val(itemQty)
+                itemProfit = itemTotal - itemPurchaseCost
 
-                SetSqlParameters(itemDiscount, itemPrice, itemPT, itemPP, itemProfit)
+                SetSqlParameters(itemDiscount, itemPrice, itemTotal, itemPurchaseCost, itemProfit)
                 ' InvoiceID, ItemID, Qty and DateValue are concatenated; the five remaining values
                 ' bind in the order given to SetSqlParameters.
                 ExecuteSQL("INSERT INTO sales_items(InvID,ItemID,Qty,TaxRate,Price,Total,PurchasePrice,Profit,DateValue) VALUES (" & InvoiceID & "," & itemID & "," & itemQty & ",?,?,?,?,?," & GetDateValue(InputInvDate.Value.Date) & ")")
@@ -321,15 +321,15 @@ Skip:
     ''' and on the sixth tick stops, resets the counter and leaves the list white.
     ''' </summary>
     Private Sub TimerNoItems_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerNoItems.Tick
-        If cEffect < 5 Then
+        If NoItemsFlashCount < 5 Then
             If ListItems.BackColor = Color.White Then
                 ListItems.BackColor = Color.WhiteSmoke
             Else
                 ListItems.BackColor = Color.White
             End If
-            cEffect += 1
+            NoItemsFlashCount += 1
         Else
-            TimerNoItems.Stop() : cEffect = 0 : ListItems.BackColor = Color.White
+            TimerNoItems.Stop() : NoItemsFlashCount = 0 : ListItems.BackColor = Color.White
         End If
     End Sub
 

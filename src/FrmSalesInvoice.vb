@@ -62,7 +62,7 @@ Partial Public Class FrmSalesInvoice
     ''' </summary>
     Dim EditInvNum As String
 
-    Dim cEffect As Integer
+    Dim NoItemsFlashCount As Integer
 
     ''' <summary>
     ''' Starts at 0, so any amount multiplied by it gives 0 until it is assigned; at 7.5, an amount

@@ -55,7 +55,7 @@ Public Class FrmUsers
 
     Private Sub EditUser()
         Dim strUsername As String
-        Dim strLogin As String
+        Dim isAdminValue As String
         Dim fltUserID As Single
         ' With no selected row, SelectedRows(0) throws and the edit is dropped without a message;
         ' the same guard appears in the delete and permission handlers.
@@ -65,13 +65,13 @@ Public Class FrmUsers
             Exit Sub
         End Try
         SQLQuery("SELECT * FROM users WHERE Username = '" & Replace(strUsername, "'", "''") & "'", "users")
-        strLogin = RecordData("IsAdmin", "users")
+        isAdminValue = RecordData("IsAdmin", "users")
         fltUserID = RecordData("id", "users")
 
         ' An admin account can be edited only by itself or when LoginUserID is 0. For example,
         ' with the admin row's id at 1, LoginUserID 5 is refused, while LoginUserID 1 or 0 may
         ' edit.
-        If strLogin = 1 And (LoginUserID <> fltUserID And LoginUserID <> 0) Then
+        If isAdminValue = 1 And (LoginUserID <> fltUserID And LoginUserID <> 0) Then
             ShowMsg(strAdminOnly, "Users Management", MessageBoxIcon.Warning, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If

@@ -270,9 +270,9 @@ Public NotInheritable Class SplashScreen
         ' least the Default entry.
         On Error Resume Next
 
-        Dim comp As String
-        Dim COMPANY As String
-        Dim mainComp As String()
+        Dim CompaniesText As String
+        Dim CompaniesListPath As String
+        Dim CompanyNames As String()
         Dim i As Integer
         Dim Path As String
 
@@ -280,36 +280,36 @@ Public NotInheritable Class SplashScreen
         ComboCompany.Items.Add("Default")
         ComboCompany.SelectedIndex = 0
         If DBProvider() = DatabaseProvider.MS_ACCESS Then
-            COMPANY = COMPANIES_LIST_ACCESS
+            CompaniesListPath = COMPANIES_LIST_ACCESS
         Else
-            COMPANY = COMPANIES_LIST
+            CompaniesListPath = COMPANIES_LIST
         End If
 
 
-        ' OpenOrCreate creates an empty list file when none exists; comp is then empty and only
+        ' OpenOrCreate creates an empty list file when none exists; CompaniesText is then empty and only
         ' Default is offered.
-        Dim fs As New FileStream(COMPANY, FileMode.OpenOrCreate)
+        Dim fs As New FileStream(CompaniesListPath, FileMode.OpenOrCreate)
         Dim sr As New StreamReader(fs)
-        comp = sr.ReadToEnd
+        CompaniesText = sr.ReadToEnd
         sr.Close()
         fs.Close()
         sr = Nothing
         fs = Nothing
 
-        If Len(comp) Then
-            mainComp = comp.Split(vbCrLf)
-            If mainComp.Length > 0 Then
-                For i = 0 To mainComp.Length - 1
-                    If Len(mainComp(i).Trim) > 0 Then
-                        ComboCompany.Items.Add(mainComp(i))
+        If Len(CompaniesText) Then
+            CompanyNames = CompaniesText.Split(vbCrLf)
+            If CompanyNames.Length > 0 Then
+                For i = 0 To CompanyNames.Length - 1
+                    If Len(CompanyNames(i).Trim) > 0 Then
+                        ComboCompany.Items.Add(CompanyNames(i))
                         If DBProvider() = DatabaseProvider.MS_ACCESS Then
-                            Path = Application.StartupPath & "\Data\" & mainComp(i).Trim & ".mdb"
+                            Path = Application.StartupPath & "\Data\" & CompanyNames(i).Trim & ".mdb"
                             If dbPath = Path Then
                                 ComboCompany.SelectedIndex = i + 1
-                                CurrentCompany = mainComp(i).Trim
+                                CurrentCompany = CompanyNames(i).Trim
                             End If
                         Else 'SQLServerConn
-                            If dbName = mainComp(i).Trim Then
+                            If dbName = CompanyNames(i).Trim Then
                                 ComboCompany.SelectedIndex = i + 1
                                 CurrentCompany = dbName
                             End If
