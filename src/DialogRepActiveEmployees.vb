@@ -51,11 +51,11 @@ Public Class DialogRepActiveEmployees
     End Sub
 
     Private Sub btnGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
-        Dim FirstName2, LastName2, City2, State2, ZIP2, Phone2, Email2, GroupSTR2 As String
-        Dim NumOfActivity2 As Single
-        Dim UserID2 As Single
-        Dim j2 As Integer
-        Dim Table2 As String
+        Dim FirstName, LastName, City, State, ZIP, Phone, Email, ValueQuote As String
+        Dim NumOfActivity As Single
+        Dim UserID As Single
+        Dim i As Integer
+        Dim ActivityTable As String
 
         'Check date
         If optDateRange.Checked Then
@@ -94,13 +94,13 @@ Public Class DialogRepActiveEmployees
         ' When no range is chosen this stays Nothing and adds nothing to the query, so every row
         ' for a user counts. Both bounds are inclusive, and the column differs by source:
         ' InvDateFilter for sales, DateValue for log.
-        Dim DateExpression2 As String = Nothing
+        Dim DateFilter As String = Nothing
 
         If optDateRange.Checked Then
             If optIssuedInvoices.Checked Then
-                DateExpression2 = " AND InvDateFilter >= " & GetDateValue(InputDateFrom.Value.Date) & " AND InvDateFilter <= " & GetDateValue(InputDateTo.Value.Date)
+                DateFilter = " AND InvDateFilter >= " & GetDateValue(InputDateFrom.Value.Date) & " AND InvDateFilter <= " & GetDateValue(InputDateTo.Value.Date)
             Else
-                DateExpression2 = " AND DateValue >= " & GetDateValue(InputDateFrom.Value.Date) & " AND DateValue <= " & GetDateValue(InputDateTo.Value.Date)
+                DateFilter = " AND DateValue >= " & GetDateValue(InputDateFrom.Value.Date) & " AND DateValue <= " & GetDateValue(InputDateTo.Value.Date)
             End If
         End If
 
@@ -108,43 +108,43 @@ Public Class DialogRepActiveEmployees
         Me.btnGenerate.Enabled = False
         ExecuteSQL("DELETE FROM report_active_employees")
 
-        For j2 = 0 To RecordCount("employees") - 1
-            UserID2 = DS.Tables("employees").Rows(j2).Item("UserID")
+        For i = 0 To RecordCount("employees") - 1
+            UserID = DS.Tables("employees").Rows(i).Item("UserID")
 
             ' Employee rows whose UserID is below 1 never get a report row.
-            If UserID2 < 1 Then
+            If UserID < 1 Then
                 GoTo NextRecord
             End If
 
             ' The log table's UserID is compared as quoted text and sales as a number. For UserID
             ' 7 this gives "WHERE UserID = '7'" for log and "WHERE UserID = 7" for sales.
             If optIssuedInvoices.Checked Then
-                Table2 = "sales"
-                GroupSTR2 = Nothing
+                ActivityTable = "sales"
+                ValueQuote = Nothing
             Else
-                Table2 = "log"
-                GroupSTR2 = "'"
+                ActivityTable = "log"
+                ValueQuote = "'"
             End If
 
             'Get No of sale by this user
-            SQLQuery2("SELECT * FROM " & Table2 & " WHERE UserID = " & GroupSTR2 & UserID2 & GroupSTR2 & DateExpression2, Table2)
+            SQLQuery2("SELECT * FROM " & ActivityTable & " WHERE UserID = " & ValueQuote & UserID & ValueQuote & DateFilter, ActivityTable)
 
             ' The activity count is the number of matching rows. Employees with zero matches are
             ' left out of the report entirely.
-            If RecordCount2(Table2) > 0 Then
+            If RecordCount2(ActivityTable) > 0 Then
 
-                NumOfActivity2 = RecordCount2(Table2)
+                NumOfActivity = RecordCount2(ActivityTable)
 
-                FirstName2 = DS.Tables("employees").Rows(j2).Item("FirstName").ToString
-                LastName2 = DS.Tables("employees").Rows(j2).Item("LastName").ToString
-                City2 = DS.Tables("employees").Rows(j2).Item("City").ToString
-                State2 = DS.Tables("employees").Rows(j2).Item("State").ToString
-                ZIP2 = DS.Tables("employees").Rows(j2).Item("ZIP").ToString
-                Phone2 = DS.Tables("employees").Rows(j2).Item("Phone").ToString
-                Email2 = DS.Tables("employees").Rows(j2).Item("Email").ToString
+                FirstName = DS.Tables("employees").Rows(i).Item("FirstName").ToString
+                LastName = DS.Tables("employees").Rows(i).Item("LastName").ToString
+                City = DS.Tables("employees").Rows(i).Item("City").ToString
+                State = DS.Tables("employees").Rows(i).Item("State").ToString
+                ZIP = DS.Tables("employees").Rows(i).Item("ZIP").ToString
+                Phone = DS.Tables("employees").Rows(i).Item("Phone").ToString
+                Email = DS.Tables("employees").Rows(i).Item("Email").ToString
 
                 'Insert record
-                ExecuteSQL("INSERT INTO report_active_employees(NumOfActivity,FirstName,LastName,City,State,ZIP,Phone,Email) VALUES (" & NumOfActivity2 & ",'" & Replace(FirstName2, "'", "''") & "','" & Replace(LastName2, "'", "''") & "','" & Replace(City2, "'", "''") & "','" & Replace(State2, "'", "''") & "','" & Replace(ZIP2, "'", "''") & "','" & Replace(Phone2, "'", "''") & "','" & Replace(Email2, "'", "''") & "')")
+                ExecuteSQL("INSERT INTO report_active_employees(NumOfActivity,FirstName,LastName,City,State,ZIP,Phone,Email) VALUES (" & NumOfActivity & ",'" & Replace(FirstName, "'", "''") & "','" & Replace(LastName, "'", "''") & "','" & Replace(City, "'", "''") & "','" & Replace(State, "'", "''") & "','" & Replace(ZIP, "'", "''") & "','" & Replace(Phone, "'", "''") & "','" & Replace(Email, "'", "''") & "')")
 
             End If
 
