@@ -84,7 +84,7 @@ Public Class DialogRepInvoicesAndActiveCustomers
             Exit Sub
         End If
 
-        Dim MssgSQL() As String
+        Dim InsertParts() As String
         Dim bFound As Boolean
 
         Dim VCustomerID As String
@@ -163,21 +163,21 @@ Public Class DialogRepInvoicesAndActiveCustomers
                 VTotalPurchases = ConvertToCurrency(VTotalPurchases)
                 VTotalProfit = ConvertToCurrency(VTotalProfit)
 
-                ReDim MssgSQL(12)
-                MssgSQL(0) = "INSERT INTO report_active_customers(Serial,CustomerName,NumberOfInvoices,TotalSales,TotalCosts,TotalProfit) VALUES ("
-                MssgSQL(1) = iSerial
-                MssgSQL(2) = ",'"
-                MssgSQL(3) = Replace(VCustomerName, "'", "''")
-                MssgSQL(4) = "',"
-                MssgSQL(5) = VInvoices
-                MssgSQL(6) = ",'"
-                MssgSQL(7) = VTotalSales
-                MssgSQL(8) = "','"
-                MssgSQL(9) = VTotalPurchases
-                MssgSQL(10) = "','"
-                MssgSQL(11) = VTotalProfit
-                MssgSQL(12) = "')"
-                ExecuteSQL(String.Concat(MssgSQL))
+                ReDim InsertParts(12)
+                InsertParts(0) = "INSERT INTO report_active_customers(Serial,CustomerName,NumberOfInvoices,TotalSales,TotalCosts,TotalProfit) VALUES ("
+                InsertParts(1) = iSerial
+                InsertParts(2) = ",'"
+                InsertParts(3) = Replace(VCustomerName, "'", "''")
+                InsertParts(4) = "',"
+                InsertParts(5) = VInvoices
+                InsertParts(6) = ",'"
+                InsertParts(7) = VTotalSales
+                InsertParts(8) = "','"
+                InsertParts(9) = VTotalPurchases
+                InsertParts(10) = "','"
+                InsertParts(11) = VTotalProfit
+                InsertParts(12) = "')"
+                ExecuteSQL(String.Concat(InsertParts))
 
                 If bFound = False Then
                     bFound = True
@@ -227,41 +227,41 @@ Public Class DialogRepInvoicesAndActiveCustomers
         Dim iLimit As Single
         Dim iSerial As Single
 
-        Dim SqlQueryMssg As String = "SELECT * FROM sales"
+        Dim SalesQuery As String = "SELECT * FROM sales"
 
         If ComboWarehouse.SelectedIndex > 0 Then
-            SqlQueryMssg = SqlQueryMssg & " WHERE WarehouseID = '" & Replace(WarehouseNameToID(ComboWarehouse.Text), "'", "''") & "'"
-            SqlQueryMssg = SqlQueryMssg & " AND LocationID = '" & Replace(LocationNameToID(ComboLocation.Text, ComboWarehouse.Text), "'", "''") & "'"
+            SalesQuery = SalesQuery & " WHERE WarehouseID = '" & Replace(WarehouseNameToID(ComboWarehouse.Text), "'", "''") & "'"
+            SalesQuery = SalesQuery & " AND LocationID = '" & Replace(LocationNameToID(ComboLocation.Text, ComboWarehouse.Text), "'", "''") & "'"
         End If
 
         ' The joiner depends on whether the warehouse filter already opened a WHERE: with no
         ' warehouse the date test starts the clause, otherwise it is added with AND.
         If optDateRange.Checked Then
-            Dim sJ As String
+            Dim DateJoiner As String
 
             If ComboWarehouse.SelectedIndex > 0 Then
-                sJ = " AND "
+                DateJoiner = " AND "
             Else
-                sJ = " WHERE "
+                DateJoiner = " WHERE "
             End If
 
-            SqlQueryMssg = SqlQueryMssg & sJ & "InvDateFilter >= " & ReportDateFromValue & " AND InvDateFilter <= " & ReportDateToValue
+            SalesQuery = SalesQuery & DateJoiner & "InvDateFilter >= " & ReportDateFromValue & " AND InvDateFilter <= " & ReportDateToValue
         End If
 
         ' GrandTotal is converted to a number for sorting so that 1000 ranks above 900; compared
         ' as text, "900" would come first.
         If dbType = DatabaseProvider.MS_ACCESS Then
             '0 for Access
-            SqlQueryMssg = SqlQueryMssg & " Order By val(GrandTotal) DESC"
+            SalesQuery = SalesQuery & " Order By val(GrandTotal) DESC"
         Else
             '1 for SQL Server
-            SqlQueryMssg = SqlQueryMssg & " Order By CAST(GrandTotal AS float) DESC"
+            SalesQuery = SalesQuery & " Order By CAST(GrandTotal AS float) DESC"
         End If
 
         ReportWarehouse = ComboWarehouse.Text
         ReportLocation = ComboLocation.Text
 
-        SQLQuery(SqlQueryMssg, "sales")
+        SQLQuery(SalesQuery, "sales")
 
         If RecordCount("sales") < 1 Then
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
@@ -292,23 +292,23 @@ Public Class DialogRepInvoicesAndActiveCustomers
             sShipping = ConvertToCurrency(DS.Tables(0).Rows(X)("Shipping").ToString)
             sGrandTotal = ConvertToCurrency(DS.Tables(0).Rows(X)("GrandTotal").ToString)
 
-            Dim MssgSQL(14) As String
-            MssgSQL(0) = "INSERT INTO report_invoices(Serial,InvNum,InvDate,CustomerName,Total,Shipping,GrandTotal) VALUES ("
-            MssgSQL(1) = iSerial
-            MssgSQL(2) = ",'"
-            MssgSQL(3) = Replace(sInvNum, "'", "''")
-            MssgSQL(4) = "','"
-            MssgSQL(5) = Replace(sInvDate, "'", "''")
-            MssgSQL(6) = "','"
-            MssgSQL(7) = Replace(sCustomer, "'", "''")
-            MssgSQL(8) = "','"
-            MssgSQL(9) = sTotalAmount
-            MssgSQL(10) = "','"
-            MssgSQL(11) = sShipping
-            MssgSQL(12) = "','"
-            MssgSQL(13) = sGrandTotal
-            MssgSQL(14) = "')"
-            ExecuteSQL(String.Concat(MssgSQL))
+            Dim InsertParts(14) As String
+            InsertParts(0) = "INSERT INTO report_invoices(Serial,InvNum,InvDate,CustomerName,Total,Shipping,GrandTotal) VALUES ("
+            InsertParts(1) = iSerial
+            InsertParts(2) = ",'"
+            InsertParts(3) = Replace(sInvNum, "'", "''")
+            InsertParts(4) = "','"
+            InsertParts(5) = Replace(sInvDate, "'", "''")
+            InsertParts(6) = "','"
+            InsertParts(7) = Replace(sCustomer, "'", "''")
+            InsertParts(8) = "','"
+            InsertParts(9) = sTotalAmount
+            InsertParts(10) = "','"
+            InsertParts(11) = sShipping
+            InsertParts(12) = "','"
+            InsertParts(13) = sGrandTotal
+            InsertParts(14) = "')"
+            ExecuteSQL(String.Concat(InsertParts))
 
             If iLimit > 0 Then
                 If iSerial >= iLimit Then
