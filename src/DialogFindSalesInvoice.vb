@@ -125,17 +125,17 @@ Public Class DialogFindSalesInvoice
         End If
 
         mKeyword = txtKeyword.Text.Trim
-        Dim Sep As String = "'"
+        Dim ValueQuote As String = "'"
 
         If mField = "id" Then
-            Sep = Nothing
+            ValueQuote = Nothing
             mKeyword = Val(mKeyword)
         End If
 
         If mField.ToLower <> "address" Then
             ' Matches use exact equality, not partial text; single quotes in the keyword are
             ' doubled, so O'Brien is sent as 'O''Brien'.
-            SQLQuery("SELECT InvNum,InvDate,FirstName,LastName,BusinessName,Phone,Email FROM sales WHERE " & mField & " = " & Sep & Replace(mKeyword, "'", "''") & Sep, "sales")
+            SQLQuery("SELECT InvNum,InvDate,FirstName,LastName,BusinessName,Phone,Email FROM sales WHERE " & mField & " = " & ValueQuote & Replace(mKeyword, "'", "''") & ValueQuote, "sales")
         Else
             ' The address is held in two columns, so a keyword equal to either Address1 or
             ' Address2 counts as a match.

@@ -32,7 +32,7 @@ Public Class DialogFindVendor
         Dim searchfor As String
         Dim keyword As String
         Dim QueryString As String
-        Dim LastW As String
+        Dim ValueQuote As String
 
         If Me.optBusinessName.Checked = True Then
             searchfor = "BusinessName"
@@ -60,15 +60,15 @@ Public Class DialogFindVendor
             searchfor = "FirstName"
         End If
         keyword = txtKeyword.Text.Trim.Replace("'", "''")
-        LastW = "'"
+        ValueQuote = "'"
 
         If searchfor = "id" Then
-            LastW = Nothing
+            ValueQuote = Nothing
             keyword = Val(keyword)
 
         End If
         If searchfor.ToLower() <> "address" Then
-            QueryString = "SELECT ID,BusinessName,ContactName,Phone,Fax,City,State,Country FROM vendors WHERE " & searchfor & " = " & LastW & keyword & LastW
+            QueryString = "SELECT ID,BusinessName,ContactName,Phone,Fax,City,State,Country FROM vendors WHERE " & searchfor & " = " & ValueQuote & keyword & ValueQuote
 
             SQLQuery(QueryString, "vendors")
 

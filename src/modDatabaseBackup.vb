@@ -9,14 +9,14 @@ Module ModDatabaseBackup
     Public Sub DatabaseBackup(ByVal SaveTo As String, ByVal strPassword As String, ByRef UseProgressBar As Object, Optional ByVal SkipTables As ArrayList = Nothing)
         UseProgressBar.Minimum = 0
         UseProgressBar.Maximum = dbTables.Length + 1
-        Dim strTables, strBackup, StrTmp As String
+        Dim strTables, strBackup, PasswordHash As String
         Dim bytBackup() As Byte
         Dim fs As FileStream
         Dim w As BinaryWriter
         Dim strFieldName, strFieldType, uSQL As String
         Dim i, k As Integer
         Dim f, j As Single
-        If Len(strPassword) > 0 Then StrTmp = MD5(strPassword) Else StrTmp = vbNullString
+        If Len(strPassword) > 0 Then PasswordHash = MD5(strPassword) Else PasswordHash = vbNullString
         strTables = vbNullString
         For i = 0 To dbTables.Length - 1
             If boolCancelled Then Exit Sub
@@ -29,7 +29,7 @@ Module ModDatabaseBackup
         Next
         If Len(strTables) > 0 Then strTables = Mid$(strTables, 1, Len(strTables) - 1)
 
-        strBackup = "Inventory Database Backup File;" & dbVersion & ";" & StrTmp & ";" & strTables & ";"
+        strBackup = "Inventory Database Backup File;" & dbVersion & ";" & PasswordHash & ";" & strTables & ";"
         strBackup = EncryptBackup(strBackup)
         For k = 0 To UBound(dbTables)
             If boolCancelled Then Exit Sub
@@ -88,25 +88,25 @@ Module ModDatabaseBackup
         Dim cData() As String = Split(uCols, ",")
         Dim s As String
         Dim i As Integer
-        Dim uOL As String
+        Dim ValueQuote As String
         GetColData = "("
         For i = 0 To UBound(cData)
             If CDbl(cData(i).Split(";")(0)) = 167 Or CDbl(cData(i).Split(";")(0)) = 35 Or _
                CDbl(cData(i).Split(";")(0)) = 231 Or CDbl(cData(i).Split(";")(0)) = 175 Or _
                CDbl(cData(i).Split(";")(0)) = 239 Or CDbl(cData(i).Split(";")(0)) = 99 Or _
                CDbl(cData(i).Split(";")(0)) = 61 Then
-                uOL = "'"
+                ValueQuote = "'"
             Else
                 If DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString <> vbNullString Then
-                    uOL = Nothing
+                    ValueQuote = Nothing
                 Else
-                    uOL = "'"
+                    ValueQuote = "'"
                 End If
             End If
             If IsDBNull(DS.Tables(0).Rows(Row)(cData(i).Split(";")(1))) Then
                 GetColData = GetColData & "NULL,"
             Else
-                GetColData = GetColData & uOL & Replace(DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString, "'", "''") & uOL & ","
+                GetColData = GetColData & ValueQuote & Replace(DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString, "'", "''") & ValueQuote & ","
             End If
             Application.DoEvents()
         Next
@@ -132,7 +132,7 @@ Module ModDatabaseBackup
         Dim uSQL, uTable As String
         Dim i As Integer
         Dim j As Long
-        Dim uPieces() As String
+        Dim TableNames() As String
         'validations first
         If strParts(0) <> BackupFilePrefix Then
             FrmDatabaseBackup.EnableButtons()
@@ -162,10 +162,10 @@ Module ModDatabaseBackup
             .PanelInProgress.Visible = True
             .CurrentStep = 2
         End With
-        uPieces = Split(strParts(3), ",")
-        If uPieces.Length > 0 Then
-            For i = 0 To uPieces.Length - 1
-                If Len(uPieces(i)) > 0 Then ExecuteSQL("DROP TABLE " & uPieces(i))
+        TableNames = Split(strParts(3), ",")
+        If TableNames.Length > 0 Then
+            For i = 0 To TableNames.Length - 1
+                If Len(TableNames(i)) > 0 Then ExecuteSQL("DROP TABLE " & TableNames(i))
                 Application.DoEvents()
             Next
             CreateTables()
