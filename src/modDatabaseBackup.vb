@@ -29,7 +29,7 @@ Module ModDatabaseBackup
         Next
         If Len(strTables) > 0 Then strTables = Mid$(strTables, 1, Len(strTables) - 1)
 
-        strBackup = "Inventory Database Backup File;" & dbVersion & ";" & PasswordHash & ";" & strTables & ";"
+        strBackup = BackupFilePrefix & ";" & dbVersion & ";" & PasswordHash & ";" & strTables & ";"
         strBackup = EncryptBackup(strBackup)
         For k = 0 To UBound(dbTables)
             If boolCancelled Then Exit Sub
