@@ -4,16 +4,16 @@ Public Class DialogCustomizeGridFields
         Try
             ' The setting holds one comma-separated CheckState number per box in column order, so
             ' "1,0,1,1,1,1" shows every column but Date.
-            Dim ll As String = GetRegVar("SalesInvColumns", "1,1,1,1,1,1")
-            Dim ss() As String = ll.Split(","c)
+            Dim ColumnsSetting As String = GetRegVar("SalesInvColumns", "1,1,1,1,1,1")
+            Dim ColumnFlags() As String = ColumnsSetting.Split(","c)
             ' A missing or non-numeric part throws, and the empty Catch then leaves the boxes
             ' already set and the rest at their designer state.
-            chkCol1.CheckState = CType(CInt(ss(0)), CheckState)
-            chkCol2.CheckState = CType(CInt(ss(1)), CheckState)
-            chkCol3.CheckState = CType(CInt(ss(2)), CheckState)
-            chkCol4.CheckState = CType(CInt(ss(3)), CheckState)
-            chkCol5.CheckState = CType(CInt(ss(4)), CheckState)
-            chkCol6.CheckState = CType(CInt(ss(5)), CheckState)
+            chkCol1.CheckState = CType(CInt(ColumnFlags(0)), CheckState)
+            chkCol2.CheckState = CType(CInt(ColumnFlags(1)), CheckState)
+            chkCol3.CheckState = CType(CInt(ColumnFlags(2)), CheckState)
+            chkCol4.CheckState = CType(CInt(ColumnFlags(3)), CheckState)
+            chkCol5.CheckState = CType(CInt(ColumnFlags(4)), CheckState)
+            chkCol6.CheckState = CType(CInt(ColumnFlags(5)), CheckState)
         Catch ex As Exception
 
         End Try

@@ -249,19 +249,19 @@ Public Class DialogFindSalesInvoice
         End If
 
         Dim mSQL As String = "SELECT InvNum,InvDate,FirstName,LastName,BusinessName,Phone,Email FROM sales WHERE "
-        Dim M1 As String
-        Dim M2 As String
+        Dim DateFromValue As String
+        Dim DateToValue As String
 
         ' A single date supplies the same value as both bounds, so the inclusive test covers just
         ' that day, and .Date drops the time of day from each picker value.
         If chkSingleDate.Checked Then
-            M1 = GetDateValue(InputSingleDate.Value.Date)
-            M2 = GetDateValue(InputSingleDate.Value.Date)
+            DateFromValue = GetDateValue(InputSingleDate.Value.Date)
+            DateToValue = GetDateValue(InputSingleDate.Value.Date)
         Else
-            M1 = GetDateValue(InputDateFrom.Value.Date)
-            M2 = GetDateValue(InputDateTo.Value.Date)
+            DateFromValue = GetDateValue(InputDateFrom.Value.Date)
+            DateToValue = GetDateValue(InputDateTo.Value.Date)
         End If
-        mSQL = mSQL & "InvDateFilter >= " & M1 & " AND InvDateFilter <= " & M2
+        mSQL = mSQL & "InvDateFilter >= " & DateFromValue & " AND InvDateFilter <= " & DateToValue
         SQLQuery(mSQL, "sales")
 
         If RecordCount("sales") > 0 Then

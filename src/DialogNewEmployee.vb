@@ -202,9 +202,9 @@ Public Class DialogNewEmployee
         SQLQuery5("SELECT * FROM employees WHERE UserID = " & selectedEmpUserID & " AND UserID <> " & EditEmpUserID, "employees")
 
         If comboUsers.Text.Length > 0 AndAlso Not RecordCount5("employees") <= 0 Then
-            Dim empEmp As String = RecordData5("FirstName", "employees") & Space(1) & RecordData5("LastName", "employees")
+            Dim AssignedEmployeeName As String = RecordData5("FirstName", "employees") & Space(1) & RecordData5("LastName", "employees")
 
-            ShowMsg("The selected user account is currently assigned to the employee '" & empEmp & "'.", "Employees", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)
+            ShowMsg("The selected user account is currently assigned to the employee '" & AssignedEmployeeName & "'.", "Employees", MessageBoxIcon.Exclamation, MessageBoxButtons.OK, "", False, Nothing, False)
 
             Exit Sub
         End If

@@ -122,12 +122,12 @@ Public Class DialogNewUser
                        "VALUES ('" & Replace(txtUsername.Text.Trim, "'", "''") & "','" & PasswordHash & "','" & Permission & "','" & txtPassword.TextLength & "','" & Now.Date & "','" & "N/A" & "'," & IsAdmin & "," & chkDeactivate.CheckValue & ")")
             AddLogEvent("User account was created (Username: " & txtUsername.Text.Trim & ")", LogIcon.Information)
         Else 'Update user account
-            Dim Qinsert As String = ""
+            Dim PasswordAssignments As String = ""
             If txtPassword.Text <> Space(txtPassword.TextLength) Then
-                Qinsert = ", PWD_Hash = '" & PasswordHash & "', PWD_Length = '" & txtPassword.TextLength & "' "
+                PasswordAssignments = ", PWD_Hash = '" & PasswordHash & "', PWD_Length = '" & txtPassword.TextLength & "' "
             End If
             ExecuteSQL("UPDATE users SET Username = '" & Replace(txtUsername.Text.Trim, "'", "''") & "', Permission = '" & Permission & "'" & _
-                ", IsActive = " & chkDeactivate.CheckValue & " " & Qinsert & "WHERE id = " & EditUserID)
+                ", IsActive = " & chkDeactivate.CheckValue & " " & PasswordAssignments & "WHERE id = " & EditUserID)
             AddLogEvent("User account was updated (Username: " & txtUsername.Text.Trim & ")", LogIcon.Information)
         End If
 

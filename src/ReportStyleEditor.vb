@@ -112,10 +112,10 @@ Public Class ReportStyleEditor
         Try
             Dim tmp = ModMain.GetSetting("CompanyLogo")
             If tmp.ToString.Length > 0 Then
-                Dim arrImageD As Byte() = CType(tmp, Byte())
+                Dim LogoBytes As Byte() = CType(tmp, Byte())
                 ' The stream is not closed, because Image.FromStream needs its source stream to
                 ' stay open for as long as the image is used.
-                Dim ms As MemoryStream = New MemoryStream(arrImageD)
+                Dim ms As MemoryStream = New MemoryStream(LogoBytes)
                 picLogo.BackgroundImage = Image.FromStream(ms)
                 logoStream = ms
             End If
