@@ -17,7 +17,8 @@ Public Class DialogChartInvoicesAndActiveCustomers
 
 #Region "Constants"
     ''' <summary>
-    ''' Caps how many rows each builder writes to the charts table before it leaves its loop.
+    ''' Caps how many rows each chart shows: the invoices builder leaves its loop after that many
+    ''' rows, and the customers chart's report query takes that many with the most invoices.
     ''' </summary>
     Const chartMaxInvoices As Short = 10
     Const chartMaxCustomers As Short = 10
@@ -110,12 +111,10 @@ Public Class DialogChartInvoicesAndActiveCustomers
     ''' customer that has at least one invoice.
     ''' </summary>
     Private Sub activeCustomersReport()
-        Dim i, chartArraySize As Integer
+        Dim i As Integer
         Dim customerID, customerName, Condition As String
         Dim invoicesCount As Single
         Dim populated As Boolean
-        Dim counts As New List(Of Single)
-        Dim names As New List(Of String)
 
         ' Get Available Customers
         SQLQuery("SELECT * FROM customers", "customers")
@@ -160,10 +159,9 @@ Public Class DialogChartInvoicesAndActiveCustomers
             ' DS.Tables("customers").
             invoicesCount = RecordCount2("sales")
 
-            ' If customer has invoices, keep it for the chart table
+            ' If customer has invoices, insert into chart table
             If invoicesCount > 0 Then
-                counts.Add(invoicesCount)
-                names.Add(customerName)
+                ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(customerName, "'", "''") & "'," & invoicesCount & ")")
                 ' Records that at least one row was written, which decides below whether any
                 ' report is shown.
                 If populated = False Then
@@ -175,20 +173,6 @@ Public Class DialogChartInvoicesAndActiveCustomers
             ' stays responsive during the loop.
             Application.DoEvents()
 
-        Next
-
-        ' Insert the customers with the most invoices first, up to the chart maximum
-        Dim countArray() As Single = counts.ToArray()
-        Dim nameArray() As String = names.ToArray()
-        Array.Sort(countArray, nameArray)
-        For i = countArray.Length - 1 To 0 Step -1
-            If chartArraySize >= chartMaxCustomers Then
-                ' Chart table reached its maximum length
-                Exit For
-            End If
-            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(nameArray(i), "'", "''") & "'," & countArray(i).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
-            chartArraySize = chartArraySize + 1
-            Application.DoEvents()
         Next
 
         If populated = False Then
@@ -205,7 +189,7 @@ Public Class DialogChartInvoicesAndActiveCustomers
         Me.Dispose()
 
         ' Generate the report
-        FrmNewReport.GenerateReport("MostActiveCustomersChart", "SELECT * FROM charts", "charts")
+        FrmNewReport.GenerateReport("MostActiveCustomersChart", "SELECT TOP " & chartMaxCustomers & " * FROM charts Order By ChartValue DESC", "charts")
 
     End Sub
 

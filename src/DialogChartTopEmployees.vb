@@ -7,8 +7,8 @@ Imports DevComponents.DotNetBar
 Public Class DialogChartTopEmployees
 
     ''' <summary>
-    ''' Caps how many rows are written to charts; only this many employees with at least one
-    ''' matching sale and the highest totals are added.
+    ''' Caps how many rows the chart shows: the report query takes this many employees with the
+    ''' highest totals.
     ''' </summary>
     Const chartMaxEmployees As Short = 10  'Display only top 10 employees
 
@@ -58,9 +58,8 @@ Public Class DialogChartTopEmployees
         Dim EmployeeName, WhereDateRange As String
         Dim TotalSales As Double
         Dim EmployeeUserID As Single
-        Dim i, n, RecordCounter As Integer
+        Dim i, n As Integer
         Dim dateValue As Date
-        Dim ChartRows As New List(Of KeyValuePair(Of String, Double))
 
         If optDateRange.Checked = True Then
 
@@ -126,7 +125,6 @@ Public Class DialogChartTopEmployees
         ExecuteSQL("DELETE FROM charts")
 
         'Add records
-        RecordCounter = 0
         For i = 0 To RecordCount("employees") - 1
 
             TotalSales = 0
@@ -143,7 +141,9 @@ Public Class DialogChartTopEmployees
                     Application.DoEvents()
                 Next
 
-                ChartRows.Add(New KeyValuePair(Of String, Double)(EmployeeName, TotalSales))
+                ' Single quotes in names are doubled for the SQL literal; employees without
+                ' matching sales get no row.
+                ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(EmployeeName, "'", "''") & "'," & TotalSales.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
 
             End If
 
@@ -151,22 +151,6 @@ Public Class DialogChartTopEmployees
             Application.DoEvents()
 
         Next i
-
-        ChartRows.Sort(Function(a, b) b.Value.CompareTo(a.Value))
-        For Each ChartRow As KeyValuePair(Of String, Double) In ChartRows
-
-            ' Single quotes in names are doubled for the SQL literal; employees without
-            ' matching sales get no row.
-            ExecuteSQL("INSERT INTO charts(Name,ChartValue) VALUES ('" & Replace(ChartRow.Key, "'", "''") & "'," & ChartRow.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")")
-
-            RecordCounter += 1
-
-            If RecordCounter >= chartMaxEmployees Then
-                Application.DoEvents()
-                Exit For
-            End If
-
-        Next
 
         'Query database
         SQLQuery("SELECT * FROM charts", "charts")
@@ -180,8 +164,8 @@ Public Class DialogChartTopEmployees
 
         'Show the report
         Me.Dispose()
-        ' The dialog is disposed first, and the report's own query does the ordering.
-        FrmNewReport.GenerateReport("TopEmployeesChart", "SELECT * FROM charts Order By ChartValue DESC", "charts")
+        ' The dialog is disposed first, and the report's own query does the ordering and the cap.
+        FrmNewReport.GenerateReport("TopEmployeesChart", "SELECT TOP " & chartMaxEmployees & " * FROM charts Order By ChartValue DESC", "charts")
 
     End Sub
 End Class

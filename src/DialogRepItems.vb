@@ -238,7 +238,7 @@ Public Class DialogRepItems
 
             ' SerialCounter is always one past the number of rows written. For the unsold report
             ' with "Top 10", the tenth insert makes it 11, and 11 - 1 >= 10 ends the loop. The sold
-            ' reports read every item and are trimmed after the loop. Otherwise DoEvents keeps
+            ' reports read every item and are limited in the report query. Otherwise DoEvents keeps
             ' the window responsive between items.
             If cReportType = ReportTypeEnum.UnsoldItems And ShowResult > 0 And (SerialCounter - 1) >= ShowResult Then
                 Exit For
@@ -247,17 +247,9 @@ Public Class DialogRepItems
             End If
         Next CountItems
 
-        'Keep only the Top N rows by Qty for the sold reports
-        If cReportType <> ReportTypeEnum.UnsoldItems And ShowResult > 0 Then
-            If cReportType = ReportTypeEnum.MostSoldItems Then
-                SQLQuery("SELECT * FROM report_items Order By Qty DESC", "report_items")
-            Else
-                SQLQuery("SELECT * FROM report_items Order By Qty", "report_items")
-            End If
-            For CountItems = CInt(ShowResult) To DS.Tables("report_items").Rows.Count - 1
-                ExecuteSQL("DELETE FROM report_items WHERE Serial = " & DS.Tables("report_items").Rows(CountItems)("Serial"))
-            Next CountItems
-        End If
+        'The sold reports show only the Top N rows by Qty
+        Dim SoldItemsQuery As String = "SELECT * FROM report_items"
+        If ShowResult > 0 Then SoldItemsQuery = "SELECT TOP " & ShowResult & " * FROM report_items"
 
         'Check results
         SQLQuery("SELECT * FROM report_items", "report_items")
@@ -274,10 +266,10 @@ Public Class DialogRepItems
             Select Case cReportType
                 Case ReportTypeEnum.MostSoldItems
                     Me.Dispose()
-                    FrmNewReport.GenerateReport("MostSoldItems", "SELECT * FROM report_items Order By Qty DESC", "report_items")
+                    FrmNewReport.GenerateReport("MostSoldItems", SoldItemsQuery & " Order By Qty DESC, Serial", "report_items")
                 Case ReportTypeEnum.LowestSoldItems
                     Me.Dispose()
-                    FrmNewReport.GenerateReport("LowestSoldItems", "SELECT * FROM report_items Order By Qty", "report_items")
+                    FrmNewReport.GenerateReport("LowestSoldItems", SoldItemsQuery & " Order By Qty, Serial", "report_items")
                 Case ReportTypeEnum.UnsoldItems
                     Me.Dispose()
                     FrmNewReport.GenerateReport("UnsoldItems", "SELECT * FROM report_items Order By Serial", "report_items")
