@@ -56,10 +56,9 @@ Public Class DialogNewWarehouseOrCategory
                 Exit Sub
             End If
         End If
-        ' Both buttons stay off while the rows are written, since the loops below yield to the
-        ' message queue between inserts.
-        btnSave.Enabled = False
-        btnCancel.Enabled = False
+        ' The form stays disabled while the rows are written, since the loops below yield to the
+        ' message queue between inserts; it is disposed right after.
+        Me.Enabled = False
         If IsWarehouseCreator = True Then
             If EditMode = False Then
                 ExecuteSQL("INSERT INTO warehouses(WarehouseName) VALUES ('" + SqlText(txtName.Text) + "')")

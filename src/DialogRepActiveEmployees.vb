@@ -104,8 +104,10 @@ Public Class DialogRepActiveEmployees
             End If
         End If
 
-        ' The report table is emptied before the loop so it holds only this run's counts.
-        Me.btnGenerate.Enabled = False
+        ' The report table is emptied before the loop so it holds only this run's counts. The form
+        ' stays disabled while rows are written; it is disposed right after, or enabled again when
+        ' nothing was found.
+        Me.Enabled = False
         ExecuteSQL("DELETE FROM report_active_employees")
 
         For i = 0 To RecordCount("employees") - 1
@@ -152,9 +154,7 @@ NextRecord:
             ' Pumping messages on every pass keeps the window responsive while the per-employee
             ' queries run.
             System.Windows.Forms.Application.DoEvents()
-            If Me.IsDisposed Then Exit Sub
         Next
-        Me.btnGenerate.Enabled = True
 
         ' The report table is re-read so that a run in which nobody had activity ends with the
         ' no-result message instead of an empty report.
@@ -162,6 +162,7 @@ NextRecord:
 
         'Check if we have records
         If RecordCount("report_active_employees") < 1 Then
+            Me.Enabled = True
             ShowMsg(strNoResult, "", MessageBoxIcon.Information, MessageBoxButtons.OK, "", False, Nothing, False)
             Exit Sub
         End If

@@ -140,9 +140,9 @@ Public Class DialogRepEmployee
                 End If
 
                 ' The table is emptied on every run so the report shows only this query's
-                ' invoices.
-                btnGenerate.Enabled = False
-                btnCancel.Enabled = False
+                ' invoices. The form stays disabled while rows are written, since it is disposed
+                ' right after.
+                Me.Enabled = False
                 ExecuteSQL("DELETE FROM report_invoices_profit")
 
                 ' The shared totals restart at zero and are summed from the raw columns, while the
