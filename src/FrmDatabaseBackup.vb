@@ -383,12 +383,7 @@ Public Class FrmDatabaseBackup
                     ImageData = DS.Tables("items").Rows(LoopCo).Item("ItemPicture")
                     Dim Filepath As String = dirPath & "item_" & imgid
                     If System.IO.File.Exists(Filepath) Then DeleteFile(Filepath)
-                    Using fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-                        Dim bw As New System.IO.BinaryWriter(fs)
-                        bw.Write(ImageData)
-                        bw.Close()
-                        fs.Close()
-                    End Using
+                    System.IO.File.WriteAllBytes(Filepath, ImageData)
 
                     'Report
                     Me.ProgressProcessing.Value += 1
@@ -411,12 +406,7 @@ Public Class FrmDatabaseBackup
                     ImageData = DS.Tables("employees").Rows(LoopCo).Item("PersonalPicture")
                     Dim Filepath As String = dirPath & "employee_" & employeeid
                     If System.IO.File.Exists(Filepath) Then DeleteFile(Filepath)
-                    Using fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-                        Dim bw As New System.IO.BinaryWriter(fs)
-                        bw.Write(ImageData)
-                        bw.Close()
-                        fs.Close()
-                    End Using
+                    System.IO.File.WriteAllBytes(Filepath, ImageData)
 
                     'Report
                     Me.ProgressProcessing.Value += 1
@@ -439,12 +429,7 @@ Public Class FrmDatabaseBackup
                     ImageData = DS.Tables("attachments").Rows(LoopCo).Item("contents")
                     Dim Filepath As String = dirPath & "attachment_" & attachmentid
                     If System.IO.File.Exists(Filepath) Then DeleteFile(Filepath)
-                    Using fs As New System.IO.FileStream(Filepath, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-                        Dim bw As New System.IO.BinaryWriter(fs)
-                        bw.Write(ImageData)
-                        bw.Close()
-                        fs.Close()
-                    End Using
+                    System.IO.File.WriteAllBytes(Filepath, ImageData)
 
                     'Report
                     Me.ProgressProcessing.Value += 1
