@@ -204,13 +204,10 @@ Public Class DialogRepInvoicesAndActiveCustomers
         ' it.
         Dispose()
 
-        Dim sReportQuery As String = "SELECT * FROM report_active_customers Order By NumberOfInvoices DESC"
+        Dim sReportQuery As String = "SELECT * FROM report_active_customers"
+        If iLimit > 0 Then sReportQuery = "SELECT TOP " & iLimit & " * FROM report_active_customers"
 
-        If iLimit > 0 Then
-            sReportQuery = "SELECT TOP " & iLimit & " * FROM report_active_customers Order By NumberOfInvoices DESC, Serial"
-        End If
-
-        FrmNewReport.GenerateReport("MostActiveCustomers", sReportQuery, "report_active_customers")
+        FrmNewReport.GenerateReport("MostActiveCustomers", sReportQuery & " Order By NumberOfInvoices DESC, Serial", "report_active_customers")
     End Sub
 
     ''' <summary>
