@@ -91,10 +91,8 @@ Module ModDatabaseBackup
         Dim ValueQuote As String
         GetColData = "("
         For i = 0 To UBound(cData)
-            If CDbl(cData(i).Split(";")(0)) = 167 Or CDbl(cData(i).Split(";")(0)) = 35 Or _
-               CDbl(cData(i).Split(";")(0)) = 231 Or CDbl(cData(i).Split(";")(0)) = 175 Or _
-               CDbl(cData(i).Split(";")(0)) = 239 Or CDbl(cData(i).Split(";")(0)) = 99 Or _
-               CDbl(cData(i).Split(";")(0)) = 61 Then
+            ' varchar, text, nvarchar, char, nchar, ntext and datetime values are always quoted
+            If Array.IndexOf(New Double() {167, 35, 231, 175, 239, 99, 61}, CDbl(cData(i).Split(";")(0))) >= 0 Then
                 ValueQuote = "'"
             Else
                 If DS.Tables(0).Rows(Row)(cData(i).Split(";")(1)).ToString <> vbNullString Then
