@@ -83,7 +83,10 @@ Public Class DialogRepActiveEmployees
             ReportDateTo = Nothing
         End If
 
-        SQLQuery("SELECT * FROM employees", "employees")
+        ' Index 0 is "All Departments"; any other entry keeps that department's employees.
+        If Me.ComboDepartment.SelectedIndex > 0 Then Command.Parameters.AddWithValue("?", getDepartmentID(Me.ComboDepartment.Text))
+        SQLQuery("SELECT * FROM employees" & IIf(Me.ComboDepartment.SelectedIndex > 0, " WHERE DepartmentID = ?", ""), "employees")
+        Command.Parameters.Clear()
 
         'Check if we have records
         If RecordCount("employees") < 1 Then
@@ -170,9 +173,12 @@ NextRecord:
         ReportActivityOn = IIf(optIssuedInvoices.Checked = True, "Issued Invoices", "General Activities")
 
         ' The dialog is disposed before the report opens. The report's own query sorts by
-        ' NumOfActivity descending, so the most active employee comes first.
+        ' NumOfActivity descending, so the most active employee comes first, and a chosen Top N
+        ' keeps the first N.
+        Dim ActiveEmployeesQuery As String = "SELECT * FROM report_active_employees"
+        If ComboShowResult.SelectedIndex > 0 Then ActiveEmployeesQuery = "SELECT TOP " & Val(Replace(ComboShowResult.Text, "Top ", Nothing)) & " * FROM report_active_employees"
         Me.Dispose()
 
-        FrmNewReport.GenerateReport("MostActiveEmployees", "SELECT * FROM report_active_employees Order By NumOfActivity DESC", "report_active_employees")
+        FrmNewReport.GenerateReport("MostActiveEmployees", ActiveEmployeesQuery & " Order By NumOfActivity DESC", "report_active_employees")
     End Sub
 End Class

@@ -390,6 +390,17 @@ Public Class ReportsTests
                 Next
                 Generate(Of DialogRepItems)(Sub(w) F.DialogRepItems.NewReport(DialogRepItems.ReportTypeEnum.LowestSoldItems), Sub(d) d.ComboShowResult.SelectedIndex = 1)
                 Assert.Equal("1|2|2|3|3|4|5|6|7|8", Cells("Qty").Replace(vbLf, "|"))
+                ' Active employees of one department (Sales), Top 10: Bob (Stock) and ten more of Sales now share Ann's user.
+                ExecuteSQL("UPDATE employees SET UserID = 1 WHERE FirstName = 'Bob'")
+                For n As Integer = 1 To 10
+                    ExecuteSQL("INSERT INTO employees(FirstName,DepartmentID,UserID) VALUES ('Clerk" & n & "',1,1)")
+                Next
+                Generate(Of DialogRepActiveEmployees)(Sub(w) F.DialogRepActiveEmployees.ShowDialog(), Sub(d)
+                                                                                                           d.ComboDepartment.SelectedIndex = 1
+                                                                                                           d.ComboShowResult.SelectedIndex = 1
+                                                                                                       End Sub)
+                Assert.Equal(10, Shown.Rows.Count)
+                Assert.DoesNotContain("Bob", Cells("FirstName"))
                 Assert.Equal(LicStatusEnum.TrialVersion, licenseStatus)
             End Sub)
     End Sub
