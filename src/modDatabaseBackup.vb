@@ -131,6 +131,7 @@ Module ModDatabaseBackup
         Dim i As Integer
         Dim j As Long
         Dim TableNames() As String
+        Dim RestoreFailed As Boolean
         'validations first
         If strParts(0) <> BackupFilePrefix Then
             FrmDatabaseBackup.EnableButtons()
@@ -175,6 +176,12 @@ Module ModDatabaseBackup
         For j = 4 To strParts.Length - 1
             If boolCancelled Then Return True
             uSQL = strParts(j)
+            ' A semicolon inside a quoted value split its statement: an odd count of quotes means
+            ' the value goes on in the next part.
+            Do While (Len(uSQL) - Len(Replace(uSQL, "'", ""))) Mod 2 = 1 And j < strParts.Length - 1
+                j += 1
+                uSQL = uSQL & ";" & strParts(j)
+            Loop
             If Len(uSQL) > 0 Then
                 'make sure that identity fields are set to identity insert on
                 If GetTableName(uSQL) <> uTable Then
@@ -184,7 +191,9 @@ Module ModDatabaseBackup
                     uTable = GetTableName(uSQL)
                     ExecuteSQL("SET identity_insert " & uTable & " ON")
                 End If
+                Err.Clear()
                 If Len(uSQL) > 0 Then ExecuteSQL(uSQL)
+                If Err.Number <> 0 Then RestoreFailed = True
             End If
             UseProgressBar.Value += 1
             Application.DoEvents()
@@ -193,6 +202,18 @@ Module ModDatabaseBackup
         CNN.Close()
         ConnectToDB(True, False)
         UseProgressBar.Value = UseProgressBar.Maximum
+        ' A statement that failed leaves the restored database incomplete: as after a failed Access
+        ' restore, the wizard goes back to choosing the file.
+        If RestoreFailed Then
+            With FrmDatabaseBackup
+                .EnableButtons()
+                .HideAll()
+                .PanelRestore_SelectFile.Visible = True
+                .CurrentStep = 1
+            End With
+            ShowMsg("Unable to restore database.", , MessageBoxIcon.Error, , , , , False)
+            Return False
+        End If
         Return True
     End Function
     Private Function GetTableName(ByVal strSQL As String) As String

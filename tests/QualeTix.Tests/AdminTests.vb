@@ -265,6 +265,7 @@ Public Class AdminTests
                 dbName = "Acme"
                 Assert.True(ConnectToDB(True, True), ErrorMessage)
                 ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('O''Brien card')")
+                ExecuteSQL("INSERT INTO paymentmethods(PaymentMethod) VALUES ('Cash; or card')")
                 ExecuteSQL("INSERT INTO taxes(TaxName,Percentage) VALUES ('VAT','15%')")
                 ' A picture and an attachment: the backup keeps them as files beside it (resources).
                 ExecuteSQL("INSERT INTO items(ItemName,SalesPrice,IsActive) VALUES ('Nut','1',1)")
@@ -303,6 +304,26 @@ Public Class AdminTests
                 F.FrmDatabaseBackup.RestoreWizard() ' as MenuDBRestore does
                 Assert.Equal("Database restored successfully. The application will now restart.", LastMsg)
                 Assert.Equal(before, State())
+
+                ' A statement of the file that fails (a column the table lacks) fails the restore; the wizard goes back to choosing the file.
+                IO.File.AppendAllText(file, "INSERT INTO taxes(NoSuchColumn) VALUES (1);")
+                Dim fileStepAgain As Boolean
+                WhenShown(Of FrmDatabaseBackup)(Sub(r)
+                                                    r.btnNext.PerformClick()
+                                                    r.txtRestoreFile.Text = file
+                                                    r.btnNext.PerformClick()
+                                                    r.txtPassword.Text = "secret"
+                                                    AnswerMsg()
+                                                    Try
+                                                        r.btnNext.PerformClick()
+                                                    Catch ex As NotSupportedException
+                                                    End Try
+                                                    fileStepAgain = r.btnNext.Enabled And r.PanelRestore_SelectFile.Visible
+                                                    r.Close()
+                                                End Sub)
+                F.FrmDatabaseBackup.RestoreWizard()
+                Assert.Equal("Unable to restore database.", LastMsg)
+                Assert.True(fileStepAgain)
             End Sub)
     End Sub
 
