@@ -469,6 +469,10 @@ Public NotInheritable Class SplashScreen
                 ' Settings are saved only after a successful connection. The users check then
                 ' mirrors the end of the startup sequence.
                 SaveDBSettings()
+                ' The chosen company is now the open one, and a login refused for a missing
+                ' company file is allowed again.
+                CurrentCompany = ComboCompany.Text
+                btnLogin.Enabled = True
                 ' The main window is built again on the chosen company's data, as Open Company does.
                 IsLoaded = False
                 MainForm.Dispose()

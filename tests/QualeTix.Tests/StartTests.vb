@@ -186,6 +186,42 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub CompanyChosenAgainOnTheLoginPanelReconnectsAndAMissingOneOnlyHoldsTheLoginBack()
+        Run(Sub()
+                Dim folder As String = FreshDatabase()
+                ' Two companies with a user, so that the login panel stays, and one whose file is missing.
+                ExecuteSQL("INSERT INTO users(Username,PWD_Hash,Permission,PWD_Length,PWD_Date,LastLogin,IsAdmin,IsActive) VALUES ('clerk','x','01','1','','N/A',0,1)")
+                CNN.Close()
+                Dim names() As String = {NewCompany(folder), NewCompany(folder)}
+                For Each name As String In names
+                    File.Copy(dbPath, Path.Combine(Application.StartupPath, "Data", name & ".mdb"), True)
+                Next
+                File.WriteAllText(COMPANIES_LIST_ACCESS, names(0) & vbCrLf & names(1) & vbCrLf & "Gone" & vbCrLf)
+                Dim firstPath As String = Application.StartupPath & "\Data\" & names(0) & ".mdb"
+                dbPath = firstPath
+                Assert.True(ConnectToDB(True, True), ErrorMessage)
+                F.MainForm.loadData()
+                SplashAction = 2
+                Dim splash As New SplashScreen
+                splash.Show()
+                AnswerMsg()
+                splash.ComboCompany.SelectedIndex = 3
+                Assert.Equal(strUnableToLoadCompany, LastMsg)
+                Assert.False(splash.btnLogin.Enabled)
+                splash.ComboCompany.SelectedIndex = 2
+                Assert.True(splash.btnLogin.Enabled)
+                ' The company open at the start, chosen again, is opened again.
+                splash.ComboCompany.SelectedIndex = 1
+                Assert.Equal(firstPath, dbPath)
+                splash.Dispose()
+                CNN.Close()
+                For Each name As String In names
+                    File.Delete(Path.Combine(Application.StartupPath, "Data", name & ".mdb"))
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PreferencesDatabaseSwitchesToSqlServerAndBack()
         Run(Sub()
                 FreshDatabase()
