@@ -957,6 +957,7 @@ TryAgain:
     End Sub
 
     Private Sub ThreadUnhandledError(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        ShowMsg(e.Exception.Message, strError, MessageBoxIcon.Error, MessageBoxButtons.OK, "", False, Nothing, False)
     End Sub
 
     Public Sub BuyNow(Optional ByVal strParameters As String = "")

@@ -222,6 +222,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ErrorThatNoWindowHandlesIsShown()
+        Run(Sub()
+                FreshDatabase()
+                SplashAction = 2
+                Dim splash As New SplashScreen
+                splash.Show() ' its Load runs the start's ApplicationLoad once
+                splash.Dispose()
+                LastMsg = Nothing
+                AnswerMsg()
+                Application.OnThreadException(New IOException("The disk is full."))
+                Assert.Equal("The disk is full.", LastMsg)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PreferencesDatabaseSwitchesToSqlServerAndBack()
         Run(Sub()
                 FreshDatabase()
