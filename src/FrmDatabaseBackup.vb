@@ -339,10 +339,7 @@ Public Class FrmDatabaseBackup
         Catch ex As Exception
             If previousDb IsNot Nothing Then System.IO.File.Copy(previousDb, dbPath, True)
             ConnectToDB(True)
-            EnableButtons()
-            HideAll()
-            Me.PanelRestore_SelectFile.Visible = True
-            Me.CurrentStep = 1
+            ReturnToRestoreFileStep()
             ShowMsg("Unable to restore database. Please make sure that all the other applications are closed and then try again.", , MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -735,6 +732,16 @@ Public Class FrmDatabaseBackup
         Me.btnNext.Enabled = True
         Me.btnBack.Enabled = True
         Me.btnNext.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' After a failed restore: back to choosing the backup file, with Next and Back enabled.
+    ''' </summary>
+    Public Sub ReturnToRestoreFileStep()
+        EnableButtons()
+        HideAll()
+        Me.PanelRestore_SelectFile.Visible = True
+        Me.CurrentStep = 1
     End Sub
 
 

@@ -205,12 +205,7 @@ Module ModDatabaseBackup
         ' A statement that failed leaves the restored database incomplete: as after a failed Access
         ' restore, the wizard goes back to choosing the file.
         If RestoreFailed Then
-            With FrmDatabaseBackup
-                .EnableButtons()
-                .HideAll()
-                .PanelRestore_SelectFile.Visible = True
-                .CurrentStep = 1
-            End With
+            FrmDatabaseBackup.ReturnToRestoreFileStep()
             ShowMsg("Unable to restore database.", , MessageBoxIcon.Error, , , , , False)
             Return False
         End If
